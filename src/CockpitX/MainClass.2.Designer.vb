@@ -1,0 +1,70 @@
+Namespace CockpitX
+Partial Class MainClass
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewMain_Annun As System.Windows.Forms.DataGridView
+    Friend WithEvents DGID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGEnable As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DGDescription As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGStates As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGIOCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGCard As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewSwitches As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewSegmentDisp As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Card As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewGauges As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn3 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxMonitor As System.Windows.Forms.TextBox
+    Friend WithEvents ContextMenuStripSerialMonitor As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveLogFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialogSerialMonotor As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents EnableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnnunciatorToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SegmentToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GaugesToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StartAllTimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopAllTimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClearAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer_PrimaryContrall As System.Windows.Forms.Timer
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TrackBar1 As TrackBar
+    Friend WithEvents TrackBar2 As TrackBar
+    Friend WithEvents LabelThrottleL As Label
+    Friend WithEvents LabelThrottleR As Label
+    Friend WithEvents TrackTrustReverserR As TrackBar
+    Friend WithEvents TrackTrustReverserL As TrackBar
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label8 As Label
+End Class
+End Namespace
