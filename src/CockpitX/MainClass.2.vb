@@ -4,7 +4,7 @@ Imports FSUIPC
 
 Namespace CockpitX
 Partial Public Class MainClass
-    Dim SimConnnectState As Boolean = False
+    Public SimConnnectState As Boolean = False
     Dim ThrottleL As New Offset(Of Short)("Pri", &H88C)
     Dim ThrottleR As New Offset(Of Short)("Pri", &H924)
     Dim ElevatorPostionContrall As New Offset(Of Short)("Pri", &HBB2)
@@ -55,7 +55,7 @@ Partial Public Class MainClass
     Dim gauPath As String = My.Application.Info.DirectoryPath & "\Grid_Data_Gauges.ini"
     Dim iniObjGau As New IniFile(gauPath)
 
-    Dim SerialMonitorEnable As Boolean = False
+    Dim SerialMonitorEnable As Boolean = True
 
 
     ''' <summary>
@@ -66,9 +66,15 @@ Partial Public Class MainClass
     Dim state As Boolean = True
 
     ''' <summary>
-    ''' A setting equal to 1 checks the box; any other value unchecks it.
+    ''' A setting equal to 1 checks the box; any other value unchecks it. The ports are filled in
+    ''' first, since a box that changes here stores the port beside it.
     ''' </summary>
     Private Sub LoadMSC_Setting()
+
+        TB_MSC_Port_YawDamper.Text = My.Settings.SET_MSC_Port_YawDamper_port
+        TB_MSC_Port_Engine_Starter_1.Text = My.Settings.SET_MSC_Engine_Starter_1_Port
+        TB_MSC_Port_Engine_Starter_2.Text = My.Settings.SET_MSC_Engine_Starter_2_Port
+        TB_MSC_Port_Auto_Throttle_Btn.Text = My.Settings.SET_MSC_Auto_Throttle_Btn_Port
 
         If My.Settings.SET_MSC_LabelYAW_DamperLB = 1 Then
             LabelYAW_DamperLB.CheckState = CheckState.Checked
@@ -94,10 +100,6 @@ Partial Public Class MainClass
             CheckBox_Auto_Throttle_Arm.CheckState = CheckState.Unchecked
         End If
 
-        TB_MSC_Port_YawDamper.Text = My.Settings.SET_MSC_Port_YawDamper_port
-        TB_MSC_Port_Engine_Starter_1.Text = My.Settings.SET_MSC_Engine_Starter_1_Port
-        TB_MSC_Port_Engine_Starter_2.Text = My.Settings.SET_MSC_Engine_Starter_2_Port
-        TB_MSC_Port_Auto_Throttle_Btn.Text = My.Settings.SET_MSC_Auto_Throttle_Btn_Port
 
 
     End Sub
@@ -176,7 +178,7 @@ Partial Public Class MainClass
 
     ''' <summary>
     ''' contC passes 1 to 20 to toggleGaurdClose, and the timer stops after the call with 20. The
-    ''' counter is never reset here, so a later start begins at 21.
+    ''' menu item that starts the timer sets the counter back to 1.
     ''' </summary>
     Private Sub Timerinit_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timerinit.Tick
         InitObj.toggleGaurdClose(contC)
@@ -223,6 +225,8 @@ Partial Public Class MainClass
     ''' ByRef but never changed here.
     ''' </summary>
     Sub textWrite(ByVal mPort As String, ByRef tctStr As String, ByVal objColor As Byte, ByVal classId As Byte)
+        ' Stop on the monitor's context menu silences it until Start.
+        If SerialMonitorEnable = False Then Exit Sub
 
         Dim mData As Integer = Now.Millisecond
         Dim mSec As Integer = CType(DateTime.Now.Second.ToString(), Integer)

@@ -17,10 +17,10 @@ Partial Class MainClass
     Public Delegate Sub myDataDelegate9(ByVal dData9 As PortData)
     Public Delegate Sub mydataDelegate3(ByVal dData3 As PortData)
     ''' <summary>
-    ''' Both of these take a gridSetting rather than a PortData, so they cannot wrap the PortData
+    ''' Both of these take a gridSetup rather than a PortData, so they cannot wrap the PortData
     ''' handlers above.
     ''' </summary>
-    Public Delegate Sub mydle(ByVal da As gridSetting)
-    Public Delegate Sub mydle2(ByVal da2 As gridSetting)
+    Public Delegate Sub mydle(ByVal da As gridSetup)
+    Public Delegate Sub mydle2(ByVal da2 As gridSetup)
 End Class
 End Namespace

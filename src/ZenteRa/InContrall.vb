@@ -1,4 +1,4 @@
-Namespace ZenteRa
+Namespace CockpitX
 Partial Public Class InContrall
 
     ''' <summary>
