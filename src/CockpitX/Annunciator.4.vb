@@ -188,9 +188,9 @@ Partial Public Class Annunciator
 
             If _FCTL_annunLOW_QUANTITY <> FCTL_annunLOW_QUANTITY.Value Then
                 _FCTL_annunLOW_QUANTITY = FCTL_annunLOW_QUANTITY.Value
-                row41.val = _FCTL_annunLOW_QUANTITY
+                row42.val = _FCTL_annunLOW_QUANTITY
                 gridUpdateAnnunCiator(42, _FCTL_annunLOW_QUANTITY, annunColorOrange(_FCTL_annunLOW_QUANTITY))
-                If row41.enable Then srlObject.setSrial(row41.port, "BU" & _FCTL_annunLOW_QUANTITY.ToString(), 1, 1)
+                If row42.enable Then srlObject.setSrial(row42.port, "BU" & _FCTL_annunLOW_QUANTITY.ToString(), 1, 1)
             End If
 
             If _FCTL_annunLOW_PRESSURE <> FCTL_annunLOW_PRESSURE.Value Then

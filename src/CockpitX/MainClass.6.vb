@@ -87,12 +87,17 @@ Partial Public Class MainClass
         clearTable(4)
     End Sub
 
+    ''' <summary>
+    ''' Disconnect All starts disabled, like each card's Disconnect, and Connect All enables it.
+    ''' </summary>
     Private Sub ConnectAllHardware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, ConnectHardwareToolStripMenuItem.Click
         ConnectAllPort()
+        Button5.Enabled = True
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         DisConnectAllPort()
+        Button5.Enabled = False
     End Sub
 
     Private Sub StationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StationToolStripMenuItem.Click
@@ -125,7 +130,8 @@ Partial Public Class MainClass
 
 #Region " Monitor "
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
-        TextBoxMonitor.SelectAll()
+        ' Mono's SelectAll selects nothing when the text ends with a line break, as every log line does.
+        TextBoxMonitor.Select(0, TextBoxMonitor.TextLength)
     End Sub
 
     Private Sub SaveLogFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLogFileToolStripMenuItem.Click

@@ -335,8 +335,8 @@ Public Class gauges
 
                 gridUpdateGauge(19, myCabinValve)
 
-                If row18.enable Then
-                    srlObject.setSrial(row18.port, "$J" & myCabinValve.ToString, 2, 3)
+                If row19.enable Then
+                    srlObject.setSrial(row19.port, "$J" & myCabinValve.ToString, 2, 3)
                 End If
 
             End If

@@ -640,7 +640,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(2, row1.val)
 
-                If row1.enable = True Then
+                If row2.enable = True Then
                     srlObject.setSrial(row2.port, "AA" & _irsDisplayLeft, 3, 3)
                 End If
             End If
@@ -696,8 +696,8 @@ Public Class segmentTypeOne
             If _AIR_LandAltWindow <> AIR_LandAltWindow.Value.ToString Then
                 _AIR_LandAltWindow = AIR_LandAltWindow.Value.ToString
                 gridUpdate(15, _AIR_LandAltWindow.ToString)
-                If row14.enable = True Then
-                    srlObject.setSrial(row14.port, "GH" & _AIR_LandAltWindow.ToString, 3, 3)
+                If row15.enable = True Then
+                    srlObject.setSrial(row15.port, "GH" & _AIR_LandAltWindow.ToString, 3, 3)
                 End If
             End If
             '6 EICS_41 MCP_COURSE_1
@@ -811,7 +811,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(23, formatCoursel2.ToString)
 
-                If row18.enable = True Then
+                If row23.enable = True Then
                     srlObject.setSrial(row23.port, "MC" & formatCoursel2, 3, 3)
                 End If
 
@@ -871,7 +871,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(30, _CAP_NAV_STNBY)
 
-                If row31.enable = True Then srlObject.setSrial(row30.port, "ZD" & _CAP_NAV_STNBY, 3, 3)
+                If row30.enable = True Then srlObject.setSrial(row30.port, "ZD" & _CAP_NAV_STNBY, 3, 3)
 
             End If
 
@@ -940,7 +940,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(37, _FO_NAV_ACTIVE)
 
-                If row35.enable = True Then srlObject.setSrial(row37.port, "ZI" & _FO_NAV_ACTIVE, 3, 3)
+                If row37.enable = True Then srlObject.setSrial(row37.port, "ZI" & _FO_NAV_ACTIVE, 3, 3)
 
             End If
 
@@ -954,7 +954,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(38, _FO_NAV_STNBY)
 
-                If row35.enable = True Then srlObject.setSrial(row38.port, "ZJ" & _FO_NAV_STNBY, 3, 3)
+                If row38.enable = True Then srlObject.setSrial(row38.port, "ZJ" & _FO_NAV_STNBY, 3, 3)
 
             End If
 
@@ -972,7 +972,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(41, _TransPonder)
 
-                If row44.enable = True Then srlObject.setSrial(row41.port, "ZK" & _TransPonder, 3, 3)
+                If row41.enable = True Then srlObject.setSrial(row41.port, "ZK" & _TransPonder, 3, 3)
 
             End If
 
