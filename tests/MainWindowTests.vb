@@ -94,6 +94,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MiscBoxesKeepStateAndPortForTheNextStart()
         Dim window As MainClass = Program.StartMainWindow()
+        window.CheckBox_Engine_Starte2.Checked = False
         window.TB_MSC_Port_Engine_Starter_2.Text = "6"
         window.CheckBox_Engine_Starte2.Checked = True
         window.TB_MSC_Port_Engine_Starter_2.Text = ""
