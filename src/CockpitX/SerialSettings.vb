@@ -69,9 +69,9 @@ Public Class SerialSettings
     End Sub
 
     ''' <summary>
-    ''' Ports must be cleared and relisted before the saved values are applied, because SelectedItem
-    ''' only takes a value already in the list. A saved port that is missing from this scan leaves
-    ''' its row blank, and a saved baud must match one of the fixed strings exactly.
+    ''' Ports must be cleared and relisted before the saved values are applied. A saved port is
+    ''' shown as it was typed, even when this scan does not list it, so that OK keeps it; a saved
+    ''' baud must match one of the fixed strings exactly.
     ''' </summary>
     Private Sub SerialSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any exception stops the loading at that row, so it and all later rows keep their blank
@@ -81,34 +81,34 @@ Public Class SerialSettings
             getPortNames()
 
 
-            cbCard1.SelectedItem = My.Settings.SrlPort_1
+            cbCard1.Text = My.Settings.SrlPort_1
             cbBaud1.SelectedItem = My.Settings.SrlBud_1
             TextBox1.Text = My.Settings.SrlPortName_1.ToString
-            cbCard2.SelectedItem = My.Settings.SrlPort_2
+            cbCard2.Text = My.Settings.SrlPort_2
             cbBaud2.SelectedItem = My.Settings.SrlBud_2
             TextBox2.Text = My.Settings.SrlPortName_2.ToString
-            cbCard3.SelectedItem = My.Settings.SrlPort_3
+            cbCard3.Text = My.Settings.SrlPort_3
             cbBaud3.SelectedItem = My.Settings.SrlBud_3
             TextBox3.Text = My.Settings.SrlPortName_3.ToString
-            cbCard4.SelectedItem = My.Settings.SrlPort_4
+            cbCard4.Text = My.Settings.SrlPort_4
             cbBaud4.SelectedItem = My.Settings.SrlBud_4
             TextBox4.Text = My.Settings.SrlPortName_4.ToString
-            cbCard5.SelectedItem = My.Settings.SrlPort_5
+            cbCard5.Text = My.Settings.SrlPort_5
             cbBaud5.SelectedItem = My.Settings.SrlBud_5
             TextBox5.Text = My.Settings.SrlPortName_5.ToString
-            cbCard6.SelectedItem = My.Settings.SrlPort_6
+            cbCard6.Text = My.Settings.SrlPort_6
             cbBaud6.SelectedItem = My.Settings.SrlBud_6
             TextBox6.Text = My.Settings.SrlPortName_6.ToString
-            cbCard7.SelectedItem = My.Settings.SrlPort_7
+            cbCard7.Text = My.Settings.SrlPort_7
             cbBaud7.SelectedItem = My.Settings.SrlBud_7
             TextBox7.Text = My.Settings.SrlPortName_7.ToString
-            cbCard8.SelectedItem = My.Settings.SrlPort_8
+            cbCard8.Text = My.Settings.SrlPort_8
             cbBaud8.SelectedItem = My.Settings.SrlBud_8
             TextBox8.Text = My.Settings.SrlPortName_8.ToString
-            cbCard9.SelectedItem = My.Settings.SrlPort_9
+            cbCard9.Text = My.Settings.SrlPort_9
             cbBaud9.SelectedItem = My.Settings.SrlBud_9
             TextBox9.Text = My.Settings.SrlPortName_9.ToString
-            cbCard10.SelectedItem = My.Settings.SrlPort_10
+            cbCard10.Text = My.Settings.SrlPort_10
             cbBaud10.SelectedItem = My.Settings.SrlBud_10
             TextBox10.Text = My.Settings.SrlPortName_10.ToString
 
