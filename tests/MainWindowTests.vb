@@ -108,12 +108,26 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub StationWindowHidesTheMainWindowUntilItCloses()
+    Public Sub StationWindowConnectsOnceASimulatorRuns()
+        My.MySettings.Default.FORM_STATION_STARTUP = 1
+        My.MyProject.Forms.QuickLoad = Nothing
         Dim window As MainClass = Program.StartMainWindow()
-        window.StationToolStripMenuItem.PerformClick()
         Dim station As QuickLoad = My.MyProject.Forms.QuickLoad
         Assert.True(station.Visible)
+        station.CheckBox_Startup.Checked = False
+        Assert.Equal(0, My.MySettings.Default.FORM_STATION_STARTUP)
+        station.Close()
+
+        window.StationToolStripMenuItem.PerformClick()
+        station = My.MyProject.Forms.QuickLoad
         Assert.False(window.Visible)
+        station.Btn_Connect.PerformClick()
+        Dim secondTick As Date = Now.AddSeconds(1.5)
+        Program.WaitFor(Function() Now > secondTick)
+        Assert.False(window.SimConnnectState)
+        Program.StartSimulator()
+        Assert.True(Program.WaitFor(Function() station.ToolStripStatusLabelStatus.Text = "Connected to FSX."))
+        Assert.True(window.SimConnnectState AndAlso window.TimerAnnun.Enabled)
         station.Close()
         Assert.True(window.Visible)
     End Sub

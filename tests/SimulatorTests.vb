@@ -113,6 +113,11 @@ Public Class SimulatorTests
         Assert.Equal("[ NAV ]", window.DataGridViewSwitches.Rows(6).Cells(3).Value)
         Assert.Equal("[ NAV ]", window.DataGridViewSwitches.Rows(17).Cells(3).Value)
         Assert.Equal(8590004479, Program.Peek(memory, &H3110))
+
+        window.TextBoxCtrlCode.Text = "<1"
+        window.NumericUpDownPram.Value = 0
+        window.ButtonCMD_SEND.PerformClick()
+        Assert.True(Program.WaitFor(Function() (Program.Peek(memory, &HBB2) And &HFFFF) = 1638))
     End Sub
 
     <Fact>
