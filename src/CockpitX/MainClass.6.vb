@@ -13,6 +13,8 @@ Partial Public Class MainClass
             grid.AllowUserToAddRows = False
             grid.Rows.Add()
         Next
+        ' Mono gives a text box its own edit menu, which hides the monitor's context menu.
+        TextBoxMonitor.ContextMenu = Nothing
         setupGrid()
         TableLoadGridSetting()
         LoadMSC_Setting()
@@ -131,6 +133,7 @@ Partial Public Class MainClass
 #Region " Monitor "
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
         ' Mono's SelectAll selects nothing when the text ends with a line break, as every log line does.
+        TextBoxMonitor.Focus()
         TextBoxMonitor.Select(0, TextBoxMonitor.TextLength)
     End Sub
 
