@@ -12,7 +12,6 @@ Public Class CardTests
     Public Sub Dispose() Implements IDisposable.Dispose
         If card IsNot Nothing Then card.Close()
         Program.StopCards()
-        My.MyProject.Forms.MainClass = Nothing
     End Sub
 
     Private Shared Function SetCard(ByVal number As Integer, ByVal port As String) As String

@@ -15,6 +15,13 @@ Public Module Program
         File.WriteAllText(Path.Combine(Directory, "Grid_Data_Gauges.ini"), "")
         Environment.SetEnvironmentVariable("FSUIPC_SIM", Nothing)
         FSUIPC.FSUIPCConnection.Close()
+        Dim previous As MainClass = My.MyProject.Forms.m_MainClass
+        If previous IsNot Nothing Then
+            ' MainClass does not dispose its timers, so the last test's window would go on polling.
+            For Each timer As Timer In {previous.TimerAnnun, previous.TimerSegOne, previous.TimerGauges, previous.Timer_PrimaryContrall, previous.Timerinit, previous.TimerinitSwitchGaurd}
+                timer.Stop()
+            Next
+        End If
         My.MyProject.Forms.MainClass = Nothing
         Dim window As MainClass = My.MyProject.Forms.MainClass
         window.Show()
