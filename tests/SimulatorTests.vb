@@ -46,21 +46,28 @@ Public Class SimulatorTests
     End Sub
 
     <Fact>
-    Public Sub SegmentDisplayReachesItsRow()
+    Public Sub SegmentDisplayReachesItsRowAndCard()
         Dim window As MainClass = Program.StartMainWindow()
+        window.DataGridViewSegmentDisp.Rows(2).Cells(1).Value = True
+        window.DataGridViewSegmentDisp.Rows(2).Cells(5).Value = 3
+        window.SaveToolStripMenuItem.PerformClick()
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
         Program.Poke(memory, &H6C5A, Text.Encoding.ASCII.GetBytes("N4712.3"))
         Assert.True(Program.WaitFor(Function() "N4712.3".Equals(window.DataGridViewSegmentDisp.Rows(2).Cells(3).Value)))
+        Assert.Contains("Port: 3         I/O Code  AA        Value: N4712.3       Visualizing Outputs...", window.TextBoxMonitor.Text)
     End Sub
 
     <Fact>
-    Public Sub GaugeNeedleIsScaledIntoItsRow()
+    Public Sub GaugeNeedleReachesItsRowAndCard()
         Dim window As MainClass = Program.StartMainWindow()
+        window.DataGridViewGauges.Rows(8).Cells(1).Value = True
+        window.SaveToolStripMenuItem.PerformClick()
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
         Program.Poke(memory, &H648C, BitConverter.GetBytes(1500.0F))
         Assert.True(Program.WaitFor(Function() "1500".Equals(window.DataGridViewGauges.Rows(8).Cells(3).Value)))
+        Assert.Contains("I/O Code  $C        Value: 1500       Visualizing Outputs...", window.TextBoxMonitor.Text)
     End Sub
 
     <Fact>
