@@ -24,8 +24,7 @@ Public Class IniFile
             lines.Add(key & "=" & value)
         Else
             i += 1
-            Do While i < lines.Count AndAlso Not lines(i).TrimStart().StartsWith("[")
-                If IsKey(lines(i), key) Then Exit Do
+            Do While i < lines.Count AndAlso Not lines(i).TrimStart().StartsWith("[") AndAlso Not IsKey(lines(i), key)
                 i += 1
             Loop
             If i < lines.Count AndAlso IsKey(lines(i), key) Then
@@ -38,12 +37,12 @@ Public Class IniFile
     End Sub
 
     ''' <summary>
-    ''' "1", "True", "Yes" and "On" read as True, "0", "False", "No" and "Off" as False.
+    ''' "1" reads as True and "0" as False, as WriteString stores them.
     ''' </summary>
     Public Function GetBoolean(ByVal section As String, ByVal key As String, ByVal defaultValue As Boolean) As Boolean
-        Select Case ReadValue(section, key).ToLowerInvariant()
-            Case "1", "true", "yes", "on" : Return True
-            Case "0", "false", "no", "off" : Return False
+        Select Case ReadValue(section, key)
+            Case "1" : Return True
+            Case "0" : Return False
             Case Else : Return defaultValue
         End Select
     End Function
