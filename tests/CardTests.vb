@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports System.Reflection
 
 ''' <summary>
 ''' The card jobs, on card stand-ins: pseudo-terminal pairs whose far end the test holds.
@@ -94,8 +93,7 @@ Public Class CardTests
     End Sub
 
     ''' <summary>
-    ''' A line from card 1, handled by SerialPort1_DataReceived on a worker thread as Windows
-    ''' raises it, sets its Switches row and its control value at &amp;H3110.
+    ''' A line written at card 1's end sets its Switches row and its control value at &amp;H3110.
     ''' </summary>
     <Fact>
     Public Sub LineFromTheCardReachesGridAndSimulator()
@@ -105,11 +103,8 @@ Public Class CardTests
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
         card.Write("GM3" & vbLf)
-        Dim handler As MethodInfo = GetType(MainClass).GetMethod("SerialPort1_DataReceived", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Dim worker As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() handler.Invoke(window, {window.SerialPort1, Nothing}))
-        Assert.True(Program.WaitFor(Function() worker.IsCompleted))
+        Assert.True(Program.WaitFor(Function() Program.Peek(memory, &H3110) = 12884971749))
         Assert.Equal("[ WIND ]", window.DataGridViewSwitches.Rows(3).Cells(3).Value)
-        Assert.Equal(12884971749, Program.Peek(memory, &H3110))
     End Sub
 
     <Fact>

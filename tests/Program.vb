@@ -62,10 +62,6 @@ Public Module Program
     End Function
 
     ''' <summary>
-    ''' A card stand-in: socat joins two pseudo-terminals; the program opens the returned name and
-    ''' the test holds the card's end, opened as a SerialPort.
-    ''' </summary>
-    ''' <summary>
     ''' Clicks the named button of the next modal dialog, as the user would.
     ''' </summary>
     Public Sub AnswerDialog(ByVal buttonText As String)
@@ -94,6 +90,10 @@ Public Module Program
 
     Private ReadOnly cards As New List(Of Process)
 
+    ''' <summary>
+    ''' A card stand-in: socat joins two pseudo-terminals; the program opens the returned name and
+    ''' the test holds the card's end, opened as a SerialPort.
+    ''' </summary>
     Public Function StartCard(ByRef cardEnd As SerialPort) As String
         Dim port As String = Path.Combine(Path.GetTempPath(), "card" & Guid.NewGuid().ToString("N"))
         cards.Add(Process.Start("socat", "pty,raw,echo=0,link=" & port & " pty,raw,echo=0,link=" & port & ".card"))

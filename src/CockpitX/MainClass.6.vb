@@ -18,9 +18,42 @@ Partial Public Class MainClass
         setupGrid()
         TableLoadGridSetting()
         LoadMSC_Setting()
+        StartCardReader()
         If My.Settings.FORM_STATION_STARTUP = 1 Then
             QuickLoad.Show()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono never raises SerialPort.DataReceived, so under Mono one background reader hands each
+    ''' open card with bytes waiting to its own handler, on a worker thread as Windows raises it.
+    ''' </summary>
+    Private Sub StartCardReader()
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        Dim cards As New Dictionary(Of Ports.SerialPort, Ports.SerialDataReceivedEventHandler) From {
+            {SerialPort1, AddressOf SerialPort1_DataReceived}, {SerialPort2, AddressOf SerialPort2_DataReceived},
+            {SerialPort3, AddressOf SerialPort3_DataReceived}, {SerialPort4, AddressOf SerialPort4_DataReceived},
+            {SerialPort5, AddressOf SerialPort5_DataReceived}, {SerialPort6, AddressOf SerialPort6_DataReceived},
+            {SerialPort7, AddressOf SerialPort7_DataReceived}, {SerialPort8, AddressOf SerialPort8_DataReceived},
+            {SerialPort9, AddressOf SerialPort9_DataReceived}, {SerialPort10, AddressOf SerialPort10_DataReceived}}
+        ' Mono waits at exit for a reader held in ReadLine by a line cut short: it gives up after 1 s.
+        For Each port As Ports.SerialPort In cards.Keys
+            port.ReadTimeout = 1000
+        Next
+        Dim reader As New Threading.Thread(
+            Sub()
+                Do Until IsDisposed
+                    For Each card As KeyValuePair(Of Ports.SerialPort, Ports.SerialDataReceivedEventHandler) In cards
+                        ' A card disconnected while it is read, or the window closing, ends only that read.
+                        Try
+                            If card.Key.IsOpen AndAlso card.Key.BytesToRead > 0 Then card.Value.Invoke(card.Key, Nothing)
+                        Catch ex As Exception
+                        End Try
+                    Next
+                    Threading.Thread.Sleep(20)
+                Loop
+            End Sub) With {.IsBackground = True}
+        reader.Start()
     End Sub
 
     ''' <summary>
