@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
