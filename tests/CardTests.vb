@@ -20,11 +20,11 @@ Public Class CardTests
         Return port
     End Function
 
-    Private Shared Function StartHardwareTab() As MainClass
+    Private Shared Function StartHardwareTab(Optional ByVal rows As String = "[Row3]") As MainClass
         For number As Integer = 1 To 10
             SetCard(number, "")
         Next
-        Dim window As MainClass = Program.StartMainWindow("[Row3]" & vbLf & "Enable=1" & vbLf & "Port=1")
+        Dim window As MainClass = Program.StartMainWindow(rows.Replace("]", "]" & vbLf & "Enable=1" & vbLf & "Port=1" & vbLf))
         window.TabControlMain.SelectTab(window.TabPage8)
         Return window
     End Function
@@ -76,24 +76,30 @@ Public Class CardTests
         second.Close()
     End Sub
 
+    ''' <summary>
+    ''' Each light sends its own code: rows 43 (BV) and 120 (EQ, the cowl valve) as row 3 (AC).
+    ''' </summary>
     <Fact>
     Public Sub ChangedLightReachesTheCard()
-        Dim window As MainClass = StartHardwareTab()
+        Dim window As MainClass = StartHardwareTab("[Row3][Row43][Row120]")
         SetCard(1, Program.StartCard(card))
         window.ButtonSrlConect_1.PerformClick()
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
         Program.Poke(memory, &H6422, 1)
+        Program.Poke(memory, &H644B, 1)
+        Program.Poke(memory, &H64BC, 1)
         Dim received As String = ""
         Assert.True(Program.WaitFor(Function()
                                         If card.BytesToRead > 0 Then received &= card.ReadExisting()
-                                        Return received.Contains("AC1")
+                                        Return received.Contains("AC1") AndAlso received.Contains("BV1") AndAlso received.Contains("EQ1")
                                     End Function))
         Assert.DoesNotContain("Visualizing Outputs", window.TextBoxMonitor.Text)
     End Sub
 
     ''' <summary>
-    ''' A line written at card 1's end sets its Switches row and its control value at &amp;H3110.
+    ''' A line written at card 1's end sets its Switches row and its control value at &amp;H3110;
+    ''' a noisy or too long line before it is dropped.
     ''' </summary>
     <Fact>
     Public Sub LineFromTheCardReachesGridAndSimulator()
@@ -102,9 +108,10 @@ Public Class CardTests
         window.ButtonSrlConect_1.PerformClick()
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
-        card.Write("GM3" & vbLf)
+        card.Write("GLx" & vbLf & "<5x" & vbLf & "GL000001" & vbLf & "GM3" & vbLf)
         Assert.True(Program.WaitFor(Function() Program.Peek(memory, &H3110) = 12884971749))
         Assert.Equal("[ WIND ]", window.DataGridViewSwitches.Rows(3).Cells(3).Value)
+        Assert.Null(window.DataGridViewSwitches.Rows(2).Cells(3).Value)
     End Sub
 
     <Fact>

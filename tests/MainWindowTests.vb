@@ -71,6 +71,12 @@ Public Class MainWindowTests
         window.StartToolStripMenuItem4.PerformClick()
         window.dataSending(3, "AC1")
         Assert.Contains("AC        Value: 1       Visualizing Outputs...", window.TextBoxMonitor.Text)
+        ' The monitor is cleared once it reaches 100 characters and still shows the newest line.
+        For value As Integer = 2 To 5
+            window.dataSending(3, "AC" & value)
+        Next
+        Assert.Contains("AC        Value: 5", window.TextBoxMonitor.Text)
+        Assert.DoesNotContain("AC        Value: 1", window.TextBoxMonitor.Text)
 
         window.MonitorToolStripMenuItem.PerformClick()
         window.SelectAllToolStripMenuItem.PerformClick()
@@ -124,9 +130,17 @@ Public Class MainWindowTests
         Dim secondTick As Date = Now.AddSeconds(1.5)
         Program.WaitFor(Function() Now > secondTick)
         Assert.False(window.SimConnnectState)
-        Program.StartSimulator()
+        Dim memory As String = Program.StartSimulator()
         Assert.True(Program.WaitFor(Function() station.ToolStripStatusLabelStatus.Text = "Connected to FSX."))
         Assert.True(window.SimConnnectState AndAlso window.TimerAnnun.Enabled)
+
+        ' Start runs the simulator from its path, connects and then loads the flight.
+        window.DisconnectToolStripMenuItem.PerformClick()
+        My.MySettings.Default.CoptX_Path = "/bin/true"
+        station.BtnStart.PerformClick()
+        My.MySettings.Default.CoptX_Path = ""
+        Assert.True(Program.WaitFor(Function() Program.Peek(memory, &H3110) = &H8BB2C))
+        Assert.True(window.SimConnnectState)
         station.Close()
         Assert.True(window.Visible)
     End Sub

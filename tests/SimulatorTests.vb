@@ -34,6 +34,8 @@ Public Class SimulatorTests
         Dim window As MainClass = Program.StartMainWindow("[Row3]" & vbLf & "Enable=1" & vbLf & "Port=1")
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
+        ' After the first tick the light's change is the only line that tick writes to the monitor.
+        Assert.True(Program.WaitFor(Function() window.DataGridViewMain_Annun.Rows(3).Cells(3).Value IsNot Nothing))
         Program.Poke(memory, &H6422, 1)
         Assert.True(Program.WaitFor(Function() "Advisory".Equals(window.DataGridViewMain_Annun.Rows(3).Cells(3).Value)))
         Assert.Equal(Drawing.Color.Orange, window.DataGridViewMain_Annun.Rows(3).Cells(3).Style.BackColor)
@@ -58,6 +60,60 @@ Public Class SimulatorTests
         Assert.Contains("Port: 3         I/O Code  AA        Value: N4712.3       Visualizing Outputs...", window.TextBoxMonitor.Text)
     End Sub
 
+    ''' <summary>
+    ''' The meter groups keep their digits beside the "&amp;" separator, the vertical speed follows
+    ''' its blank flag alone, and the F/O standby frequency goes out on its own row's card.
+    ''' </summary>
+    <Fact>
+    Public Sub SegmentRowsFollowTheirOwnValues()
+        Dim window As MainClass = Program.StartMainWindow()
+        window.DataGridViewSegmentDisp.Rows(36).Cells(1).Value = True
+        window.SaveToolStripMenuItem.PerformClick()
+        Dim memory As String = Program.StartSimulator()
+        window.ConnectToolStripMenuItem.PerformClick()
+        Dim rows As DataGridViewRowCollection = window.DataGridViewSegmentDisp.Rows
+        Program.Poke(memory, &H6C40, Text.Encoding.ASCII.GetBytes("115 400 026 "))
+        Program.Poke(memory, &H6C4D, Text.Encoding.ASCII.GetBytes(" 28  12  0  "))
+        Assert.True(Program.WaitFor(Function() "115&".Equals(rows(6).Cells(3).Value) AndAlso " 12&".Equals(rows(10).Cells(3).Value)))
+        Assert.Equal("400&", rows(7).Cells(3).Value)
+        Assert.Equal(" 28&", rows(9).Cells(3).Value)
+
+        Program.Poke(memory, &H6530, BitConverter.GetBytes(CShort(700)))
+        Assert.True(Program.WaitFor(Function() "00700".Equals(rows(22).Cells(3).Value)))
+        Program.Poke(memory, &H6532, 1)
+        Assert.True(Program.WaitFor(Function() "F".Equals(rows(22).Cells(3).Value)))
+        Program.Poke(memory, &H6532, 0)
+        Assert.True(Program.WaitFor(Function() "00700".Equals(rows(22).Cells(3).Value)))
+
+        Program.Poke(memory, &H311C, BitConverter.GetBytes(CShort(&H2345)))
+        Assert.True(Program.WaitFor(Function() window.TextBoxMonitor.Text.Contains("I/O Code  ZH        Value: 12345")))
+    End Sub
+
+    ''' <summary>
+    ''' Each needle is scaled by its own calibration setting.
+    ''' </summary>
+    <Fact>
+    Public Sub GaugeCalibrationScalesItsOwnNeedle()
+        My.MySettings.Default.Setting_Air_Tempature_ = 2
+        My.MySettings.Default.Setting_Duct_Press_Ndel_1 = 2
+        My.MySettings.Default.Setting_Duct_Press_Ndel_2 = 3
+        Try
+            Dim window As MainClass = Program.StartMainWindow()
+            Dim memory As String = Program.StartSimulator()
+            window.ConnectToolStripMenuItem.PerformClick()
+            Dim rows As DataGridViewRowCollection = window.DataGridViewGauges.Rows
+            Program.Poke(memory, &H6C34, BitConverter.GetBytes(20.0F))
+            Program.Poke(memory, &H6C38, BitConverter.GetBytes(10.0F))
+            Assert.True(Program.WaitFor(Function() "40".Equals(rows(11).Cells(3).Value) AndAlso "20".Equals(rows(12).Cells(3).Value)))
+            Program.Poke(memory, &H6C39, BitConverter.GetBytes(2320050000000000000L))
+            Assert.True(Program.WaitFor(Function() "15".Equals(rows(13).Cells(3).Value)))
+        Finally
+            My.MySettings.Default.Setting_Air_Tempature_ = 1
+            My.MySettings.Default.Setting_Duct_Press_Ndel_1 = 1
+            My.MySettings.Default.Setting_Duct_Press_Ndel_2 = 1
+        End Try
+    End Sub
+
     <Fact>
     Public Sub GaugeNeedleReachesItsRowAndCard()
         Dim window As MainClass = Program.StartMainWindow()
@@ -77,11 +133,13 @@ Public Class SimulatorTests
         window.LabelYAW_DamperLB.Checked = True
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
+        ' The first poll shows the states the simulator starts with.
+        Assert.True(Program.WaitFor(Function() window.LabelYAW_Damper.Text = "OFF" AndAlso window.LabeEngineStarter_2.Text = "GRD"))
         Program.Poke(memory, &H6444, 1)
+        Assert.True(Program.WaitFor(Function() window.TextBoxMonitor.Text.Contains("Port: 4         I/O Code  Za        Value: 1")))
+        Assert.Equal("ON", window.LabelYAW_Damper.Text)
         Program.Poke(memory, &H64FC, 3)
-        Assert.True(Program.WaitFor(Function() window.LabelYAW_Damper.Text = "ON"))
         Assert.True(Program.WaitFor(Function() window.LabeEngineStarter_1.Text = "FLT"))
-        Assert.Contains("Port: 4         I/O Code  Za        Value: 1", window.TextBoxMonitor.Text)
     End Sub
 
     <Fact>
@@ -127,6 +185,48 @@ Public Class SimulatorTests
         Assert.True(Program.WaitFor(Function() (Program.Peek(memory, &HBB2) And &HFFFF) = 1638))
     End Sub
 
+    ''' <summary>
+    ''' Codes whose positions each send their own control value.
+    ''' </summary>
+    <Fact>
+    Public Sub CodesSendTheValueOfTheirPosition()
+        Dim window As MainClass = Program.StartMainWindow()
+        Dim memory As String = Program.StartSimulator()
+        window.ConnectToolStripMenuItem.PerformClick()
+        window.TabControlMain.SelectTab(window.TabPage5)
+        For Each sent As Tuple(Of String, Integer, Long) In {
+                Tuple.Create("GO", 0, 69875L), Tuple.Create("QR", 7, 30064841168L), Tuple.Create("VF", 2, 8590004977L),
+                Tuple.Create("MU", 3, -55834504855L), Tuple.Create("XM", 0, 70425L), Tuple.Create("TF", 0, 562949953491622L)}
+            window.TextBoxCtrlCode.Text = sent.Item1
+            window.NumericUpDownPram.Value = sent.Item2
+            window.btnSendCtrl.PerformClick()
+            Assert.Equal(sent.Item3, Program.Peek(memory, &H3110))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Gear down from UP returns after its steps even when the simulator's lever status stays.
+    ''' </summary>
+    <Fact>
+    Public Sub GearDownReturnsWhenTheStatusStays()
+        Dim window As MainClass = Program.StartMainWindow()
+        Dim memory As String = Program.StartSimulator()
+        window.ConnectToolStripMenuItem.PerformClick()
+        ' Should the lever loop wait for the status, the watchdog ends it after 5 s and says so.
+        Dim stuck As Boolean = False
+        Dim watchdog As New Threading.Timer(Sub(state)
+                                                stuck = True
+                                                Program.Poke(memory, &H6576, 2)
+                                            End Sub, Nothing, 5000, Threading.Timeout.Infinite)
+        window.TabControlMain.SelectTab(window.TabPage5)
+        window.TextBoxCtrlCode.Text = "RD"
+        window.NumericUpDownPram.Value = 2
+        window.btnSendCtrl.PerformClick()
+        watchdog.Dispose()
+        Assert.False(stuck)
+        Assert.Equal(2305843009213764039, Program.Peek(memory, &H3110))
+    End Sub
+
     <Fact>
     Public Sub RotaryCodesMoveTheirKnob()
         Dim window As MainClass = Program.StartMainWindow()
@@ -166,5 +266,15 @@ Public Class SimulatorTests
             Assert.True(Program.WaitFor(Function() Not window.TimerinitSwitchGaurd.Enabled))
             Assert.Equal(4295037758, Program.Peek(memory, &H3110))
         Next
+
+        ' Each close step sends the close code of the cover that the same open step opens.
+        Dim seen As New List(Of Long)
+        window.CloseSwitchGaurdsToolStripMenuItem.PerformClick()
+        Assert.True(Program.WaitFor(Function()
+                                        Dim value As Long = Program.Peek(memory, &H3110)
+                                        If seen.Count = 0 OrElse seen(seen.Count - 1) <> value Then seen.Add(value)
+                                        Return seen.IndexOf(70521L) >= 0 AndAlso seen.IndexOf(70521L) + 7 <= seen.Count
+                                    End Function))
+        Assert.Equal({69931L, 69711L, 69713L}, seen.Skip(seen.IndexOf(70521L) + 4).Take(3))
     End Sub
 End Class

@@ -197,7 +197,7 @@ Partial Public Class Annunciator
                 _FCTL_annunLOW_PRESSURE = FCTL_annunLOW_PRESSURE.Value
                 row43.val = _FCTL_annunLOW_PRESSURE
                 gridUpdateAnnunCiator(43, _FCTL_annunLOW_PRESSURE, annunColorOrange(_FCTL_annunLOW_PRESSURE))
-                If row43.enable Then srlObject.setSrial(row43.port, "BY" & _FCTL_annunLOW_PRESSURE.ToString(), 1, 1)
+                If row43.enable Then srlObject.setSrial(row43.port, "BV" & _FCTL_annunLOW_PRESSURE.ToString(), 1, 1)
             End If
 
             ' Standby rudder ON is the only green light among the flight-control blocks, so it
@@ -650,33 +650,33 @@ Partial Public Class Annunciator
                 If row113.enable Then srlObject.setSrial(row113.port, "EL" & _ICE_annunAUX_PITOT.ToString(), 1, 1)
             End If
 
-            ' The anti-ice valve-open lights are blue with 3 (codes EM, EN).
+            ' The cowl anti-ice and valve-open lights are blue with 3 (codes EM to ER, rows 116 to 121).
+            If _ICE_annunCOWL_ANTI_ICE_1 <> ICE_annunCOWL_ANTI_ICE_1.Value Then
+                _ICE_annunCOWL_ANTI_ICE_1 = ICE_annunCOWL_ANTI_ICE_1.Value
+                row116.val = _ICE_annunCOWL_ANTI_ICE_1
+                gridUpdateAnnunCiator(116, _ICE_annunCOWL_ANTI_ICE_1, annunColorBlue(_ICE_annunCOWL_ANTI_ICE_1))
+                If row116.enable Then srlObject.setSrial(row116.port, "EM" & _ICE_annunCOWL_ANTI_ICE_1.ToString(), 3, 1)
+            End If
+
+            If _ICE_annunCOWL_ANTI_ICE_2 <> ICE_annunCOWL_ANTI_ICE_2.Value Then
+                _ICE_annunCOWL_ANTI_ICE_2 = ICE_annunCOWL_ANTI_ICE_2.Value
+                row117.val = _ICE_annunCOWL_ANTI_ICE_2
+                gridUpdateAnnunCiator(117, _ICE_annunCOWL_ANTI_ICE_2, annunColorBlue(_ICE_annunCOWL_ANTI_ICE_2))
+                If row117.enable Then srlObject.setSrial(row117.port, "EN" & _ICE_annunCOWL_ANTI_ICE_2.ToString(), 3, 1)
+            End If
+
             If _ICE_annunVALVE_OPEN_1 <> ICE_annunVALVE_OPEN_1.Value Then
                 _ICE_annunVALVE_OPEN_1 = ICE_annunVALVE_OPEN_1.Value
-                row116.val = _ICE_annunVALVE_OPEN_1
-                gridUpdateAnnunCiator(116, _ICE_annunVALVE_OPEN_1, annunColorBlue(_ICE_annunVALVE_OPEN_1))
-                If row116.enable Then srlObject.setSrial(row116.port, "EM" & _ICE_annunVALVE_OPEN_1.ToString(), 3, 1)
+                row118.val = _ICE_annunVALVE_OPEN_1
+                gridUpdateAnnunCiator(118, _ICE_annunVALVE_OPEN_1, annunColorBlue(_ICE_annunVALVE_OPEN_1))
+                If row118.enable Then srlObject.setSrial(row118.port, "EO" & _ICE_annunVALVE_OPEN_1.ToString(), 3, 1)
             End If
 
             If _ICE_annunVALVE_OPEN_2 <> ICE_annunVALVE_OPEN_2.Value Then
                 _ICE_annunVALVE_OPEN_2 = ICE_annunVALVE_OPEN_2.Value
-                row117.val = _ICE_annunVALVE_OPEN_2
-                gridUpdateAnnunCiator(117, _ICE_annunVALVE_OPEN_2, annunColorBlue(_ICE_annunVALVE_OPEN_2))
-                If row117.enable Then srlObject.setSrial(row117.port, "EN" & _ICE_annunVALVE_OPEN_2.ToString(), 3, 1)
-            End If
-
-            If _ICE_annunCOWL_VALVE_OPEN_1 <> ICE_annunCOWL_VALVE_OPEN_1.Value Then
-                _ICE_annunCOWL_VALVE_OPEN_1 = ICE_annunCOWL_VALVE_OPEN_1.Value
-                row118.val = _ICE_annunCOWL_VALVE_OPEN_1
-                gridUpdateAnnunCiator(118, _ICE_annunCOWL_VALVE_OPEN_1, annunColorBlue(_ICE_annunCOWL_VALVE_OPEN_1))
-                If row118.enable Then srlObject.setSrial(row118.port, "EO" & _ICE_annunCOWL_VALVE_OPEN_1.ToString(), 3, 1)
-            End If
-
-            If _ICE_annunCOWL_VALVE_OPEN_2 <> ICE_annunCOWL_VALVE_OPEN_2.Value Then
-                _ICE_annunCOWL_VALVE_OPEN_2 = ICE_annunCOWL_VALVE_OPEN_2.Value
-                row119.val = _ICE_annunCOWL_VALVE_OPEN_2
-                gridUpdateAnnunCiator(119, _ICE_annunCOWL_VALVE_OPEN_2, annunColorBlue(_ICE_annunCOWL_VALVE_OPEN_2))
-                If row119.enable Then srlObject.setSrial(row119.port, "EP" & _ICE_annunCOWL_VALVE_OPEN_2.ToString(), 3, 1)
+                row119.val = _ICE_annunVALVE_OPEN_2
+                gridUpdateAnnunCiator(119, _ICE_annunVALVE_OPEN_2, annunColorBlue(_ICE_annunVALVE_OPEN_2))
+                If row119.enable Then srlObject.setSrial(row119.port, "EP" & _ICE_annunVALVE_OPEN_2.ToString(), 3, 1)
             End If
 
             If _ICE_annunCOWL_VALVE_OPEN_1 <> ICE_annunCOWL_VALVE_OPEN_1.Value Then

@@ -225,14 +225,14 @@ Public Class InitializeObjects
 
 
                 Case "5"
-                    eFS.Value = 69711L
+                    eFS.Value = 69931L
 
                 Case "6"
-                    eFS.Value = 69713L
+                    eFS.Value = 69711L
 
 
                 Case "7"
-                    eFS.Value = 69931L
+                    eFS.Value = 69713L
 
                 Case "8"
                     eFS.Value = 69698L
@@ -318,7 +318,7 @@ Public Class InitializeObjects
             grdInUpdate(52, switchState(FCTL_FltControl_SW_1.Value))
             grdInUpdate(53, switchState(FCTL_FltControl_SW_2.Value))
             grdInUpdate(54, switchState(FCTL_AltnFlaps_Sw_ARM.Value))
-            grdInUpdate(55, switchState(FCTL_YawDamper_Sw.Value))
+            grdInUpdate(55, switchState3p(FCTL_AltnFlaps_Control_Sw.Value))
             grdInUpdate(56, switchState(FCTL_Spoiler_Sw_1.Value))
             grdInUpdate(57, switchState(FCTL_Spoiler_Sw_2.Value))
             grdInUpdate(58, switchState(FCTL_YawDamper_Sw.Value))

@@ -8,13 +8,12 @@ Partial Public Class MainClass
     Function portOpenner(ByVal port As Byte, ByVal portNeme As String, ByVal baud As String)
 
 
-        ' state is one flag shared by all ten ports. While it is True, a call opens the given
-        ' port; otherwise it closes it. Whether a call opens or closes therefore depends on the
-        ' last successful change on any port. Port numbers outside 1 to 10 match no case and only
-        ' return state.
+        ' A call opens the given port when it is closed and closes it when it is open. state
+        ' records the last successful change on any port and is returned. Port numbers outside 1
+        ' to 10 match no case and only return state.
         Select Case port
             Case "1"
-                If state = True Then
+                If Not SerialPort1.IsOpen Then
                     Try
                         ' PortName can only be set while the port is closed. If it is open,
                         ' SerialPort throws and the message box shows the error.
@@ -24,8 +23,8 @@ Partial Public Class MainClass
                         SerialPort1.BaudRate = baud
                         SerialPort1.Open()
 
-                        ' state flips only when the port really opened, so after a failed Open the
-                        ' next call still tries to open.
+                        ' state changes only when the port really opened; after a failed Open the
+                        ' port is still closed, so the next call tries to open again.
                         If SerialPort1.IsOpen = True Then
                             state = False
                         End If
@@ -40,7 +39,7 @@ Partial Public Class MainClass
                     Try
                         SerialPort1.Close()
 
-                        ' A failed Close leaves state False, so the next call tries to close
+                        ' A failed Close leaves the port open, so the next call tries to close
                         ' again.
                         If SerialPort1.IsOpen = False Then
                             state = True
@@ -52,7 +51,7 @@ Partial Public Class MainClass
 
             ' Same toggle as port 1, applied to SerialPort2.
             Case "2"
-                If state = True Then
+                If Not SerialPort2.IsOpen Then
                     Try
                         SerialPort2.PortName = portNeme
                         SerialPort2.BaudRate = baud
@@ -79,7 +78,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort3.
             Case "3"
-                If state = True Then
+                If Not SerialPort3.IsOpen Then
                     Try
                         SerialPort3.PortName = portNeme
                         SerialPort3.BaudRate = baud
@@ -106,7 +105,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort4.
             Case "4"
-                If state = True Then
+                If Not SerialPort4.IsOpen Then
                     Try
                         SerialPort4.PortName = portNeme
                         SerialPort4.BaudRate = baud
@@ -133,7 +132,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort5.
             Case "5"
-                If state = True Then
+                If Not SerialPort5.IsOpen Then
                     Try
                         SerialPort5.PortName = portNeme
                         SerialPort5.BaudRate = baud
@@ -160,7 +159,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort6.
             Case "6"
-                If state = True Then
+                If Not SerialPort6.IsOpen Then
                     Try
                         SerialPort6.PortName = portNeme
                         SerialPort6.BaudRate = baud
@@ -187,7 +186,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort7.
             Case "7"
-                If state = True Then
+                If Not SerialPort7.IsOpen Then
                     Try
                         SerialPort7.PortName = portNeme
                         SerialPort7.BaudRate = baud
@@ -214,7 +213,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort8.
             Case "8"
-                If state = True Then
+                If Not SerialPort8.IsOpen Then
                     Try
                         SerialPort8.PortName = portNeme
                         SerialPort8.BaudRate = baud
@@ -241,7 +240,7 @@ Partial Public Class MainClass
 
             ' Same toggle, applied to SerialPort9.
             Case "9"
-                If state = True Then
+                If Not SerialPort9.IsOpen Then
                     Try
                         SerialPort9.PortName = portNeme
                         SerialPort9.BaudRate = baud
@@ -268,7 +267,7 @@ Partial Public Class MainClass
 
             ' Port 10 is the last case. Any higher number falls through without touching a port.
             Case "10"
-                If state = True Then
+                If Not SerialPort10.IsOpen Then
                     Try
                         SerialPort10.PortName = portNeme
                         SerialPort10.BaudRate = baud

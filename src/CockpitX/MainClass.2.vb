@@ -203,14 +203,16 @@ Partial Public Class MainClass
     End Sub
 
     ''' <summary>
-    ''' The timer keeps running while the message box is open. A fault that repeats therefore raises
-    ''' a box on every tick.
+    ''' The timer waits while the message box is open, so a fault that repeats raises one box at a
+    ''' time.
     ''' </summary>
     Private Sub TimerGauges_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerGauges.Tick
         Try
             gaugesObj.g()
         Catch ex As Exception
+            TimerGauges.Stop()
             MsgBox(Err.Description)
+            TimerGauges.Start()
         End Try
     End Sub
 
@@ -246,17 +248,15 @@ Partial Public Class MainClass
             systemMessage = ""
         End If
 
-        ' The monitor is cleared only when its length is exactly 100. On that call nothing from
-        ' this line is appended, so the text passed in is lost. At any other length the line is
-        ' appended, even past 100.
-        If TextBoxMonitor.TextLength = 100 Then      ' Clear Monitor at 100 characters
+        ' The monitor is cleared once its length reaches 100; the line is then appended to the
+        ' cleared monitor, so no line is lost.
+        If TextBoxMonitor.TextLength >= 100 Then      ' Clear Monitor at 100 characters
             TextBoxMonitor.Clear()
-        Else
-            Dim ustr As String = tctStr.Remove(0, 2)
-            Dim istr As String = tctStr.Substring(0, 2)
-
-            TextBoxMonitor.AppendText("Port: ".PadRight(2) + mPort.PadRight(10) + "I/O Code  ".PadRight(5) + istr.PadRight(10) + "Value: ".PadRight(5) + ustr + "     " + systemMessage.ToString & ControlChars.NewLine)
         End If
+        Dim ustr As String = tctStr.Remove(0, 2)
+        Dim istr As String = tctStr.Substring(0, 2)
+
+        TextBoxMonitor.AppendText("Port: ".PadRight(2) + mPort.PadRight(10) + "I/O Code  ".PadRight(5) + istr.PadRight(10) + "Value: ".PadRight(5) + ustr + "     " + systemMessage.ToString & ControlChars.NewLine)
 
     End Sub
 
@@ -384,26 +384,26 @@ Partial Public Class MainClass
         Dim rowCount As Integer = 0
         'Annun Grid Index No.
         For rowCount = 0 To GridTable_Annun_Length             'Putting values to cell On Annunciator DataGirdView1
-            DataGridViewMain_Annun.Rows(rowCount).Cells(0).Value = String.Format(rowCount, "000")
+            DataGridViewMain_Annun.Rows(rowCount).Cells(0).Value = Format(rowCount, "000")
         Next
 
         'Contrall Grid Index No.
         Dim rowCountContrall As Integer = 0
         For rowCountContrall = 0 To GridTable_Contrall_Length             'Putting values to cell On Contrall DataGirdView5
-            DataGridViewSwitches.Rows(rowCountContrall).Cells(0).Value = String.Format(rowCountContrall, "000")
+            DataGridViewSwitches.Rows(rowCountContrall).Cells(0).Value = Format(rowCountContrall, "000")
         Next
 
         'Seg Grid Seg Grid Index No.
         Dim rowCountSeg As Integer = 0
         For rowCountSeg = 0 To GridTable_Segment_Length      'Putting values to cell On Segment DataGirdView2
-            DataGridViewSegmentDisp.Rows(rowCountSeg).Cells(0).Value = String.Format(rowCountSeg, "000")
+            DataGridViewSegmentDisp.Rows(rowCountSeg).Cells(0).Value = Format(rowCountSeg, "000")
 
         Next
 
         'Gauges Grid Gauges Grid Index No.
         Dim rowCountGau As Integer = 0
         For rowCountGau = 0 To GridTable_Gauges_Length        'Putting values to cell On Gauges DataGirdView4
-            DataGridViewGauges.Rows(rowCountGau).Cells(0).Value = String.Format(rowCountGau, "000")
+            DataGridViewGauges.Rows(rowCountGau).Cells(0).Value = Format(rowCountGau, "000")
         Next
 
         '************************************************************************************************************
@@ -458,8 +458,8 @@ Partial Public Class MainClass
     End Sub
 
     ''' <summary>
-    ''' Runs only while SimConnnectState is True. A new offset is created on every call, and an
-    ''' FSUIPCException is swallowed, so a failed write leaves no trace.
+    ''' Runs only while SimConnnectState is True. A new offset is created on every call; an
+    ''' FSUIPCException is shown in a message box.
     ''' </summary>
     Sub LunchFlight()
         If SimConnnectState = True Then
@@ -469,8 +469,9 @@ Partial Public Class MainClass
 
             Try
                 LunchFlight.Value = &H8BB2C
-                FSUIPCConnection.Process()
+                FSUIPCConnection.Process("Toglle")
             Catch Excepton As FSUIPCException
+                MsgBox(Excepton.Message)
             End Try
 
 

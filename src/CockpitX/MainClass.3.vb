@@ -100,8 +100,9 @@ Partial Public Class MainClass
         Dim exist As Integer = 0
         If addReomove = False Then
             Dim itm As ListViewItem
-            ' Only the first match is removed, and nothing happens when none is found.
-            itm = ListViewMain.FindItemWithText(poName)
+            ' Only the first row whose text equals poName is removed, and nothing happens when
+            ' none is found.
+            itm = ListViewMain.FindItemWithText(poName, True, 0, False)
             If itm IsNot Nothing Then
                 ListViewMain.Items.RemoveAt(itm.Index)
             Else
@@ -123,9 +124,9 @@ Partial Public Class MainClass
                 Else
 
                     With ListViewMain
-                        ' This is a prefix search over items and subitems, so an existing "COM10"
-                        ' row matches "COM1" and blocks adding it.
-                        Dim itm As ListViewItem = .FindItemWithText(poName, True, 0, True)
+                        ' This is a whole-text search over items and subitems, so an existing
+                        ' "COM10" row does not block adding "COM1".
+                        Dim itm As ListViewItem = .FindItemWithText(poName, True, 0, False)
 
                         If itm IsNot Nothing Then
                         Else
@@ -155,7 +156,7 @@ Partial Public Class MainClass
         Dim ipCoe As String = RecData.Key.ToString
         If SimConnnectState = True Then
             'Primery Contrall
-            If ipCoe.Length > (1 & ipCoe.Length) < 8 Then
+            If ipCoe.Length > 1 And ipCoe.Length < 8 Then
 
                 primKey = ipCoe(0)
                 Select Case primKey
@@ -163,11 +164,10 @@ Partial Public Class MainClass
 
                         If ipCoe.Length >= 2 Then
                             secKey = ipCoe(1)
-                            If ipCoe.Length >= 3 Then
+                            If ipCoe.Length >= 3 AndAlso Short.TryParse(ipCoe.Remove(0, 1), Nothing) Then
                                 ' Remove(0, 1) keeps the second character in the value, so "<512"
-                                ' gives secKey "5" and ctrVal 512. Convert.ToInt16 throws on
-                                ' non-digits or on values above 32767, and nothing here catches
-                                ' it.
+                                ' gives secKey "5" and ctrVal 512. A value that is not a whole
+                                ' number from -32768 to 32767 is dropped.
                                 ctrVal = Convert.ToInt16(ipCoe.Remove(0, 1))
                                 WritePrimaryContrall(primKey, ctrVal)
                                 textWrite(RecData.ID, " " & ipCoe, 0, 0)
@@ -194,8 +194,8 @@ Partial Public Class MainClass
                             secKey = ipCoe(1)
 
                             ' At least one digit must follow the two key characters. "AB123" gives
-                            ' "A", "B" and 123.
-                            If ipCoe.Length > 2 Then
+                            ' "A", "B" and 123; a value that is not a whole Short is dropped.
+                            If ipCoe.Length > 2 AndAlso Short.TryParse(ipCoe.Remove(0, 2), Nothing) Then
                                 'getting the value (string to Int16)
                                 ctrVal = Convert.ToInt16(ipCoe.Remove(0, 2))
                                 ' key entry

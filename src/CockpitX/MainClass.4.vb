@@ -273,9 +273,10 @@ Partial Public Class MainClass
         ' tell which panel sent it.
         port.ID = 1
         Dim ContrallSelect As New myDataDelegate1(AddressOf ContrallSelector)
-        ' Invoke runs ContrallSelector on the UI thread and waits for it to finish. A slow
-        ' selector therefore holds up the next ReadLine on this port.
-        Me.Invoke(ContrallSelect, port)
+        ' BeginInvoke queues ContrallSelector for the UI thread and returns at once, so Close on
+        ' the UI thread never waits for a reader that waits for the UI thread. Lines are handled
+        ' in the order they arrive.
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort2_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort2.DataReceived
         Dim incoming As String = ""
@@ -284,7 +285,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 2
         Dim ContrallSelect As New myDataDelegate2(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort3_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort3.DataReceived
         Dim incoming As String = ""
@@ -293,7 +294,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 3
         Dim ContrallSelect As New mydataDelegate3(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort4_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort4.DataReceived
         Dim incoming As String = ""
@@ -302,7 +303,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 4
         Dim ContrallSelect As New myDataDelegate4(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort5_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort5.DataReceived
         Dim incoming As String = ""
@@ -311,7 +312,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 5
         Dim ContrallSelect As New myDataDelegate5(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort6_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort6.DataReceived
         Dim incoming As String = ""
@@ -320,7 +321,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 6
         Dim ContrallSelect As New myDataDelegate6(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort7_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort7.DataReceived
         Dim incoming As String = ""
@@ -329,7 +330,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 7
         Dim ContrallSelect As New myDataDelegate7(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort8_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort8.DataReceived
         Dim incoming As String = ""
@@ -338,7 +339,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 8
         Dim ContrallSelect As New myDataDelegate8(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort9_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort9.DataReceived
         Dim incoming As String = ""
@@ -347,7 +348,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 9
         Dim ContrallSelect As New myDataDelegate9(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort10_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort10.DataReceived
         Dim incoming As String = ""
@@ -356,7 +357,7 @@ Partial Public Class MainClass
         port.Key = incoming
         port.ID = 10
         Dim ContrallSelect As New myDataDelegate10(AddressOf ContrallSelector)
-        Me.Invoke(ContrallSelect, port)
+        Me.BeginInvoke(ContrallSelect, port)
     End Sub
 #End Region
 
@@ -415,8 +416,8 @@ Partial Public Class MainClass
     ''' index.
     ''' </summary>
     Private Sub SettingSaveGid_Ann()
-        ' Any exception ends the loop at that row without a message. Rows already written stay
-        ' written, and later rows keep their previous values in the file.
+        ' Any exception ends the loop at that row and is shown in a message box. Rows already
+        ' written stay written, and later rows keep their previous values in the file.
         Try
             For i As Integer = 0 To GridTable_Annun_Length
 
@@ -443,7 +444,7 @@ Partial Public Class MainClass
                 End If
             Next
         Catch ee As Exception
-
+            MsgBox(Err.Description)
         End Try
     End Sub
 
@@ -478,8 +479,8 @@ Partial Public Class MainClass
                 End If
             Next
         Catch ee As Exception
-            ' Unlike the save routines, a failure here is shown to the user. The loop still stops
-            ' at the failing row.
+            ' As in the save routines, a failure is shown to the user. The loop still stops at the
+            ' failing row.
             MsgBox(Err.Description)
 
         End Try
@@ -513,7 +514,7 @@ Partial Public Class MainClass
                 End If
             Next
         Catch ee As Exception
-
+            MsgBox(Err.Description)
         End Try
     End Sub
 
@@ -578,7 +579,7 @@ Partial Public Class MainClass
                 End If
             Next
         Catch ee As Exception
-
+            MsgBox(Err.Description)
         End Try
     End Sub
 

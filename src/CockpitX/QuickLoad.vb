@@ -6,6 +6,7 @@ Public Class QuickLoad
     Dim fsuipcObj As New fsuipcConnnect
     Dim fsxPath As String = ""
     Dim LoadSave As New FSUIPC.Offset(Of Long)("Load", 12560)
+    Dim LoadFlightOnConnect As Boolean = False
 
     Private Sub initStation()
 
@@ -59,7 +60,7 @@ Public Class QuickLoad
 
     ''' <summary>
     ''' Starts the simulator from the saved path only if it is set and no "fsx" process is running.
-    ''' Any exception from Process.Start is caught and dropped without a message.
+    ''' Any exception from Process.Start is caught and shown in a message box.
     ''' </summary>
     Private Sub OpenFSX()
 
@@ -86,7 +87,7 @@ Public Class QuickLoad
 
             End If
         Catch ex As Exception
-
+            MsgBox(Err.Description)
         End Try
 
 
@@ -96,7 +97,7 @@ Public Class QuickLoad
 
     ''' <summary>
     ''' Called once per TimerConnect tick (every 1000 ms). It keeps asking MainClass to open FSUIPC
-    ''' until SimConnnectState is True, then stops the timer.
+    ''' until SimConnnectState is True, then stops the timer and, after Start, loads the flight.
     ''' </summary>
     Private Function ConnectThread() As Boolean
         Dim ConnectString As String = "Connecting"
@@ -116,6 +117,10 @@ Public Class QuickLoad
 
             TimerConnect.Stop()
             ToolStripStatusLabelStatus.Text = "Connected to FSX."
+            If LoadFlightOnConnect Then
+                LoadFlightOnConnect = False
+                LoadFlingt()
+            End If
         End If
     End Function
 
@@ -141,8 +146,8 @@ Public Class QuickLoad
         OpenFSX()
         TryConnectFSX()
 
-        ' This runs right after the timer starts, before any tick has tried to connect.
-        LoadFlingt()
+        ' The flight is loaded on the tick that finds the connection made.
+        LoadFlightOnConnect = True
 
     End Sub
 

@@ -279,9 +279,9 @@ Public Class Rotory
         ' Only 1 (up) and 0 (down) are handled. Any other byte leaves the course unchanged and
         ' sends nothing.
         If dirCton = 1 Then
-            ' At 359 an up step sets 0 and then adds 1, so the value sent after 359 is 1.
+            ' At 359 an up step sets -1 and then adds 1, so the value sent after 359 is 0.
             If MCP_Course_A = 359 Then
-                MCP_Course_A = 0
+                MCP_Course_A = -1
 
                 MCP_Course_A += 1
 
@@ -295,9 +295,9 @@ Public Class Rotory
             FSUIPCConnection.Process("Rotory")
 
         ElseIf dirCton = 0 Then
-            ' At 0 a down step sets 359 and then subtracts 1, so the value sent after 0 is 358.
+            ' At 0 a down step sets 360 and then subtracts 1, so the value sent after 0 is 359.
             If MCP_Course_A = 0 Then
-                MCP_Course_A = 359
+                MCP_Course_A = 360
 
                 MCP_Course_A -= 1
 
@@ -425,10 +425,10 @@ Public Class Rotory
     'Knob Couse B
 
     Public Sub MCP_KNOB_Course_B(ByVal dirCton As Byte)
-        ' Same wrap rules as course A: after 359 the value sent is 1, and after 0 it is 358.
+        ' Same wrap rules as course A: after 359 the value sent is 0, and after 0 it is 359.
         If dirCton = 1 Then
             If MCP_Course_B = 359 Then
-                MCP_Course_B = 0
+                MCP_Course_B = -1
 
                 MCP_Course_B += 1
 
@@ -441,7 +441,7 @@ Public Class Rotory
             FSUIPCConnection.Process("Rotory")
         ElseIf dirCton = 0 Then
             If MCP_Course_B = 0 Then
-                MCP_Course_B = 359
+                MCP_Course_B = 360
 
                 MCP_Course_B -= 1
 
@@ -515,10 +515,10 @@ Public Class Rotory
     ''' </summary>
     Private Sub PED_RUD_Trim_MNS()
         Try
-            eFS.Value = -9223372036854705498 'Press 
+            eFS.Value = 2305843009213764262 'Press 
 
             FSUIPCConnection.Process("Rotory")
-            eFS.Value = 2251799813755558 'Realse
+            eFS.Value = 562949953491622 'Realse
             FSUIPCConnection.Process("Rotory")
         Catch ex As Exception
 
@@ -526,10 +526,10 @@ Public Class Rotory
     End Sub
     Private Sub PED_RUD_Trim_PLS()
         Try
-            eFS.Value = 2305843009213764262 'Press 
+            eFS.Value = -9223372036854705498 'Press 
 
             FSUIPCConnection.Process("Rotory")
-            eFS.Value = 562949953491622 'Realse
+            eFS.Value = 2251799813755558 'Realse
             FSUIPCConnection.Process("Rotory")
         Catch ex As Exception
 

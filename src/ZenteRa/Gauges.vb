@@ -51,7 +51,7 @@ Public Class gauges
     Dim AIR_DuctPressNdl2 As New FSUIPC.Offset(Of Int64)("gaugs", &H6C39)
     Dim _AIR_DuctPressNdl2 As Integer = 1256
     Dim _AIR_DuctPressNdl2Send As String = 25
-    Dim airDuctPres_2_Const As Integer = My.Settings.Setting_Duct_Press_Ndel_1
+    Dim airDuctPres_2_Const As Integer = My.Settings.Setting_Duct_Press_Ndel_2
     Dim AIR_CabinVSNeedle As New FSUIPC.Offset(Of Single)("gaugs", &H6C2C)
     Dim AIR_CabinVSNeedleSnd As Single = 125
     Dim _AIR_CabinVSNeedle As Single = 10
@@ -252,11 +252,11 @@ Public Class gauges
             End If
 
 
-            _airTempNeedleSend = Format(AIR_TempNeedle.Value, "000.0")
+            _airTempNeedleSend = Format(AIR_TempNeedle.Value * airTempConst, "000.0")
             If _AIR_TempNeedle <> _airTempNeedleSend Then
 
                 _AIR_TempNeedle = _airTempNeedleSend
-                row11.val = (_airTempNeedleSend * airTempConst)
+                row11.val = _airTempNeedleSend
                 gridUpdateGauge(11, _airTempNeedleSend)
 
                 If row11.enable Then
@@ -268,7 +268,7 @@ Public Class gauges
 
             ' The comparison is done on strings. The stored string starts as Nothing, so the first
             ' poll always sends.
-            _AIR_DuctPressNdl1Send = Format(AIR_DuctPressNdl1.Value * air_CabinNdl_constant_1, "000.0")
+            _AIR_DuctPressNdl1Send = Format(AIR_DuctPressNdl1.Value * airDuctPres_1_Const, "000.0")
             If _AIR_DuctPressNdl1 <> _AIR_DuctPressNdl1Send.ToString Then
 
                 _AIR_DuctPressNdl1 = _AIR_DuctPressNdl1Send.ToString

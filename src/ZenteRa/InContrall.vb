@@ -62,7 +62,7 @@ Partial Public Class InContrall
                         Case "O"
                             grdInUpdate(5, COPTX_C_Obj.IRS_KEYBOARD(val))
 
-                            Select Case val
+                            Select Case CStr(val)
                                 ' For positions 1 through 9 the value is 69863 + position, for
                                 ' example 69863 + 5 = 69868.
                                 Case "1" : eFS.Value = 69864
@@ -883,7 +883,7 @@ Partial Public Class InContrall
                                 Case "1"
                             End Select
                         Case "M"
-                            grdInUpdate(77, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(78, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69725
                                 Case "1" : eFS.Value = 4295037021
@@ -903,7 +903,7 @@ Partial Public Class InContrall
                                 Case "7" : eFS.Value = 30064840707
                             End Select
                         Case "O"
-                            grdInUpdate(79, COPTX_C_Obj.ELE_AC_SOURCE_SEL(val))
+                            grdInUpdate(80, COPTX_C_Obj.ELE_AC_SOURCE_SEL(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69636
@@ -928,7 +928,7 @@ Partial Public Class InContrall
                                 Case "1" : eFS.Value = 4295036933
                             End Select
                         Case "R"
-                            grdInUpdate(82, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(83, COPTX_C_Obj.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69638
                                 Case "1" : eFS.Value = 4295036934
@@ -1386,11 +1386,11 @@ Partial Public Class InContrall
                                 Case "0" : eFS.Value = 69993
                                 Case "1" : eFS.Value = -64424439447
                                 Case "2" : eFS.Value = -60129472151
-                                Case "3" : eFS.Value = -60129472151
-                                Case "4" : eFS.Value = -60129472151
-                                Case "5" : eFS.Value = -60129472151
-                                Case "6" : eFS.Value = -60129472151
-                                Case "7" : eFS.Value = -60129472151
+                                Case "3" : eFS.Value = -55834504855
+                                Case "4" : eFS.Value = -51539537559
+                                Case "5" : eFS.Value = -47244570263
+                                Case "6" : eFS.Value = -42949602967
+                                Case "7" : eFS.Value = -38654635671
                             End Select
                         Case "V"
                             Select Case val
@@ -1427,7 +1427,7 @@ Partial Public Class InContrall
 
                         Case "A"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897297 : grdInUpdate(184, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897297 : grdInUpdate(185, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "B"
                             grdInUpdate(186, COPTX_C_Obj.VOR_Selector_2(val))
@@ -1852,7 +1852,7 @@ Partial Public Class InContrall
                                 Case "4" : eFS.Value = 17179939280
                                 Case "5" : eFS.Value = 21474906576
                                 Case "6" : eFS.Value = 25769873872
-                                Case "7" : eFS.Value = 25769873872
+                                Case "7" : eFS.Value = 30064841168
                             End Select
                         Case "S"
                             grdInUpdate(265, COPTX_C_Obj.Fuel_Flow(val))
@@ -1960,19 +1960,20 @@ Partial Public Class InContrall
 
                                     If LandingGearStatus.Value = 0 Then
 
-                                        ' This loop exits only when LandingGearStatus reads 2.
-                                        ' That value is refreshed only by the Process("gear") call
-                                        ' inside the loop, so LandingGearStatus must be registered
-                                        ' in the "gear" group, or the loop never sees a change.
-                                        ' Each pass writes the same LandingGear value again, and
-                                        ' the call does not return until the status changes.
-                                        Do Until LandingGearStatus.Value = 2
+                                        ' This loop exits when LandingGearStatus reads 2, or after
+                                        ' the two writes that take the lever from UP through OFF to
+                                        ' DOWN, so a status that never reaches 2 cannot hold the
+                                        ' panel input. The status is refreshed by the
+                                        ' Process("gear") call inside the loop, so
+                                        ' LandingGearStatus must be registered in the "gear" group.
+                                        Dim tries As Integer = 0
+                                        Do Until LandingGearStatus.Value = 2 Or tries = 2
 
                                             ' 2305843009213764039 is 2305843009213693952 (2^61) +
                                             ' 70087. It has the same low 32 bits as the position 0
                                             ' value above and only the high word differs.
                                             LandingGear.Value = 2305843009213764039 : FSUIPC.FSUIPCConnection.Process("gear")
-
+                                            tries += 1
                                         Loop
                                     Else
                                         ' When the status is not 0, one write is sent and nothing
@@ -2001,7 +2002,7 @@ Partial Public Class InContrall
 
                         Case "G"
 
-                            grdInUpdate(278, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(279, COPTX_C_Obj.MainPanelDUS(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70135
                                 Case "1" : eFS.Value = 4295037431
@@ -2373,7 +2374,7 @@ Partial Public Class InContrall
                             Select Case val
                                 Case "0" : eFS.Value = 70385
                                 Case "1" : eFS.Value = 4295037681
-                                Case "2" : eFS.Value = 4295037681
+                                Case "2" : eFS.Value = 8590004977
 
                             End Select
                         Case "G"
@@ -2747,7 +2748,6 @@ Partial Public Class InContrall
                         Case "M"
                             grdInUpdate(412, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
                             Select Case val
-                                Case "0"
                                 Case "0" : eFS.Value = 70425
                                 Case "1" : eFS.Value = 4295037721
                             End Select

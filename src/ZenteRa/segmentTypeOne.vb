@@ -168,6 +168,7 @@ Public Class segmentTypeOne
 
     'EICS_48 MCP_VERTICALSPEED_BLANK
     Private MCP_VertSpeedBlank As New Offset(Of Byte)("MCP", &H6532)
+    Private _MCP_VertSpeedBlank As Byte = 25
 
     'EICS_49 MCP_BANKLIMITSEL
     Private MCP_BankLimitSel As New Offset(Of Byte)("MCP", &H6536)
@@ -477,9 +478,10 @@ Public Class segmentTypeOne
                 S2 = S2 & EleMeterUpstr(i)
             End If
         Next
-        Dim checkLinei1 As String = Line1
+        Dim checkLinei1 As String = Line1.Replace("&", "")
         Dim checkInti As Integer = Nothing
-        ' Any group that is not a whole integer is sent and shown as "#".
+        ' Any group that is not a whole integer, leaving out its "&" separator, is sent and shown
+        ' as "#".
         If Integer.TryParse(checkLinei1, checkInti) Then
 
         Else
@@ -487,7 +489,7 @@ Public Class segmentTypeOne
         End If
 
 
-        Dim checkLinei2 As String = Line2
+        Dim checkLinei2 As String = Line2.Replace("&", "")
         checkInti = Nothing
         If Integer.TryParse(checkLinei2, checkInti) Then
 
@@ -556,7 +558,7 @@ Public Class segmentTypeOne
                 S1 = S1 & EleMeterUpstr(i)
             End If
         Next
-        Dim checkLinei1 As String = EleMeterUpperLine1
+        Dim checkLinei1 As String = EleMeterUpperLine1.Replace("&", "")
         Dim checkInti As Integer = Nothing
         If Integer.TryParse(checkLinei1, checkInti) Then
 
@@ -565,7 +567,7 @@ Public Class segmentTypeOne
         End If
 
 
-        Dim checkLinei2 As String = EleMeterUpperLine2
+        Dim checkLinei2 As String = EleMeterUpperLine2.Replace("&", "")
         checkInti = Nothing
         If Integer.TryParse(checkLinei2, checkInti) Then
 
@@ -774,12 +776,13 @@ Public Class segmentTypeOne
 
             'EICS_48 MCP_VERTICALSPEED_BLANK
 
-            If _MCP_VertSpeed <> MCP_VertSpeed.Value.ToString Then
+            If _MCP_VertSpeed <> MCP_VertSpeed.Value.ToString Or _MCP_VertSpeedBlank <> MCP_VertSpeedBlank.Value Then
 
-                ' The cache is updated before the blank flag is checked. While the flag is 1, the
-                ' grid shows "F" and nothing is sent. If the flag clears while the speed stays the
-                ' same, nothing is sent until the speed changes.
+                ' Both caches are updated before the blank flag is checked. While the flag is 1,
+                ' the grid shows "F" and nothing is sent. When the flag clears, the speed is shown
+                ' and sent even if it stayed the same.
                 _MCP_VertSpeed = MCP_VertSpeed.Value.ToString
+                _MCP_VertSpeedBlank = MCP_VertSpeedBlank.Value
 
                 If MCP_VertSpeedBlank.Value = 1 Then
 
@@ -829,7 +832,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(27, _CAP_COM_ACTIVE)
 
-                If row28.enable = True Then srlObject.setSrial(row28.port, "ZA" & _CAP_COM_ACTIVE, 3, 3)
+                If row27.enable = True Then srlObject.setSrial(row27.port, "ZA" & _CAP_COM_ACTIVE, 3, 3)
 
             End If
 
@@ -843,7 +846,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(28, _CAP_COM_STNBY)
 
-                If row29.enable = True Then srlObject.setSrial(row29.port, "ZB" & _CAP_COM_STNBY, 3, 3)
+                If row28.enable = True Then srlObject.setSrial(row28.port, "ZB" & _CAP_COM_STNBY, 3, 3)
 
             End If
 
@@ -857,7 +860,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(29, _CAP_NAV_ACTIVE)
 
-                If row30.enable = True Then srlObject.setSrial(row30.port, "ZC" & _CAP_NAV_ACTIVE, 3, 3)
+                If row29.enable = True Then srlObject.setSrial(row29.port, "ZC" & _CAP_NAV_ACTIVE, 3, 3)
 
             End If
 
@@ -926,7 +929,7 @@ Public Class segmentTypeOne
 
                 gridUpdate(36, _FO_COM_STNBY)
 
-                If row35.enable = True Then srlObject.setSrial(row35.port, "ZH" & _FO_COM_STNBY, 3, 3)
+                If row36.enable = True Then srlObject.setSrial(row36.port, "ZH" & _FO_COM_STNBY, 3, 3)
 
             End If
 

@@ -161,7 +161,7 @@ Public Class FSUIPCConnection
 
     ''' <summary>
     ''' Writes each changed offset of the group into the memory file, then reads every other one
-    ''' from it. Nothing (no name) takes every offset.
+    ''' from it. Nothing (no name) takes the offsets made without a group.
     ''' </summary>
     Private Shared Sub Exchange(ByVal groupName As String)
         If simPath Is Nothing Then
@@ -172,7 +172,7 @@ Public Class FSUIPCConnection
                 Using stream As New FileStream(simPath, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
                     Dim memory(65535) As Byte
                     stream.Read(memory, 0, memory.Length)
-                    Dim group As List(Of OffsetBase) = offsets.FindAll(Function(item) groupName Is Nothing OrElse item.group = groupName)
+                    Dim group As List(Of OffsetBase) = offsets.FindAll(Function(item) item.group = groupName)
                     Dim toWrite As List(Of OffsetBase) = group.FindAll(Function(item) item.changed)
                     For Each item As OffsetBase In toWrite
                         item.WriteTo(memory)

@@ -16,10 +16,10 @@ Public Class msc
     ''' </summary>
     Dim MSC_YAW_Damper As New Offset(Of Byte)("msc", &H6444)
     ''' <summary>
-    ''' The cache starts at 0, so a damper already at 0 triggers no send or label update on the
-    ''' first poll.
+    ''' Starting at 22 keeps this cache apart from 0 and 1, so the first poll always sends the
+    ''' damper state and sets its label.
     ''' </summary>
-    Dim _MSC_YAW_Damper As Byte
+    Dim _MSC_YAW_Damper As Byte = 22
 
 
 
@@ -35,7 +35,7 @@ Public Class msc
     Dim _MSC_Engine_Starter_1 As Byte = 45
 
     Dim MSC_Engine_Starter_2 As New Offset(Of Byte)("msc", &H64FD)
-    Dim _MSC_Engine_Starter_2 As Byte
+    Dim _MSC_Engine_Starter_2 As Byte = 45
  
 
     ''44	0	'GRD'
