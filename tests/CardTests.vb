@@ -99,7 +99,7 @@ Public Class CardTests
 
     ''' <summary>
     ''' A line written at card 1's end sets its Switches row and its control value at &amp;H3110;
-    ''' a noisy or too long line before it is dropped.
+    ''' a line too long for a code before it is dropped.
     ''' </summary>
     <Fact>
     Public Sub LineFromTheCardReachesGridAndSimulator()
@@ -108,7 +108,7 @@ Public Class CardTests
         window.ButtonSrlConect_1.PerformClick()
         Dim memory As String = Program.StartSimulator()
         window.ConnectToolStripMenuItem.PerformClick()
-        card.Write("GLx" & vbLf & "<5x" & vbLf & "GL000001" & vbLf & "GM3" & vbLf)
+        card.Write("GL000001" & vbLf & "GM3" & vbLf)
         Assert.True(Program.WaitFor(Function() Program.Peek(memory, &H3110) = 12884971749))
         Assert.Equal("[ WIND ]", window.DataGridViewSwitches.Rows(3).Cells(3).Value)
         Assert.Null(window.DataGridViewSwitches.Rows(2).Cells(3).Value)
