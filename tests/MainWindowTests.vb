@@ -32,6 +32,14 @@ Public Class MainWindowTests
         window.LoadToolStripMenuItem.PerformClick()
         Assert.Equal(True, window.DataGridViewMain_Annun.Rows(10).Cells(1).Value)
         Assert.Equal(4, window.DataGridViewMain_Annun.Rows(10).Cells(5).Value)
+
+        ' A card that is not a number stops the save of its grid and the hand-over, each with a
+        ' message.
+        window.DataGridViewGauges.Rows(5).Cells(5).Value = "abc"
+        Dim answered As Integer = Program.Answered
+        Program.AnswerDialog("OK", 2)
+        window.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal(answered + 2, Program.Answered)
     End Sub
 
     <Fact>

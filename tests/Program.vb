@@ -62,15 +62,22 @@ Public Module Program
     End Function
 
     ''' <summary>
-    ''' Clicks the named button of the next modal dialog, as the user would.
+    ''' How many dialogs AnswerDialog has answered.
     ''' </summary>
-    Public Sub AnswerDialog(ByVal buttonText As String)
+    Public Answered As Integer
+
+    ''' <summary>
+    ''' Clicks the named button of the next modal dialogs (one unless told), as the user would.
+    ''' </summary>
+    Public Sub AnswerDialog(ByVal buttonText As String, Optional ByVal dialogs As Integer = 1)
         Dim answer As New Timer With {.Interval = 300}
         AddHandler answer.Tick, Sub()
                                     For Each dialog As Form In Application.OpenForms
                                         Dim found As Button = FindButton(dialog, buttonText)
                                         If found IsNot Nothing Then
-                                            answer.Stop()
+                                            Answered += 1
+                                            dialogs -= 1
+                                            If dialogs = 0 Then answer.Stop()
                                             found.PerformClick()
                                             Exit For
                                         End If

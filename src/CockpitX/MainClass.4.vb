@@ -648,10 +648,15 @@ Partial Public Class MainClass
             SettingSaveGid_Gau()
         End If
 
-        ' These three calls run only after all three files have been written.
-        annunObj.setMydata()
-        segTypOne.SetMySegmentData()
-        gaugesObj.SetMyGaugesData()
+        ' These three calls run only after all three files have been written. A card that is not a
+        ' number from 0 to 255 stops them with a message.
+        Try
+            annunObj.setMydata()
+            segTypOne.SetMySegmentData()
+            gaugesObj.SetMyGaugesData()
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        End Try
     End Sub
 
     ''' <summary>
@@ -678,10 +683,15 @@ Partial Public Class MainClass
             MsgBox("Gauges Setting could not be loaded", MsgBoxStyle.Critical)
         End If
 
-        ' These calls run even if some files were missing, so they see the current grid contents.
-        segTypOne.SetMySegmentData()
-        annunObj.setMydata()
-        gaugesObj.SetMyGaugesData()
+        ' These calls run even if some files were missing, so they see the current grid contents. A
+        ' card that is not a number from 0 to 255 stops them with a message.
+        Try
+            segTypOne.SetMySegmentData()
+            annunObj.setMydata()
+            gaugesObj.SetMyGaugesData()
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        End Try
 
     End Sub
 
