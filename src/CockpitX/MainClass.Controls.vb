@@ -1,7 +1,7 @@
 Imports FSUIPC
 Imports System.Reflection
 Imports System.Collections.Generic
-Imports CockpitX_C_O
+Imports CPTX_C_O
 
 Namespace CockpitX
 Partial Public Class MainClass

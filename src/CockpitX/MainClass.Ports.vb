@@ -1,4 +1,4 @@
-Imports CockpitX_C_O
+Imports CPTX_C_O
 Imports System.IO.Ports
 Namespace CockpitX
 Partial Public Class MainClass

@@ -1,6 +1,6 @@
 Imports System.IO.Ports
 Imports FSUIPC
-Imports CPTX_C_O.CPTX_C
+Imports CPTX_C_O
 
 Namespace CockpitX
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

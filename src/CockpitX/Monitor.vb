@@ -1,7 +1,7 @@
 #Region "Imports"
 Imports System.Xml.XPath
 Imports System.Threading
-Imports System.Windows.Forms.VisualStyleInformation
+Imports System.Windows.Forms.VisualStyles
 #End Region
 
 Namespace CockpitX
