@@ -11,7 +11,7 @@ Partial Public Class InContrall
     ''' </summary>
     Private Sub contrall(ByVal mKey As Char, ByVal sKey As Char, ByVal val As Integer)
 
-        ' The Try covers the grid updates as well as the writes. If grdInUpdate or a COPTX_C_Obj
+        ' The Try covers the grid updates as well as the writes. If grdInUpdate or a switchLabels
         ' lookup throws, execution jumps to the Catch and the final Process is skipped for that
         ' code.
         Try
@@ -28,7 +28,7 @@ Partial Public Class InContrall
                             ' The grid row is written before the command is chosen. A position
                             ' with no Case below still changes the grid, and if the Process at the
                             ' end throws, the grid keeps showing the new position.
-                            grdInUpdate(2, COPTX_C_Obj.IRS_WLAN(val))
+                            grdInUpdate(2, switchLabels.IRS_WLAN(val))
                             ' val is an Integer, and each Case string is converted to a number for
                             ' the comparison, so "1" matches 1. Under Option Strict On these Case
                             ' lines would not compile.
@@ -43,7 +43,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "M"
-                            grdInUpdate(3, COPTX_C_Obj.IRS_DISPLAY_SEL(val))
+                            grdInUpdate(3, switchLabels.IRS_DISPLAY_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69861
                                 Case "1" : eFS.Value = 4295037157
@@ -53,14 +53,14 @@ Partial Public Class InContrall
                             End Select
 
                         Case "N"
-                            grdInUpdate(4, COPTX_C_Obj.IRS_SYS_DISPLAY_SEL(val))
+                            grdInUpdate(4, switchLabels.IRS_SYS_DISPLAY_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69863
                                 Case "1" : eFS.Value = 4295037159
                             End Select
 
                         Case "O"
-                            grdInUpdate(5, COPTX_C_Obj.IRS_KEYBOARD(val))
+                            grdInUpdate(5, switchLabels.IRS_KEYBOARD(val))
 
                             Select Case CStr(val)
                                 ' For positions 1 through 9 the value is 69863 + position, for
@@ -79,7 +79,7 @@ Partial Public Class InContrall
                                 Case "C" : eFS.Value = 69876
                             End Select
                         Case "P"
-                            grdInUpdate(6, COPTX_C_Obj.IRS_MODE_SEL(val))
+                            grdInUpdate(6, switchLabels.IRS_MODE_SEL(val))
                             Select Case val
                                 ' Both G P and G Q write their text into row 17, so that row shows
                                 ' the mode of whichever of the two selectors was moved last.
@@ -90,7 +90,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "Q"
-                            grdInUpdate(7, COPTX_C_Obj.IRS_MODE_SEL(val))
+                            grdInUpdate(7, switchLabels.IRS_MODE_SEL(val))
 
                             Select Case val
                                 ' The values are one above those of G P at each position, for
@@ -104,13 +104,13 @@ Partial Public Class InContrall
                             End Select
 
                         Case "R"
-                            grdInUpdate(10, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(10, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69856
                                 Case "1" : eFS.Value = 4295037152
                             End Select
                         Case "S"
-                            grdInUpdate(11, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(11, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69889
                                 Case "1" : eFS.Value = 4295037185
@@ -122,10 +122,10 @@ Partial Public Class InContrall
                             ' shows active at a time. Every one of these branches repeats the
                             ' reset, so a control added to this group needs the same loop.
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
 
-                            grdInUpdate(24, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(24, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             ' Only position 1 sends anything. Position 0 only updates the grid,
                             ' through the reset loop and the row write above.
@@ -141,10 +141,10 @@ Partial Public Class InContrall
 
                         Case "U"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
 
-                            grdInUpdate(25, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(25, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 Case "1" : eFS.Value = Convert.ToInt64("2000000011124", 16) : FSUIPC.FSUIPCConnection.Process("Toglle") : eFS.Value = Convert.ToInt64("40000000011124", 16) : FSUIPC.FSUIPCConnection.Process("Toglle")
@@ -154,9 +154,9 @@ Partial Public Class InContrall
                         ' drives row 26 and the value ending in 11125.
                         Case "v"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
-                            grdInUpdate(26, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(26, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 Case "1" : eFS.Value = Convert.ToInt64("2000000011125", 16) : FSUIPC.FSUIPCConnection.Process("Toglle") : eFS.Value = Convert.ToInt64("40000000011125", 16) : FSUIPC.FSUIPCConnection.Process("Toglle")
@@ -164,9 +164,9 @@ Partial Public Class InContrall
 
                         Case "V"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
-                            grdInUpdate(27, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(27, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 Case "1" : eFS.Value = Convert.ToInt64("2000000011126", 16) : FSUIPC.FSUIPCConnection.Process("Toglle") : eFS.Value = Convert.ToInt64("40000000011126", 16) : FSUIPC.FSUIPCConnection.Process("Toglle")
@@ -174,9 +174,9 @@ Partial Public Class InContrall
 
                         Case "W"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
-                            grdInUpdate(28, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(28, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 Case "1" : eFS.Value = Convert.ToInt64("2000000011127", 16) : FSUIPC.FSUIPCConnection.Process("Toglle") : eFS.Value = Convert.ToInt64("40000000011127", 16) : FSUIPC.FSUIPCConnection.Process("Toglle")
@@ -184,9 +184,9 @@ Partial Public Class InContrall
 
                         Case "X"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
-                            grdInUpdate(29, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(29, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 Case "1" : eFS.Value = Convert.ToInt64("2000000011128", 16) : FSUIPC.FSUIPCConnection.Process("Toglle") : eFS.Value = Convert.ToInt64("40000000011128", 16) : FSUIPC.FSUIPCConnection.Process("Toglle")
@@ -194,9 +194,9 @@ Partial Public Class InContrall
 
                         Case "Y"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
-                            grdInUpdate(30, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(30, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 Case "1" : eFS.Value = Convert.ToInt64("2000000011129", 16) : FSUIPC.FSUIPCConnection.Process("Toglle") : eFS.Value = Convert.ToInt64("40000000011129", 16) : FSUIPC.FSUIPCConnection.Process("Toglle")
@@ -204,9 +204,9 @@ Partial Public Class InContrall
 
                         Case "Z"
                             For k As Byte = 0 To 7
-                                grdInUpdate(24 + k, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(0))
+                                grdInUpdate(24 + k, switchLabels.SWITCH_ACTIVE_DEACTIVE(0))
                             Next
-                            grdInUpdate(31, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(31, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
                                 ' This group ends in 11369 rather than continuing the 11123 to
@@ -217,7 +217,7 @@ Partial Public Class InContrall
                         ' G t and A W send the same two values, 69918 and 4295037214. Changing one
                         ' mapping without the other makes the two codes send different commands.
                         Case "t"
-                            grdInUpdate(32, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(32, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69918
                                 Case "1" : eFS.Value = 4295037214
@@ -225,7 +225,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "b"
-                            grdInUpdate(33, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(33, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
 
                             Select Case val
 
@@ -235,28 +235,28 @@ Partial Public Class InContrall
                             End Select
 
                         Case "a"
-                            grdInUpdate(34, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(34, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70506
                                 Case "1" : eFS.Value = 4295037802
                             End Select
 
                         Case "c"
-                            grdInUpdate(35, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(35, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70507
                                 Case "1" : eFS.Value = 4295037803
                             End Select
 
                         Case "w"
-                            grdInUpdate(36, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(36, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70508
                                 Case "1" : eFS.Value = 4295037804
                             End Select
 
                         Case "x"
-                            grdInUpdate(37, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(37, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 ' G x, G y and G z send the same values as B A, B B and B C, and G
                                 ' d through G h send the same values as B D through B I. The B
@@ -267,21 +267,21 @@ Partial Public Class InContrall
                             End Select
 
                         Case "y"
-                            grdInUpdate(38, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(38, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69921
                                 Case "1" : eFS.Value = 4295037217
                             End Select
 
                         Case "z"
-                            grdInUpdate(39, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(39, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69922
                                 Case "1" : eFS.Value = 4295037218
                             End Select
 
                         Case "d"
-                            grdInUpdate(40, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(40, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69912
                                 Case "1" : eFS.Value = 4295037208
@@ -289,42 +289,42 @@ Partial Public Class InContrall
                             End Select
 
                         Case "m"
-                            grdInUpdate(41, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(41, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69913
                                 Case "1" : eFS.Value = 4295037209
                             End Select
 
                         Case "e"
-                            grdInUpdate(42, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(42, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69914
                                 Case "1" : eFS.Value = 4295037210
                             End Select
 
                         Case "f"
-                            grdInUpdate(43, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(43, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69915
                                 Case "1" : eFS.Value = 4295037211
                             End Select
 
                         Case "g"
-                            grdInUpdate(44, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(44, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69916
                                 Case "1" : eFS.Value = 4295037212
                             End Select
 
                         Case "h"
-                            grdInUpdate(45, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(45, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69917
                                 Case "1" : eFS.Value = 4295037213
                             End Select
 
                         Case "i"
-                            grdInUpdate(46, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(46, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 ' G i, G j and G l send the same values as H G, H H and H J.
                                 Case "0" : eFS.Value = 69908
@@ -332,7 +332,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "j"
-                            grdInUpdate(47, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(47, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69909
                                 Case "1" : eFS.Value = 4295037205
@@ -340,7 +340,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "k"
-                            grdInUpdate(48, COPTX_C_Obj.SWITCH_VBR(val))
+                            grdInUpdate(48, switchLabels.SWITCH_VBR(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69910
                                 Case "1" : eFS.Value = 4295037206
@@ -348,7 +348,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "l"
-                            grdInUpdate(49, COPTX_C_Obj.SWITCH_ACTIVE_DEACTIVE(val))
+                            grdInUpdate(49, switchLabels.SWITCH_ACTIVE_DEACTIVE(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69911
                                 Case "1" : eFS.Value = 4295037207
@@ -466,35 +466,35 @@ Partial Public Class InContrall
                             End Select
 
                         Case "d"
-                            grdInUpdate(156, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(156, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69745
                                 Case "1" : eFS.Value = 4295037041
                             End Select
 
                         Case "e"
-                            grdInUpdate(157, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(157, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69746
                                 Case "1" : eFS.Value = 4295037042
                             End Select
 
                         Case "f"
-                            grdInUpdate(158, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(158, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69747
                                 Case "1" : eFS.Value = 4295037043
                             End Select
 
                         Case "g"
-                            grdInUpdate(159, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(159, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69748
                                 Case "1" : eFS.Value = 4295037044
                             End Select
 
                         Case "h"
-                            grdInUpdate(160, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(160, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69749
                                 Case "1" : eFS.Value = 4295037045
@@ -536,7 +536,7 @@ Partial Public Class InContrall
 
 
                         Case "m"
-                            grdInUpdate(165, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(165, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69754
                                 Case "1" : eFS.Value = 4295037050
@@ -553,7 +553,7 @@ Partial Public Class InContrall
                             End Select
                         Case "o"
 
-                            grdInUpdate(167, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(167, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69756
                                 Case "1" : eFS.Value = 4295037052
@@ -561,42 +561,42 @@ Partial Public Class InContrall
 
                         Case "p"
 
-                            grdInUpdate(168, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(168, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69757
                                 Case "1" : eFS.Value = 4295037053
                             End Select
 
                         Case "q"
-                            grdInUpdate(169, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(169, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69758
                                 Case "1" : eFS.Value = 4295037054
                             End Select
 
                         Case "r"
-                            grdInUpdate(447, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(447, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70614
                                 Case "1" : eFS.Value = 4295037910
                             End Select
 
                         Case "s"
-                            grdInUpdate(444, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(444, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69815
                                 Case "1" : eFS.Value = 4295037111
                             End Select
 
                         Case "t"
-                            grdInUpdate(445, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(445, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69943
                                 Case "1" : eFS.Value = 4295037239
                             End Select
 
                         Case "u"
-                            grdInUpdate(446, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(446, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69831
                                 Case "1" : eFS.Value = 4295037127
@@ -689,7 +689,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "M"
-                            grdInUpdate(1, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(1, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69896
                                 Case "1" : eFS.Value = 4295037192
@@ -700,54 +700,54 @@ Partial Public Class InContrall
                                 Case "1" : eFS.Value = 4295037207 : AFT_Rec_Annun(17) = True
                             End Select
                         Case "N" 'NO For contrall
-                            grdInUpdate(13, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(13, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69930
                                 Case "1" : eFS.Value = 4295037226
                             End Select
                         Case "O" 'CAPT_CALL
-                            grdInUpdate(14, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(14, switchLabels.SWITCH_PUSH_BTN(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69935
                                 Case "1" : eFS.Value = 4295037231
                             End Select
                         Case "P" 'F/O_CALL
-                            grdInUpdate(15, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(15, switchLabels.SWITCH_PUSH_BTN(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69936 : grdInUpdate(84, "[ OFF ]")
                                 Case "1" : eFS.Value = 4295037232 : grdInUpdate(84, "[ PRESSED ]")
                             End Select
                         Case "Q" 'NO For contrall
-                            grdInUpdate(16, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(16, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69933 : grdInUpdate(85, "[ OFF ]")
                                 Case "1" : eFS.Value = 4295037229 : grdInUpdate(85, "[ ON ]")
                             End Select
                         Case "R" 'NO For contrall
-                            grdInUpdate(17, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(17, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69934 : grdInUpdate(86, "[ OFF ]")
                                 Case "1" : eFS.Value = 4295037230 : grdInUpdate(86, "[ ON ]")
 
                             End Select
                         Case "S" 'FLT_CONTRL SELECTOR (AUTO+ASAB+MANUAL)
-                            grdInUpdate(52, COPTX_C_Obj.FLT_CONTRL_B(val))
+                            grdInUpdate(52, switchLabels.FLT_CONTRL_B(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69710
                                 Case "1" : eFS.Value = 4295037006
                                 Case "2" : eFS.Value = 8590004302
                             End Select
                         Case "T" 'FLT_CONTRL SELECTOR
-                            grdInUpdate(53, COPTX_C_Obj.FLT_CONTRL_A(val))
+                            grdInUpdate(53, switchLabels.FLT_CONTRL_A(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69712
                                 Case "1" : eFS.Value = 4295037008
                                 Case "2" : eFS.Value = 8590004304
                             End Select
                         Case "U" 'ALTERNATE_FLAPS
-                            grdInUpdate(54, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(54, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69705
                                 Case "1" : eFS.Value = 4295037001
@@ -761,39 +761,39 @@ Partial Public Class InContrall
                             End Select
 
                         Case "W" 'L SPOILER
-                            grdInUpdate(56, COPTX_C_Obj.FLT_SPOILER(val))
+                            grdInUpdate(56, switchLabels.FLT_SPOILER(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69697
                                 Case "1" : eFS.Value = 4295036993
                             End Select
                         Case "X" 'R SPOILER
-                            grdInUpdate(57, COPTX_C_Obj.FLT_SPOILER(val))
+                            grdInUpdate(57, switchLabels.FLT_SPOILER(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69699
                                 Case "1" : eFS.Value = 4295036995
                             End Select
 
                         Case "Y" 'RUDDER TRIM
-                            grdInUpdate(58, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(58, switchLabels.SWITCH_ON_OFF(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69695
                                 Case "1" : eFS.Value = 4295036991
                             End Select
                         Case "K"
-                            grdInUpdate(20, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(20, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69900
                                 Case "1" : eFS.Value = 4295037196
                             End Select
                         Case "L"
-                            grdInUpdate(21, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(21, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69903
                                 Case "1" : eFS.Value = 4295037199
                             End Select
                         Case "Z" 'NAV_VHF Selector
-                            grdInUpdate(61, COPTX_C_Obj.NAV_VHF_SEL(val))
+                            grdInUpdate(61, switchLabels.NAV_VHF_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69694
                                 Case "1" : eFS.Value = 4295036990
@@ -806,14 +806,14 @@ Partial Public Class InContrall
 
                     Select Case sKey
                         Case "A"
-                            grdInUpdate(62, COPTX_C_Obj.NAV_IRS_SEL(val))
+                            grdInUpdate(62, switchLabels.NAV_IRS_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69693
                                 Case "1" : eFS.Value = 4295036989
                                 Case "2" : eFS.Value = 8590004285
                             End Select
                         Case "B"
-                            grdInUpdate(63, COPTX_C_Obj.NAV_FMC_SEL(val))
+                            grdInUpdate(63, switchLabels.NAV_FMC_SEL(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69692
@@ -821,75 +821,75 @@ Partial Public Class InContrall
                                 Case "2" : eFS.Value = 8590004284
                             End Select
                         Case "C"
-                            grdInUpdate(64, COPTX_C_Obj.NAV_DISPLAY_SEL(val))
+                            grdInUpdate(64, switchLabels.NAV_DISPLAY_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69690
                                 Case "1" : eFS.Value = 4295036986
                                 Case "2" : eFS.Value = 8590004282
                             End Select
                         Case "D"
-                            grdInUpdate(65, COPTX_C_Obj.NAV_CTRL_PNEL_SEL(val))
+                            grdInUpdate(65, switchLabels.NAV_CTRL_PNEL_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69691
                                 Case "1" : eFS.Value = 4295036987
                                 Case "2" : eFS.Value = 8590004283
                             End Select
                         Case "E"
-                            grdInUpdate(68, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(68, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69681
                                 Case "1" : eFS.Value = 4295036977
                             End Select
                         Case "F"
-                            grdInUpdate(69, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(69, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69677
                                 Case "1" : eFS.Value = 4295036973
                             End Select
                         Case "G"
-                            grdInUpdate(70, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(70, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69678
                                 Case "1" : eFS.Value = 4295036974
                             End Select
                         Case "H"
-                            grdInUpdate(71, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(71, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69669
                                 Case "1" : eFS.Value = 4295036965
                             End Select
                         Case "I"
-                            grdInUpdate(72, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(72, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69672
                                 Case "1" : eFS.Value = 4295036968
                             End Select
                         Case "J"
-                            grdInUpdate(73, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(73, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69670
                                 Case "1" : eFS.Value = 4295036966
                             End Select
                         Case "K"
-                            grdInUpdate(74, COPTX_C_Obj.SWITCH_CLOSED_OPEN(val))
+                            grdInUpdate(74, switchLabels.SWITCH_CLOSED_OPEN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69671
                                 Case "1" : eFS.Value = 4295036967
                             End Select
                         Case "L"
-                            grdInUpdate(77, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(77, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0"
                                 Case "1"
                             End Select
                         Case "M"
-                            grdInUpdate(78, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(78, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69725
                                 Case "1" : eFS.Value = 4295037021
                             End Select
                         Case "N"
-                            grdInUpdate(79, COPTX_C_Obj.ELE_DC_SOURCE_SEL(val))
+                            grdInUpdate(79, switchLabels.ELE_DC_SOURCE_SEL(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69635
                                 ' The 8-position form: position 7 is 7 × 4294967296 + 69635 =
@@ -903,7 +903,7 @@ Partial Public Class InContrall
                                 Case "7" : eFS.Value = 30064840707
                             End Select
                         Case "O"
-                            grdInUpdate(80, COPTX_C_Obj.ELE_AC_SOURCE_SEL(val))
+                            grdInUpdate(80, switchLabels.ELE_AC_SOURCE_SEL(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69636
@@ -915,27 +915,27 @@ Partial Public Class InContrall
                                 Case "6" : eFS.Value = 25769873412
                             End Select
                         Case "P"
-                            grdInUpdate(81, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(81, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69633
                                 Case "1" : eFS.Value = 4295036929
                             End Select
 
                         Case "Q"
-                            grdInUpdate(82, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(82, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69637
                                 Case "1" : eFS.Value = 4295036933
                             End Select
                         Case "R"
-                            grdInUpdate(83, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(83, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69638
                                 Case "1" : eFS.Value = 4295036934
                             End Select
 
                         Case "S" 'BATTERY_SEL
-                            grdInUpdate(84, COPTX_C_Obj.SWITCH_BAT_OFF_AUTO(val))
+                            grdInUpdate(84, switchLabels.SWITCH_BAT_OFF_AUTO(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69642
                                 Case "1" : eFS.Value = 4295036938
@@ -943,21 +943,21 @@ Partial Public Class InContrall
                             End Select
 
                         Case "T" 'BATTERY_SEL
-                            grdInUpdate(85, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(85, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69644
                                 Case "1" : eFS.Value = 4295036940
                             End Select
 
                         Case "U" 'BATTERY_SEL
-                            grdInUpdate(86, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(86, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69646
                                 Case "1" : eFS.Value = 4295036942
                             End Select
 
                         Case "V" 'GEN1_SEL
-                            grdInUpdate(87, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(87, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69649
                                 Case "1" : eFS.Value = 4295036945
@@ -966,28 +966,28 @@ Partial Public Class InContrall
 
 
                         Case "W" 'BUS_TIE_ISOLATION
-                            grdInUpdate(88, COPTX_C_Obj.SWITCH_OFF_AUTO(val))
+                            grdInUpdate(88, switchLabels.SWITCH_OFF_AUTO(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69650
                                 Case "1" : eFS.Value = 4295036946
                             End Select
 
                         Case "X" 'GALLEY_FWD_AND_AFT_BEFORE
-                            grdInUpdate(89, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(89, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69659
                                 Case "1" : eFS.Value = 4295036955
                                 Case "2" : eFS.Value = 8590004251
                             End Select
                         Case "Y"
-                            grdInUpdate(90, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(90, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69662
                                 Case "1" : eFS.Value = 4295036958
                                 Case "2" : eFS.Value = 8590004254
                             End Select
                         Case "Z"
-                            grdInUpdate(91, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(91, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69660
                                 Case "1" : eFS.Value = 4295036956
@@ -1000,14 +1000,14 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(92, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(92, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69661
                                 Case "1" : eFS.Value = 4295036957
                                 Case "2" : eFS.Value = 8590004253
                             End Select
                         Case "B"
-                            grdInUpdate(93, COPTX_C_Obj.SWITCH_WIPER(val))
+                            grdInUpdate(93, switchLabels.SWITCH_WIPER(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69668
                                 Case "1" : eFS.Value = 4295036964
@@ -1015,7 +1015,7 @@ Partial Public Class InContrall
                                 Case "3" : eFS.Value = 12884971556
                             End Select
                         Case "C"
-                            grdInUpdate(94, COPTX_C_Obj.SWITCH_WIPER(val))
+                            grdInUpdate(94, switchLabels.SWITCH_WIPER(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69741
                                 Case "1" : eFS.Value = 4295037037
@@ -1023,7 +1023,7 @@ Partial Public Class InContrall
                                 Case "3" : eFS.Value = 12884971629
                             End Select
                         Case "r"
-                            grdInUpdate(94, COPTX_C_Obj.SWITCH_WIPER(val))
+                            grdInUpdate(94, switchLabels.SWITCH_WIPER(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69750
                                 Case "1" : eFS.Value = 4295037046
@@ -1031,19 +1031,19 @@ Partial Public Class InContrall
                             End Select
                         Case "D"
 
-                            grdInUpdate(100, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(100, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69728
                                 Case "1" : eFS.Value = 4295037024
                             End Select
                         Case "E"
-                            grdInUpdate(101, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(101, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69729
                                 Case "1" : eFS.Value = 4295037025
                             End Select
                         Case "F"
-                            grdInUpdate(102, COPTX_C_Obj.SWITCH_OFF_ARMED_ON(val))
+                            grdInUpdate(102, switchLabels.SWITCH_OFF_ARMED_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69732
                                 Case "1" : eFS.Value = 4295037028
@@ -1051,26 +1051,26 @@ Partial Public Class InContrall
                             End Select
 
                         Case "G"
-                            grdInUpdate(103, COPTX_C_Obj.SWITCH_OFF_AUTO_ON(val))
+                            grdInUpdate(103, switchLabels.SWITCH_OFF_AUTO_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69735
                                 Case "1" : eFS.Value = 4295037031
                             End Select
                         Case "H"
-                            grdInUpdate(104, COPTX_C_Obj.SWITCH_OFF_AUTO_ON(val))
+                            grdInUpdate(104, switchLabels.SWITCH_OFF_AUTO_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69736
                                 Case "1" : eFS.Value = 4295037032
                                 Case "2" : eFS.Value = 8590004328
                             End Select
                         Case "I"
-                            grdInUpdate(105, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(105, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69737
                                 Case "1" : eFS.Value = 4295037033
                             End Select
                         Case "J"
-                            grdInUpdate(106, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(106, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69738
                                 Case "1" : eFS.Value = 4295037034
@@ -1078,19 +1078,19 @@ Partial Public Class InContrall
 
 
                         Case "K"
-                            grdInUpdate(109, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(109, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69767
                                 Case "1" : eFS.Value = 4295037063
                             End Select
                         Case "L"
-                            grdInUpdate(110, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(110, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69771
                                 Case "1" : eFS.Value = 4295037067
                             End Select
                         Case "M"
-                            grdInUpdate(111, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(111, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69768
                                 Case "1" : eFS.Value = 4295037064
@@ -1098,26 +1098,26 @@ Partial Public Class InContrall
 
 
                         Case "N"
-                            grdInUpdate(112, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(112, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69770
                                 Case "1" : eFS.Value = 4295037066
                             End Select
                         Case "O"
-                            grdInUpdate(113, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(113, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69772
                                 Case "1" : eFS.Value = 4295037068
                             End Select
                         Case "P"
-                            grdInUpdate(114, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(114, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69773
                                 Case "1" : eFS.Value = 4295037069
                             End Select
 
                         Case "Q"
-                            grdInUpdate(115, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(115, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69769
                                 Case "1" : eFS.Value = 4295037065
@@ -1125,21 +1125,21 @@ Partial Public Class InContrall
                             End Select
 
                         Case "R"
-                            grdInUpdate(118, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(118, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69788
                                 Case "1" : eFS.Value = 4295037084
                             End Select
 
                         Case "S"
-                            grdInUpdate(119, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(119, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69789
                                 Case "1" : eFS.Value = 4295037085
                             End Select
 
                         Case "T"
-                            grdInUpdate(120, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(120, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69790
                                 Case "1" : eFS.Value = 4295037086
@@ -1147,40 +1147,40 @@ Partial Public Class InContrall
 
 
                         Case "U"
-                            grdInUpdate(123, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(123, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69797
                                 Case "1" : eFS.Value = 4295037093
                             End Select
                         Case "V"
-                            grdInUpdate(124, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(124, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69798
                                 Case "1" : eFS.Value = 4295037094
                             End Select
 
                         Case "W"
-                            grdInUpdate(125, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(125, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69800
                                 Case "1" : eFS.Value = 4295037096
                             End Select
                         Case "X"
-                            grdInUpdate(126, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(126, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69799
                                 Case "1" : eFS.Value = 4295037095
                             End Select
 
                         Case "Y"
-                            grdInUpdate(150, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(150, switchLabels.SWITCH_PUSH_BTN(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69810
                                 Case "1" : eFS.Value = 4295037106
                             End Select
                         Case "Z"
-                            grdInUpdate(151, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(151, switchLabels.SWITCH_PUSH_BTN(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69812
@@ -1192,7 +1192,7 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(129, COPTX_C_Obj.SWITCH_AIR_TEMP_SOURCE(val))
+                            grdInUpdate(129, switchLabels.SWITCH_AIR_TEMP_SOURCE(val))
                             Select Case val
                                 ' Position 6 is 6 × 4294967296 + 69945 = 25769873721.
                                 Case "0" : eFS.Value = 69945
@@ -1205,18 +1205,18 @@ Partial Public Class InContrall
 
                             End Select
                         Case "B"
-                            grdInUpdate(130, COPTX_C_Obj.SWITCH_AIR_TEMP_SOURCE(val))
+                            grdInUpdate(130, switchLabels.SWITCH_AIR_TEMP_SOURCE(val))
                             ' Any nonzero position is passed as True, so positions 1 through 6 of
                             ' this selector all reach tempSourceA the same way.
                             roObj.tempSourceA(val <> 0)
                         Case "C"
-                            grdInUpdate(131, COPTX_C_Obj.SWITCH_AIR_TEMP_SOURCE(val))
+                            grdInUpdate(131, switchLabels.SWITCH_AIR_TEMP_SOURCE(val))
                             roObj.tempSourceB(val <> 0)
                         Case "D"
-                            grdInUpdate(132, COPTX_C_Obj.SWITCH_AIR_TEMP_SOURCE(val))
+                            grdInUpdate(132, switchLabels.SWITCH_AIR_TEMP_SOURCE(val))
                             roObj.tempSourceC(val <> 0)
                         Case "E"
-                            grdInUpdate(133, COPTX_C_Obj.SWITCH_OFF_AUTO(val))
+                            grdInUpdate(133, switchLabels.SWITCH_OFF_AUTO(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70504
                                 Case "1" : eFS.Value = 4295037800
@@ -1224,14 +1224,14 @@ Partial Public Class InContrall
 
 
                         Case "F"
-                            grdInUpdate(134, COPTX_C_Obj.SWITCH_OFF_AUTO(val))
+                            grdInUpdate(134, switchLabels.SWITCH_OFF_AUTO(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69828
                                 Case "1" : eFS.Value = 4295037124
                             End Select
 
                         Case "G"
-                            grdInUpdate(135, COPTX_C_Obj.SWITCH_BAT_OFF_AUTO(val))
+                            grdInUpdate(135, switchLabels.SWITCH_BAT_OFF_AUTO(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69834
                                 Case "1" : eFS.Value = 4295037130
@@ -1239,7 +1239,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "H"
-                            grdInUpdate(136, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(136, switchLabels.SWITCH_PUSH_BTN(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 69841
@@ -1247,7 +1247,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "I"
-                            grdInUpdate(137, COPTX_C_Obj.SWITCH_OFF_AUTO_ON(val))
+                            grdInUpdate(137, switchLabels.SWITCH_OFF_AUTO_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69832
                                 Case "1" : eFS.Value = 4295037128
@@ -1255,26 +1255,26 @@ Partial Public Class InContrall
                             End Select
 
                         Case "J"
-                            grdInUpdate(138, COPTX_C_Obj.SWITCH_OFF_AUTO_ON(val))
+                            grdInUpdate(138, switchLabels.SWITCH_OFF_AUTO_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69833
                                 Case "1" : eFS.Value = 4295037129
                                 Case "2" : eFS.Value = 8590004425
                             End Select
                         Case "K"
-                            grdInUpdate(139, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(139, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69842
                                 Case "1" : eFS.Value = 4295037138
                             End Select
                         Case "L"
-                            grdInUpdate(140, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(140, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69844
                                 Case "1" : eFS.Value = 4295037140
                             End Select
                         Case "M"
-                            grdInUpdate(141, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(141, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69843
                                 Case "1" : eFS.Value = 4295037139
@@ -1319,32 +1319,32 @@ Partial Public Class InContrall
                             ' positions and only the grid shows which one arrived. -4294897317 is
                             ' -1 × 4294967296 + 69979; the next two keys use 69980 and 69981.
                             eFS.Value = -4294897317 'CDU power loss
-                            grdInUpdate(219, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(219, switchLabels.SWITCH_PUSH_BTN(val))
 
                         Case "L"
                             eFS.Value = -4294897316 ' TO CO chiled available
-                            grdInUpdate(220, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(220, switchLabels.SWITCH_PUSH_BTN(val))
                         Case "M"
                             eFS.Value = -4294897315 'AIR START
-                            grdInUpdate(221, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(221, switchLabels.SWITCH_PUSH_BTN(val))
                         Case "k"
                             ' M k, M l and M m count down, using low words 70071, 70070 and 70069
                             ' with the upper word all ones.
                             eFS.Value = -4294897225 ' DOME 13
-                            grdInUpdate(224, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(224, switchLabels.SWITCH_PUSH_BTN(val))
                         Case "l"
                             eFS.Value = -4294897226 ' STUP 14
-                            grdInUpdate(225, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(225, switchLabels.SWITCH_PUSH_BTN(val))
                         Case "m"
                             eFS.Value = -4294897227 '  STROBE LIGHT
-                            grdInUpdate(226, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(226, switchLabels.SWITCH_PUSH_BTN(val))
                         Case "N" 'Capt_EFIS_Control_Panel
                             ' The captain and the other EFIS panel call the same roObj methods and
                             ' are told apart only by the second argument: 355 here and 411 under O
                             ' M for minimums, 365 here and 421 under O X for baro. New panels must
                             ' keep these arguments distinct.
                             roObj.EFIS_CAP_Minimus(val, 355)
-                            grdInUpdate(173, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(173, switchLabels.SWITCH_Enconder(val))
                         Case "P"
                             Select Case val
                                 Case "0" : eFS.Value = 69988 : grdInUpdate(174, "RADIO")
@@ -1355,17 +1355,17 @@ Partial Public Class InContrall
                             Select Case val
                                 ' Only position 0 sends a command, and the grid row is written
                                 ' only inside that Case, so position 1 changes neither.
-                                Case "0" : eFS.Value = -4294897307 : grdInUpdate(175, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897307 : grdInUpdate(175, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "R"
-                            grdInUpdate(176, COPTX_C_Obj.VOR_Selector_1(val))
+                            grdInUpdate(176, switchLabels.VOR_Selector_1(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69990
                                 Case "1" : eFS.Value = 4295037286
                                 Case "2" : eFS.Value = 8590004582
                             End Select
                         Case "S"
-                            grdInUpdate(177, COPTX_C_Obj.EFIS_MODE_Selector(val))
+                            grdInUpdate(177, switchLabels.EFIS_MODE_Selector(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69991
                                 Case "1" : eFS.Value = 4295037287
@@ -1375,13 +1375,13 @@ Partial Public Class InContrall
                         Case "T"
                             ' Here the grid row is written for every position, but only position 0
                             ' sends a command.
-                            grdInUpdate(178, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(178, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897304
                             End Select
 
                         Case "U"
-                            grdInUpdate(179, COPTX_C_Obj.EFIS_RANGE_Selector(val))
+                            grdInUpdate(179, switchLabels.EFIS_RANGE_Selector(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69993
                                 Case "1" : eFS.Value = -64424439447
@@ -1394,22 +1394,22 @@ Partial Public Class InContrall
                             End Select
                         Case "V"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897302 : grdInUpdate(180, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897302 : grdInUpdate(180, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "W"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897301 : grdInUpdate(181, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897301 : grdInUpdate(181, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "X"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897300 : grdInUpdate(182, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897300 : grdInUpdate(182, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "Y" 'Capt_EFIS_Control_Panel
                             roObj.EFIS_CAP_Baro(val, 365)
-                            grdInUpdate(183, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(183, switchLabels.SWITCH_Enconder(val))
 
                         Case "Z"
 
@@ -1427,10 +1427,10 @@ Partial Public Class InContrall
 
                         Case "A"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897297 : grdInUpdate(185, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897297 : grdInUpdate(185, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "B"
-                            grdInUpdate(186, COPTX_C_Obj.VOR_Selector_2(val))
+                            grdInUpdate(186, switchLabels.VOR_Selector_2(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 70000
@@ -1439,109 +1439,109 @@ Partial Public Class InContrall
                             End Select
                         Case "C" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897295 : grdInUpdate(187, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897295 : grdInUpdate(187, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "D" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897294 : grdInUpdate(188, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897294 : grdInUpdate(188, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "E" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897293 : grdInUpdate(189, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897293 : grdInUpdate(189, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "F" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897292 : grdInUpdate(190, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897292 : grdInUpdate(190, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "G" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897291 : grdInUpdate(191, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897291 : grdInUpdate(191, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "H" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897290 : grdInUpdate(192, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897290 : grdInUpdate(192, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "I" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897289 : grdInUpdate(193, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897289 : grdInUpdate(193, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "L"
-                            grdInUpdate(229, COPTX_C_Obj.SWITCH_EncorderAnimation(val))
+                            grdInUpdate(229, switchLabels.SWITCH_EncorderAnimation(val))
                             ' Encoder branches set no eFS value. The knob position goes to roObj,
                             ' and the final Process still runs without a new eFS value from this
                             ' branch.
                             roObj.MCP_KNOB_Course_A(val)
 
                         Case "M"
-                            grdInUpdate(230, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(230, switchLabels.SWITCH_Enconder(val))
                             roObj.MCP_KNOB_Course_B(val)
                         Case "N"
-                            grdInUpdate(232, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(232, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70010
                                 Case "1" : eFS.Value = 4295037306
                             End Select
                         Case "O"
-                            grdInUpdate(233, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(233, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70039
                                 Case "1" : eFS.Value = 4295037335
                             End Select
                         Case "P"
-                            grdInUpdate(234, COPTX_C_Obj.SWITCH_OFF_ON(val))
+                            grdInUpdate(234, switchLabels.SWITCH_OFF_ON(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70012
                                 Case "1" : eFS.Value = 4295037308
                             End Select
 
                         Case "Q"
-                            grdInUpdate(235, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(235, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 ' The N Q, R and S push buttons send low words 70013, 70014 and
                                 ' 70015 with the upper word all ones, and only on position 0.
                                 Case "0" : eFS.Value = -4294897283
                             End Select
                         Case "R"
-                            grdInUpdate(236, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(236, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897282
                             End Select
 
                         Case "S"
-                            grdInUpdate(237, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(237, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897281
                             End Select
 
                         Case "T"
-                            grdInUpdate(238, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(238, switchLabels.SWITCH_Enconder(val))
                             ' The speed, heading, altitude and vertical speed knobs of the MCP all
                             ' go through roObj with the raw position; none of them sets eFS here.
                             roObj.MCP_Knob_Speed(val)
 
 
                         Case "U"
-                            grdInUpdate(239, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(239, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897277
                             End Select
                         Case "V"
-                            grdInUpdate(240, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(240, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897273
                             End Select
                         Case "W"
-                            grdInUpdate(241, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(241, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897278
                             End Select
 
                         Case "X"
-                            grdInUpdate(241, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(241, switchLabels.SWITCH_Enconder(val))
                             roObj.MCP_Knob_Heading(val)
 
                         Case "Y"
@@ -1556,7 +1556,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "Z"
-                            grdInUpdate(245, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(245, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897272
                             End Select
@@ -1566,34 +1566,34 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(245, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(245, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897268
                             End Select
                         Case "B"
-                            grdInUpdate(246, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(246, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897271
                             End Select
 
                         Case "C"
-                            grdInUpdate(247, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(247, switchLabels.SWITCH_Enconder(val))
                             roObj.MCP_Knob_ALtitude(val)
 
 
                         Case "D"
-                            grdInUpdate(248, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(248, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897270
                             End Select
 
                         Case "E"
-                            grdInUpdate(249, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(249, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897269
                             End Select
                         Case "F"
-                            grdInUpdate(250, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(250, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896779
                             End Select
@@ -1604,24 +1604,24 @@ Partial Public Class InContrall
                             roObj.MCP_Knob_VSpeed(val)
 
                         Case "H"
-                            grdInUpdate(252, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(252, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897262
                             End Select
 
                         Case "I"
-                            grdInUpdate(253, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(253, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897261
                             End Select
 
                         Case "J"
-                            grdInUpdate(254, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(254, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897260
                             End Select
                         Case "K"
-                            grdInUpdate(255, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(255, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897259
                             End Select
@@ -1635,7 +1635,7 @@ Partial Public Class InContrall
                             End Select
                         Case "M"
                             roObj.EFIS_CAP_Minimus(val, 411)
-                            grdInUpdate(196, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(196, switchLabels.SWITCH_Enconder(val))
                         Case "O"
                             Select Case val
                                 Case "0" : eFS.Value = 70044 : grdInUpdate(197, "RADIO")
@@ -1643,10 +1643,10 @@ Partial Public Class InContrall
                             End Select
                         Case "P"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897251 : grdInUpdate(198, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897251 : grdInUpdate(198, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "Q"
-                            grdInUpdate(199, COPTX_C_Obj.VOR_Selector_1(val))
+                            grdInUpdate(199, switchLabels.VOR_Selector_1(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70046
                                 Case "1" : eFS.Value = 4295037342
@@ -1654,7 +1654,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "R"
-                            grdInUpdate(200, COPTX_C_Obj.EFIS_MODE_Selector(val))
+                            grdInUpdate(200, switchLabels.EFIS_MODE_Selector(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70047
                                 Case "1" : eFS.Value = 4295037343
@@ -1663,7 +1663,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "S"
-                            grdInUpdate(201, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(201, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 ' This is the same two-write pattern in decimal:
                                 ' 2305843009213764000 is 2^61 + 70048 and 562949953491360 is 2^49
@@ -1673,7 +1673,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "T"
-                            grdInUpdate(202, COPTX_C_Obj.EFIS_RANGE_Selector(val))
+                            grdInUpdate(202, switchLabels.EFIS_RANGE_Selector(val))
                             Select Case val
                                 ' Position 7 is 7 × 4294967296 + 70049 = 30064841121.
                                 Case "0" : eFS.Value = 70049
@@ -1687,22 +1687,22 @@ Partial Public Class InContrall
                             End Select
                         Case "U"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897246 : grdInUpdate(203, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897246 : grdInUpdate(203, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "V"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897245 : grdInUpdate(204, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897245 : grdInUpdate(204, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "W"
 
                             Select Case val
-                                Case "0" : eFS.Value = -4294897244 : grdInUpdate(205, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897244 : grdInUpdate(205, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "X"
                             roObj.EFIS_CAP_Baro(val, 421)
-                            grdInUpdate(206, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(206, switchLabels.SWITCH_Enconder(val))
                         Case "Y"
 
                             Select Case val
@@ -1711,7 +1711,7 @@ Partial Public Class InContrall
                             End Select
                         Case "Z"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897241 : grdInUpdate(208, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897241 : grdInUpdate(208, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                     End Select
 
@@ -1720,7 +1720,7 @@ Partial Public Class InContrall
 
 
                         Case "A" 'Capt_EFIS_Control_Panel
-                            grdInUpdate(209, COPTX_C_Obj.VOR_Selector_2(val))
+                            grdInUpdate(209, switchLabels.VOR_Selector_2(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70056
                                 Case "1" : eFS.Value = 4295037352
@@ -1728,34 +1728,34 @@ Partial Public Class InContrall
                             End Select
                         Case "B"
                             Select Case val
-                                Case "0" : eFS.Value = -4294897239 : grdInUpdate(210, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897239 : grdInUpdate(210, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "C" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897238 : grdInUpdate(211, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897238 : grdInUpdate(211, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "D" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897237 : grdInUpdate(212, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897237 : grdInUpdate(212, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "E" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897236 : grdInUpdate(213, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897236 : grdInUpdate(213, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
 
                         Case "F" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897235 : grdInUpdate(214, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897235 : grdInUpdate(214, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "G" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897234 : grdInUpdate(215, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897234 : grdInUpdate(215, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                         Case "H" 'Capt_EFIS_Control_Panel
                             Select Case val
-                                Case "0" : eFS.Value = -4294897233 : grdInUpdate(216, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                                Case "0" : eFS.Value = -4294897233 : grdInUpdate(216, switchLabels.SWITCH_PUSH_BTN(val))
                             End Select
                     End Select
                 Case "Q"
@@ -1785,7 +1785,7 @@ Partial Public Class InContrall
 
 
                         Case "K"
-                            grdInUpdate(257, COPTX_C_Obj.LowerDU(val))
+                            grdInUpdate(257, switchLabels.LowerDU(val))
                             Select Case val
                                 ' Position 2 is 2 × 4294967296 + 69968 = 8590004560.
                                 Case "0" : eFS.Value = 69968
@@ -1795,7 +1795,7 @@ Partial Public Class InContrall
 
 
                         Case "L"
-                            grdInUpdate(258, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(258, switchLabels.MainPanelDUS(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69967
                                 Case "1" : eFS.Value = 4295037263
@@ -1806,7 +1806,7 @@ Partial Public Class InContrall
 
 
                         Case "M"
-                            grdInUpdate(259, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(259, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
 
                                 Case "0" : eFS.Value = -4294897325
@@ -1814,19 +1814,19 @@ Partial Public Class InContrall
                             End Select
 
                         Case "N"
-                            grdInUpdate(260, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(260, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897324
                             End Select
 
                         Case "O"
-                            grdInUpdate(261, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(261, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897323
                             End Select
 
                         Case "P"
-                            grdInUpdate(262, COPTX_C_Obj.FMC_Tester(val))
+                            grdInUpdate(262, switchLabels.FMC_Tester(val))
                             Select Case val
                                 Case "0" : eFS.Value = 69974
                                 Case "1" : eFS.Value = 4295037270
@@ -1834,7 +1834,7 @@ Partial Public Class InContrall
 
                             End Select
                         Case "Q"
-                            grdInUpdate(263, COPTX_C_Obj.N1Set(val))
+                            grdInUpdate(263, switchLabels.N1Set(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70098
                                 Case "1" : eFS.Value = 4295037394
@@ -1843,7 +1843,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "R"
-                            grdInUpdate(264, COPTX_C_Obj.SPD_REF(val))
+                            grdInUpdate(264, switchLabels.SPD_REF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70096
                                 Case "1" : eFS.Value = 4295037392
@@ -1855,7 +1855,7 @@ Partial Public Class InContrall
                                 Case "7" : eFS.Value = 30064841168
                             End Select
                         Case "S"
-                            grdInUpdate(265, COPTX_C_Obj.Fuel_Flow(val))
+                            grdInUpdate(265, switchLabels.Fuel_Flow(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70100
                                 Case "1" : eFS.Value = 4295037396
@@ -1863,23 +1863,23 @@ Partial Public Class InContrall
                             End Select
 
                         Case "T"
-                            grdInUpdate(266, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(266, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897201
                             End Select
                         Case "U"
-                            grdInUpdate(267, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(267, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897202
                             End Select
 
                         Case "V"
-                            grdInUpdate(268, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(268, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294893043
                             End Select
                         Case "W"
-                            grdInUpdate(269, COPTX_C_Obj.AUTO_BreakSelector(val))
+                            grdInUpdate(269, switchLabels.AUTO_BreakSelector(val))
                             Select Case val
                                 ' Position 5 is 5 × 4294967296 + 70092 = 21474906572.
                                 Case "0" : eFS.Value = 70092
@@ -1890,18 +1890,18 @@ Partial Public Class InContrall
                                 Case "5" : eFS.Value = 21474906572
                             End Select
                         Case "X"
-                            grdInUpdate(270, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(270, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897219
                             End Select
                         Case "Y"
-                            grdInUpdate(271, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(271, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897220
                             End Select
 
                         Case "Z"
-                            grdInUpdate(272, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(272, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294897221
                             End Select
@@ -1912,7 +1912,7 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(273, COPTX_C_Obj.FMC_Tester(val))
+                            grdInUpdate(273, switchLabels.FMC_Tester(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70068
                                 Case "1" : eFS.Value = 4295037364
@@ -1920,7 +1920,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "B"
-                            grdInUpdate(274, COPTX_C_Obj.LowerDU(val))
+                            grdInUpdate(274, switchLabels.LowerDU(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70073
                                 Case "1" : eFS.Value = 4295037369
@@ -1929,7 +1929,7 @@ Partial Public Class InContrall
 
 
                         Case "C"
-                            grdInUpdate(275, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(275, switchLabels.MainPanelDUS(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70072
                                 Case "1" : eFS.Value = 4295037368
@@ -1985,7 +1985,7 @@ Partial Public Class InContrall
                             End Select
                         Case "E"
 
-                            grdInUpdate(277, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(277, switchLabels.MainPanelDUS(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70074
                                 Case "1" : eFS.Value = 4295037370
@@ -1993,7 +1993,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "F"
-                            grdInUpdate(278, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(278, switchLabels.MainPanelDUS(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 70133
@@ -2002,13 +2002,13 @@ Partial Public Class InContrall
 
                         Case "G"
 
-                            grdInUpdate(279, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(279, switchLabels.MainPanelDUS(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70135
                                 Case "1" : eFS.Value = 4295037431
                             End Select
                         Case "H"
-                            grdInUpdate(279, COPTX_C_Obj.MainPanelDUS(val))
+                            grdInUpdate(279, switchLabels.MainPanelDUS(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70137
                                 Case "1" : eFS.Value = 4295037433
@@ -2046,11 +2046,11 @@ Partial Public Class InContrall
                         Case "E"
                         Case "F"
 
-                            grdInUpdate(284, COPTX_C_Obj.SWITCH_EncorderAnimation(val))
+                            grdInUpdate(284, switchLabels.SWITCH_EncorderAnimation(val))
                             roObj.PED_RUD_Trim(val)
 
                         Case "G"
-                            grdInUpdate(285, COPTX_C_Obj.SWITCH_EncorderAnimation(val))
+                            grdInUpdate(285, switchLabels.SWITCH_EncorderAnimation(val))
 
                             Select Case val
                                 ' Both positions keep low word 70311 and differ only in the high
@@ -2078,7 +2078,7 @@ Partial Public Class InContrall
                                 Case "1" : eFS.Value = 4295037617
                             End Select
                         Case "N"
-                            grdInUpdate(292, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(292, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 ' Both positions send a command with the upper word all ones: low
                                 ' word 70316 for position 0 and 70319 for position 1.
@@ -2086,7 +2086,7 @@ Partial Public Class InContrall
                                 Case "1" : eFS.Value = -4294896977
                             End Select
                         Case "O"
-                            grdInUpdate(293, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(293, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896982
                                 Case "1" : eFS.Value = -4294896979
@@ -2109,13 +2109,13 @@ Partial Public Class InContrall
                                 Case "8" : eFS.Value = -4294890515
                             End Select
                         Case "Q"
-                            grdInUpdate(295, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(295, switchLabels.SWITCH_ON_OFF(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70325
                                 Case "1" : eFS.Value = 4295037621
                             End Select
                         Case "R"
-                            grdInUpdate(296, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(296, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70345
                                 Case "1" : eFS.Value = 4295037641
@@ -2164,7 +2164,7 @@ Partial Public Class InContrall
                         Case "X"
                         Case "Y"
                         Case "Z"
-                            grdInUpdate(308, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(308, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896943
                             End Select
@@ -2175,74 +2175,74 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(309, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(309, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896761
                             End Select
 
 
                         Case "B"
-                            grdInUpdate(310, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(310, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896939
                             End Select
                         Case "C"
-                            grdInUpdate(311, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(311, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896760
                             End Select
                         Case "D"
-                            grdInUpdate(312, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(312, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896758
                             End Select
                         Case "E"
-                            grdInUpdate(313, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(313, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896756
                             End Select
                         Case "F"
-                            grdInUpdate(314, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(314, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896754
                             End Select
                         Case "G"
-                            grdInUpdate(315, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(315, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896752
                             End Select
                         Case "H"
-                            grdInUpdate(316, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(316, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896750
                             End Select
                         Case "I"
                             ' The radio knob branches pass val straight to roObj and set no eFS
                             ' value; the grid shows val through SWITCH_Enconder.
-                            grdInUpdate(317, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(317, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_COM_HFKnob(val)
                         Case "J"
-                            grdInUpdate(318, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(318, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_COM_VHF_AKnob(val)
                         Case "K"
-                            grdInUpdate(319, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(319, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_COM_VHF_BKnob(val)
 
                         Case "L"
-                            grdInUpdate(322, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(322, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896933
                             End Select
                         Case "M"
-                            grdInUpdate(323, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(323, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896935
                             End Select
                         Case "N"
-                            grdInUpdate(324, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(324, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_COM_NAV_AKnob(val)
                         Case "O"
-                            grdInUpdate(325, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(325, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_COM_NAV_BKnob(val)
 
                         Case "P" 'Capt_MIC_Select
@@ -2266,40 +2266,40 @@ Partial Public Class InContrall
 
 
                         Case "Q"
-                            grdInUpdate(327, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(327, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70371
                                 Case "1" : eFS.Value = 4295037667
                             End Select
 
                         Case "R"
-                            grdInUpdate(328, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(328, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70372
                                 Case "1" : eFS.Value = 4295037668
                             End Select
                         Case "S"
-                            grdInUpdate(329, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(329, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70373
                                 Case "1" : eFS.Value = 4295037669
                             End Select
 
                         Case "T"
-                            grdInUpdate(330, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(330, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70374
                                 Case "1" : eFS.Value = 4295037670
                             End Select
 
                         Case "U"
-                            grdInUpdate(331, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(331, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70512
                                 Case "1" : eFS.Value = 4295037808
                             End Select
                         Case "V"
-                            grdInUpdate(332, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(332, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70375
                                 Case "1" : eFS.Value = 4295037671
@@ -2307,25 +2307,25 @@ Partial Public Class InContrall
 
 
                         Case "W"
-                            grdInUpdate(333, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(333, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70376
                                 Case "1" : eFS.Value = 4295037672
                             End Select
                         Case "X"
-                            grdInUpdate(334, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(334, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70377
                                 Case "1" : eFS.Value = 4295037673
                             End Select
                         Case "Y"
-                            grdInUpdate(335, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(335, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70378
                                 Case "1" : eFS.Value = 4295037674
                             End Select
                         Case "Z"
-                            grdInUpdate(336, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(336, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70379
                                 Case "1" : eFS.Value = 4295037675
@@ -2338,26 +2338,26 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(337, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(337, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70380
                                 Case "1" : eFS.Value = 4295037676
                             End Select
 
                         Case "B"
-                            grdInUpdate(338, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(338, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70381
                                 Case "1" : eFS.Value = 4295037677
                             End Select
                         Case "C"
-                            grdInUpdate(339, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(339, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70382
                                 Case "1" : eFS.Value = 4295037678
                             End Select
                         Case "D"
-                            grdInUpdate(340, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(340, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70383
                                 Case "1" : eFS.Value = 4295037679
@@ -2392,7 +2392,7 @@ Partial Public Class InContrall
                             End Select
 
                         Case "I" ' VHE_R_M
-                            grdInUpdate(347, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(347, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896837
                             End Select
@@ -2403,79 +2403,79 @@ Partial Public Class InContrall
                                 Case "1" : eFS.Value = 4295037746
                             End Select
                         Case "K"
-                            grdInUpdate(349, COPTX_C_Obj.SWITCH_ON_OFF(val))
+                            grdInUpdate(349, switchLabels.SWITCH_ON_OFF(val))
 
                             Select Case val
                                 Case "0" : eFS.Value = 70452
                                 Case "1" : eFS.Value = 4295037748
                             End Select
                         Case "L"
-                            grdInUpdate(350, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(350, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_ADF_Knob_A(val)
                         Case "M"
-                            grdInUpdate(351, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(351, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_CPT_ADF_Knob_B(val)
                         Case "N"
-                            grdInUpdate(354, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(354, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896827
                             End Select
 
                         Case "O"
-                            grdInUpdate(355, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(355, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896740
                             End Select
                         Case "P"
-                            grdInUpdate(356, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(356, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896823
                             End Select
                         Case "Q"
-                            grdInUpdate(357, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(357, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896739
                             End Select
                         Case "R"
-                            grdInUpdate(358, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(358, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896737
                             End Select
                         Case "S"
-                            grdInUpdate(359, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(359, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896735
                             End Select
                         Case "T"
-                            grdInUpdate(360, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(360, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896733
                             End Select
                         Case "U"
-                            grdInUpdate(361, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(361, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896731
                             End Select
                         Case "V"
-                            grdInUpdate(362, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(362, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896729
                             End Select
                         Case "W"
-                            grdInUpdate(363, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(363, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_HF_Knob(val)
 
                         Case "X"
 
-                            grdInUpdate(364, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(364, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_VHF_Knob_A(val)
 
                         Case "Y"
-                            grdInUpdate(365, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(365, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_VHF_Knob_B(val)
 
                         Case "Z"
-                            grdInUpdate(368, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(368, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896817
                             End Select
@@ -2486,16 +2486,16 @@ Partial Public Class InContrall
 
                     Select Case sKey
                         Case "A"
-                            grdInUpdate(369, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(369, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896819
                             End Select
                         Case "B"
-                            grdInUpdate(370, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(370, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_NAV_Knob_A(val)
 
                         Case "C"
-                            grdInUpdate(371, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(371, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_NAV_Knob_B(val)
 
                         Case "D" 'FO_MIC_Select
@@ -2520,89 +2520,89 @@ Partial Public Class InContrall
                             End Select
 
                         Case "E"
-                            grdInUpdate(373, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(373, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70487
                                 Case "1" : eFS.Value = 4295037783
                             End Select
                         Case "F"
-                            grdInUpdate(374, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(374, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70488
                                 Case "1" : eFS.Value = 4295037784
                             End Select
 
                         Case "G"
-                            grdInUpdate(375, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(375, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70489
                                 Case "1" : eFS.Value = 4295037785
                             End Select
 
                         Case "H"
-                            grdInUpdate(376, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(376, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70490
                                 Case "1" : eFS.Value = 4295037786
                             End Select
 
                         Case "I"
-                            grdInUpdate(377, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(377, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70516
                                 Case "1" : eFS.Value = 4295037812
                             End Select
                         Case "J"
-                            grdInUpdate(378, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(378, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70491
                                 Case "1" : eFS.Value = 4295037787
                             End Select
                         Case "K"
-                            grdInUpdate(379, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(379, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70492
                                 Case "1" : eFS.Value = 4295037788
                             End Select
                         Case "L"
-                            grdInUpdate(380, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(380, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70493
                                 Case "1" : eFS.Value = 4295037789
                             End Select
                         Case "M"
-                            grdInUpdate(381, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(381, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70494
                                 Case "1" : eFS.Value = 4295037790
                             End Select
                         Case "N"
-                            grdInUpdate(382, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(382, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70495
                                 Case "1" : eFS.Value = 4295037791
                             End Select
                         Case "O"
-                            grdInUpdate(383, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(383, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70496
                                 Case "1" : eFS.Value = 4295037792
                             End Select
                         Case "P"
-                            grdInUpdate(384, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(384, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70497
                                 Case "1" : eFS.Value = 4295037793
                             End Select
 
                         Case "Q"
-                            grdInUpdate(385, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(385, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70498
                                 Case "1" : eFS.Value = 4295037794
                             End Select
                         Case "R"
-                            grdInUpdate(386, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(386, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70499
                                 Case "1" : eFS.Value = 4295037795
@@ -2638,14 +2638,14 @@ Partial Public Class InContrall
                             End Select
 
                         Case "W"
-                            grdInUpdate(393, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(393, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896718
                             End Select
 
 
                         Case "X"
-                            grdInUpdate(394, COPTX_C_Obj.SWITCH_PUSH_BTN(0))
+                            grdInUpdate(394, switchLabels.SWITCH_PUSH_BTN(0))
                             Select Case val
                                 ' The low 32 bits step by 2 per position: position 0 uses 70586
                                 ' (2^61 + 70586, then 2^49 + 70586), position 1 uses 70588, and so
@@ -2662,11 +2662,11 @@ Partial Public Class InContrall
                             End Select
 
                         Case "Y"
-                            grdInUpdate(395, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(395, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_BKP_HF_Knob(val)
 
                         Case "Z"
-                            grdInUpdate(396, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(396, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_BKP_COM_Knob_A(val)
 
                     End Select
@@ -2674,131 +2674,131 @@ Partial Public Class InContrall
                 Case "X"
                     Select Case sKey
                         Case "A"
-                            grdInUpdate(397, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(397, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_FO_BKP_COM_Knob_B(val)
                         Case "B"
-                            grdInUpdate(400, COPTX_C_Obj.Cargo_FWD_AFT(val))
+                            grdInUpdate(400, switchLabels.Cargo_FWD_AFT(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70392
                                 Case "1" : eFS.Value = 4295037688
                                 Case "2" : eFS.Value = 8590004984
                             End Select
                         Case "C"
-                            grdInUpdate(401, COPTX_C_Obj.Cargo_FWD_AFT(val))
+                            grdInUpdate(401, switchLabels.Cargo_FWD_AFT(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70393
                                 Case "1" : eFS.Value = 4295037689
                                 Case "2" : eFS.Value = 8590004985
                             End Select
                         Case "D"
-                            grdInUpdate(402, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(402, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70401
                                 Case "1" : eFS.Value = 4295037697
                             End Select
                         Case "E"
-                            grdInUpdate(403, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(403, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70396
                                 Case "1" : eFS.Value = 4295037692
                             End Select
                         Case "F"
-                            grdInUpdate(404, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(404, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70398
                                 Case "1" : eFS.Value = 4295037694
                             End Select
                         Case "G"
-                            grdInUpdate(405, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(405, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70400
                                 Case "1" : eFS.Value = 4295037696
                             End Select
 
                         Case "H"
-                            grdInUpdate(408, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(408, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70422
                                 Case "1" : eFS.Value = 4295037718
                             End Select
                         Case "I"
-                            grdInUpdate(408, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(408, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70422
                                 Case "1" : eFS.Value = 4295037718
                             End Select
                         Case "J"
-                            grdInUpdate(409, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(409, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70423
                                 Case "1" : eFS.Value = 4295037719
                             End Select
                         Case "K"
-                            grdInUpdate(410, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(410, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70548
                                 Case "1" : eFS.Value = 4295037844
                             End Select
                         Case "L"
-                            grdInUpdate(411, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(411, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70424
                                 Case "1" : eFS.Value = 4295037720
                             End Select
                         Case "M"
-                            grdInUpdate(412, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(412, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70425
                                 Case "1" : eFS.Value = 4295037721
                             End Select
                         Case "N"
-                            grdInUpdate(413, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(413, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70549
                                 Case "1" : eFS.Value = 4295037845
                             End Select
                         Case "O"
-                            grdInUpdate(414, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(414, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70550
                                 Case "1" : eFS.Value = 4295037846
                             End Select
                         Case "P"
-                            grdInUpdate(415, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(415, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70551
                                 Case "1" : eFS.Value = 4295037847
                             End Select
 
                         Case "Q"
-                            grdInUpdate(416, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(416, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70428
                                 Case "1" : eFS.Value = 4295037724
                             End Select
                         Case "R"
-                            grdInUpdate(417, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(417, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70552
                                 Case "1" : eFS.Value = 4295037848
                             End Select
 
                         Case "S"
-                            grdInUpdate(418, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(418, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70429
                                 Case "1" : eFS.Value = 4295037725
                             End Select
 
                         Case "T"
-                            grdInUpdate(419, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(419, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70553
                                 Case "1" : eFS.Value = 4295037849
                             End Select
 
                         Case "U"
-                            grdInUpdate(420, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(420, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70426
                             End Select
@@ -2807,13 +2807,13 @@ Partial Public Class InContrall
                         Case "X"
                         Case "Y"
                             ' Position 1 is 4294967296 + 70430 = 4295037726.
-                            grdInUpdate(426, COPTX_C_Obj.Radar_1and2(val))
+                            grdInUpdate(426, switchLabels.Radar_1and2(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70430
                                 Case "1" : eFS.Value = 4295037726
                             End Select
                         Case "Z"
-                            grdInUpdate(427, COPTX_C_Obj.Radar_1and2(val))
+                            grdInUpdate(427, switchLabels.Radar_1and2(val))
                             Select Case val
                                 Case "0" : eFS.Value = 70435
                                 Case "1" : eFS.Value = 4295037731
@@ -2825,12 +2825,12 @@ Partial Public Class InContrall
                     Select Case sKey
 
                         Case "A"
-                            grdInUpdate(428, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(428, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896858
                             End Select
                         Case "B"
-                            grdInUpdate(429, COPTX_C_Obj.Radar_TCAS_Sel(val))
+                            grdInUpdate(429, switchLabels.Radar_TCAS_Sel(val))
                             Select Case val
                                 ' Position 4 is 4 × 4294967296 + 70432 = 17179939616.
                                 Case "0" : eFS.Value = 70432
@@ -2840,24 +2840,24 @@ Partial Public Class InContrall
                                 Case "4" : eFS.Value = 17179939616
                             End Select
                         Case "C"
-                            grdInUpdate(430, COPTX_C_Obj.SWITCH_PUSH_BTN(val))
+                            grdInUpdate(430, switchLabels.SWITCH_PUSH_BTN(val))
                             Select Case val
                                 Case "0" : eFS.Value = -4294896863
                             End Select
 
                         Case "D"
-                            grdInUpdate(431, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(431, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_RDR_SQRK_KNOB_A(val)
 
                         Case "E"
-                            grdInUpdate(432, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(432, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_RDR_SQRK_KNOB_B(val)
 
                         Case "F"
-                            grdInUpdate(433, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(433, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_RDR_SQRK_KNOB_C(val)
                         Case "G"
-                            grdInUpdate(434, COPTX_C_Obj.SWITCH_Enconder(val))
+                            grdInUpdate(434, switchLabels.SWITCH_Enconder(val))
                             roObj.PED_RDR_SQRK_KNOB_D(val)
 
 

@@ -41,7 +41,7 @@ Partial Public Class InContrall
     Private CTRL_STAB_TRIM() As String = {"NORM", "OVRD"}
     Private FDK_DOOR() As String = {"UNLOCKED", "AUTO", "DENY"}
 
-    Private COPTX_C_Obj As New CPTX_C_O.Class1
+    Private switchLabels As New CPTX_C_O.SwitchLabels
     Dim srlMonitorClassObject As Monitor
     ''' <summary>
     ''' Empty until resized, so indexing them before that throws.

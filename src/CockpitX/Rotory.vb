@@ -16,7 +16,7 @@ Public Class Rotory
     ''' value replaces it.
     ''' </summary>
     Private eFS As New Offset(Of Long)("Rotory", &H3110)
-    Dim COPTX_CR_Obj As New CPTX_C_O.Class1
+    Dim switchLabels As New CPTX_C_O.SwitchLabels
     Dim MyMainClassObj As MainClass
     Dim course As Integer
 

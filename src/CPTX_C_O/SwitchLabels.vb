@@ -4,7 +4,7 @@ Namespace CPTX_C_O
 ''' the text to column 3 of the control's row. In three-position switches index 1 is the centre
 ''' detent; encoders send 0 for a step down and 1 for a step up.
 ''' </summary>
-Public Class Class1
+Public Class SwitchLabels
     Public IRS_WLAN() As String = {"[ LEFT ]", "[ CENTER ]", "[ RIGHT ]"}
     Public IRS_DISPLAY_SEL() As String = {"[ TEST ]", "[ TK/GS ]", "[ PPOS ]", "[ WIND ]", "[ HDG/HTS ]"}
     Public IRS_SYS_DISPLAY_SEL() As String = {"[ LEFT ]", "[ RIGHT ]"}
