@@ -19,7 +19,7 @@ Partial Public Class Annunciator
     ''' is chosen. The tables differ only from index 1 upward, and two-entry tables accept only 0
     ''' and 1.
     ''' </summary>
-    Dim annunColorWhhite() As Color = {Color.White, Color.LightGoldenrodYellow}
+    Dim annunColorWhite() As Color = {Color.White, Color.LightGoldenrodYellow}
     Dim annunColorOrange() As Color = {Color.White, Color.Orange}
     Dim annunColorGreen() As Color = {Color.White, Color.GreenYellow}
     ''' <summary>
@@ -28,7 +28,7 @@ Partial Public Class Annunciator
     ''' IndexOutOfRangeException.
     ''' </summary>
     Dim annunColorBlue() As Color = {Color.White, Color.SkyBlue, Color.Blue}
-    Dim annunColorRead() As Color = {Color.White, Color.Red}
+    Dim annunColorRed() As Color = {Color.White, Color.Red}
     Dim annunColorYellow() As Color = {Color.White, Color.Yellow}
     ''' <summary>
     ''' Index 1 is Red and index 2 is Yellow. The position in the array, not the order of words in
@@ -280,11 +280,7 @@ Partial Public Class Annunciator
     Dim MAIN_annunGEAR_locked_3 As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H6575), _MAIN_annunGEAR_locked_3 As Integer = 25
 
     Dim HGS_annun_AIII As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H657C), _HGS_annun_AIII As Integer = 25
-    ''' <summary>
-    ''' The companion Integer for this light is named _PHGS_annun_NO_AIII, not _HGS_annun_NO_AIII.
-    ''' Matching an offset to its companion by name therefore does not work for this light.
-    ''' </summary>
-    Dim HGS_annun_NO_AIII As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H657D), _PHGS_annun_NO_AIII As Integer = 25
+    Dim HGS_annun_NO_AIII As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H657D), _HGS_annun_NO_AIII As Integer = 25
     Dim HGS_annun_FLARE As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H657E), _HGS_annun_FLARE As Integer = 25
     Dim HGS_annun_RO As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H657F), _HGS_annun_RO As Integer = 25
     Dim HGS_annun_RO_CTN As Offset(Of Byte) = New Offset(Of Byte)("Annun", &H6580), _HGS_annun_RO_CTN As Integer = 25

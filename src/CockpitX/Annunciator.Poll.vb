@@ -45,7 +45,7 @@ Partial Public Class Annunciator
             If _IRS_annunALIGN_L <> IRS_annunALIGN_L.Value Then
                 _IRS_annunALIGN_L = IRS_annunALIGN_L.Value
                 row4.val = _IRS_annunALIGN_L
-                gridUpdateAnnunCiator(4, _IRS_annunALIGN_L, annunColorWhhite(_IRS_annunALIGN_L))
+                gridUpdateAnnunCiator(4, _IRS_annunALIGN_L, annunColorWhite(_IRS_annunALIGN_L))
                 If row4.enable Then srlObject.setSrial(row4.port, "AD" & _IRS_annunALIGN_L.ToString(), 5, 1)
             End If
 
@@ -54,7 +54,7 @@ Partial Public Class Annunciator
             If _IRS_annunALIGN_R <> IRS_annunALIGN_R.Value Then
                 _IRS_annunALIGN_R = IRS_annunALIGN_R.Value
                 row5.val = _IRS_annunALIGN_R
-                gridUpdateAnnunCiator(5, _IRS_annunALIGN_R, annunColorWhhite(_IRS_annunALIGN_R))
+                gridUpdateAnnunCiator(5, _IRS_annunALIGN_R, annunColorWhite(_IRS_annunALIGN_R))
                 If row5.enable Then srlObject.setSrial(row5.port, "AE" & _IRS_annunALIGN_R.ToString(), 5, 1)
             End If
 
@@ -940,11 +940,11 @@ Partial Public Class Annunciator
                 If row163.enable Then srlObject.setSrial(row163.port, "GF" & _AIR_annunMANUAL.ToString(), 3, 1)
             End If
 
-            ' Fire warnings use annunColorRead; the first one sends upper-case "KR" with 3.
+            ' Fire warnings use annunColorRed; the first one sends upper-case "KR" with 3.
             If _WARN_annunFIRE_WARN_1 <> WARN_annunFIRE_WARN_1.Value Then
                 _WARN_annunFIRE_WARN_1 = WARN_annunFIRE_WARN_1.Value
                 row167.val = _WARN_annunFIRE_WARN_1
-                gridUpdateAnnunCiator(167, _WARN_annunFIRE_WARN_1, annunColorRead(_WARN_annunFIRE_WARN_1))
+                gridUpdateAnnunCiator(167, _WARN_annunFIRE_WARN_1, annunColorRed(_WARN_annunFIRE_WARN_1))
                 If row167.enable Then srlObject.setSrial(row167.port, "KR" & _WARN_annunFIRE_WARN_1.ToString(), 3, 1)
             End If
 
@@ -1004,7 +1004,7 @@ Partial Public Class Annunciator
             If _WARN_annunFIRE_WARN_2 <> WARN_annunFIRE_WARN_2.Value Then
                 _WARN_annunFIRE_WARN_2 = WARN_annunFIRE_WARN_2.Value
                 row177.val = _WARN_annunFIRE_WARN_2
-                gridUpdateAnnunCiator(177, _WARN_annunFIRE_WARN_2, annunColorRead(_WARN_annunFIRE_WARN_2))
+                gridUpdateAnnunCiator(177, _WARN_annunFIRE_WARN_2, annunColorRed(_WARN_annunFIRE_WARN_2))
                 ' Message codes are case-sensitive. "Kr" here and "KR" for the first fire warning
                 ' are different lights, and so are "Ba"/"Bb" and any upper-case pair. Keep the
                 ' exact case when copying or editing a block.
@@ -1179,19 +1179,19 @@ Partial Public Class Annunciator
                 If row206.enable Then srlObject.setSrial(row206.port, "PK" & _MAIN_annunBELOW_GS_1.ToString(), 3, 1)
             End If
 
-            ' The first autopilot and autothrottle disconnect lights use annunColorRead. The first
+            ' The first autopilot and autothrottle disconnect lights use annunColorRed. The first
             ' FMC light uses the yellow helper.
             If _MAIN_annunAP_1 <> MAIN_annunAP_1.Value Then
                 _MAIN_annunAP_1 = MAIN_annunAP_1.Value
                 row207.val = _MAIN_annunAP_1
-                gridUpdateAnnunCiator(207, _MAIN_annunAP_1, annunColorRead(_MAIN_annunAP_1))
+                gridUpdateAnnunCiator(207, _MAIN_annunAP_1, annunColorRed(_MAIN_annunAP_1))
                 If row207.enable Then srlObject.setSrial(row207.port, "PL" & _MAIN_annunAP_1.ToString(), 3, 1)
             End If
 
             If _MAIN_annunAT_1 <> MAIN_annunAT_1.Value Then
                 _MAIN_annunAT_1 = MAIN_annunAT_1.Value
                 row208.val = _MAIN_annunAT_1
-                gridUpdateAnnunCiator(208, _MAIN_annunAT_1, annunColorRead(_MAIN_annunAT_1))
+                gridUpdateAnnunCiator(208, _MAIN_annunAT_1, annunColorRed(_MAIN_annunAT_1))
                 If row208.enable Then srlObject.setSrial(row208.port, "PM" & _MAIN_annunAT_1.ToString(), 3, 1)
             End If
 
@@ -1254,13 +1254,13 @@ Partial Public Class Annunciator
                 If row216.enable Then srlObject.setSrial(row216.port, "PU" & _MAIN_annunLE_FLAPS_EXT.ToString(), 3, 1)
             End If
 
-            ' Each gear position has a transit light drawn with annunColorRead and a locked light
+            ' Each gear position has a transit light drawn with annunColorRed and a locked light
             ' drawn green. The third gear's codes QA and QB sit between the codes of gears 1 and 2
             ' (PW, PX, PY, PZ), because each light keeps its own code regardless of block order.
             If _MAIN_annunGEAR_transit_1 <> MAIN_annunGEAR_transit_1.Value Then
                 _MAIN_annunGEAR_transit_1 = MAIN_annunGEAR_transit_1.Value
                 row217.val = _MAIN_annunGEAR_transit_1
-                gridUpdateAnnunCiator(217, _MAIN_annunGEAR_transit_1, annunColorRead(_MAIN_annunGEAR_transit_1))
+                gridUpdateAnnunCiator(217, _MAIN_annunGEAR_transit_1, annunColorRed(_MAIN_annunGEAR_transit_1))
                 If row217.enable Then srlObject.setSrial(row217.port, "PW" & _MAIN_annunGEAR_transit_1.ToString(), 3, 1)
             End If
 
@@ -1274,7 +1274,7 @@ Partial Public Class Annunciator
             If _MAIN_annunGEAR_transit_3 <> MAIN_annunGEAR_transit_3.Value Then
                 _MAIN_annunGEAR_transit_3 = MAIN_annunGEAR_transit_3.Value
                 row219.val = _MAIN_annunGEAR_transit_3
-                gridUpdateAnnunCiator(219, _MAIN_annunGEAR_transit_3, annunColorRead(_MAIN_annunGEAR_transit_3))
+                gridUpdateAnnunCiator(219, _MAIN_annunGEAR_transit_3, annunColorRed(_MAIN_annunGEAR_transit_3))
                 If row219.enable Then srlObject.setSrial(row219.port, "QA" & _MAIN_annunGEAR_transit_3.ToString(), 3, 1)
             End If
 
@@ -1288,7 +1288,7 @@ Partial Public Class Annunciator
             If _MAIN_annunGEAR_transit_2 <> MAIN_annunGEAR_transit_2.Value Then
                 _MAIN_annunGEAR_transit_2 = MAIN_annunGEAR_transit_2.Value
                 row221.val = _MAIN_annunGEAR_transit_2
-                gridUpdateAnnunCiator(221, _MAIN_annunGEAR_transit_2, annunColorRead(_MAIN_annunGEAR_transit_2))
+                gridUpdateAnnunCiator(221, _MAIN_annunGEAR_transit_2, annunColorRed(_MAIN_annunGEAR_transit_2))
                 If row221.enable Then srlObject.setSrial(row221.port, "PY" & _MAIN_annunGEAR_transit_2.ToString(), 3, 1)
             End If
 
@@ -1334,15 +1334,15 @@ Partial Public Class Annunciator
                 If row227.enable Then srlObject.setSrial(row227.port, "QH" & _MAIN_annunBELOW_GS_2.ToString(), 3, 1)
             End If
 
-            ' The parking brake light uses annunColorRead and sends "SB" with 3.
+            ' The parking brake light uses annunColorRed and sends "SB" with 3.
             If _PED_annunParkingBrake <> PED_annunParkingBrake.Value Then
                 _PED_annunParkingBrake = PED_annunParkingBrake.Value
                 row232.val = _PED_annunParkingBrake
-                gridUpdateAnnunCiator(232, _PED_annunParkingBrake, annunColorRead(_PED_annunParkingBrake))
+                gridUpdateAnnunCiator(232, _PED_annunParkingBrake, annunColorRed(_PED_annunParkingBrake))
                 If row232.enable Then srlObject.setSrial(row232.port, "SB" & _PED_annunParkingBrake.ToString(), 3, 1)
             End If
 
-            ' The fire panel covers engine overheat 1 and 2 (orange), wheel well (annunColorRead),
+            ' The fire panel covers engine overheat 1 and 2 (orange), wheel well (annunColorRed),
             ' fault, APU detector inop and three bottle-discharge lights (orange). Codes run SC to
             ' SJ, all with 3.
             If _FIRE_annunENG_OVERHEAT_1 <> FIRE_annunENG_OVERHEAT_1.Value Then
@@ -1362,7 +1362,7 @@ Partial Public Class Annunciator
             If _FIRE_annunWHEEL_WELL <> FIRE_annunWHEEL_WELL.Value Then
                 _FIRE_annunWHEEL_WELL = FIRE_annunWHEEL_WELL.Value
                 row237.val = _FIRE_annunWHEEL_WELL
-                gridUpdateAnnunCiator(237, _FIRE_annunWHEEL_WELL, annunColorRead(_FIRE_annunWHEEL_WELL))
+                gridUpdateAnnunCiator(237, _FIRE_annunWHEEL_WELL, annunColorRed(_FIRE_annunWHEEL_WELL))
                 If row237.enable Then srlObject.setSrial(row237.port, "SE" & _FIRE_annunWHEEL_WELL.ToString(), 3, 1)
             End If
 
@@ -1401,70 +1401,70 @@ Partial Public Class Annunciator
                 If row242.enable Then srlObject.setSrial(row242.port, "SJ" & _FIRE_annunBOTTLE_DISCHARGE_2.ToString(), 3, 1)
             End If
 
-            ' The three fire handle illumination lights use annunColorRead with codes SK, SL and
+            ' The three fire handle illumination lights use annunColorRed with codes SK, SL and
             ' SM on rows 246 to 248.
             If _FIRE_HandleIlluminated_1 <> FIRE_HandleIlluminated_1.Value Then
                 _FIRE_HandleIlluminated_1 = FIRE_HandleIlluminated_1.Value
                 row246.val = _FIRE_HandleIlluminated_1
-                gridUpdateAnnunCiator(246, _FIRE_HandleIlluminated_1, annunColorRead(_FIRE_HandleIlluminated_1))
+                gridUpdateAnnunCiator(246, _FIRE_HandleIlluminated_1, annunColorRed(_FIRE_HandleIlluminated_1))
                 If row246.enable Then srlObject.setSrial(row246.port, "SK" & _FIRE_HandleIlluminated_1.ToString(), 3, 1)
             End If
 
             If _FIRE_HandleIlluminated_2 <> FIRE_HandleIlluminated_2.Value Then
                 _FIRE_HandleIlluminated_2 = FIRE_HandleIlluminated_2.Value
                 row247.val = _FIRE_HandleIlluminated_2
-                gridUpdateAnnunCiator(247, _FIRE_HandleIlluminated_2, annunColorRead(_FIRE_HandleIlluminated_2))
+                gridUpdateAnnunCiator(247, _FIRE_HandleIlluminated_2, annunColorRed(_FIRE_HandleIlluminated_2))
                 If row247.enable Then srlObject.setSrial(row247.port, "SL" & _FIRE_HandleIlluminated_2.ToString(), 3, 1)
             End If
 
             If _FIRE_HandleIlluminated_3 <> FIRE_HandleIlluminated_3.Value Then
                 _FIRE_HandleIlluminated_3 = FIRE_HandleIlluminated_3.Value
                 row248.val = _FIRE_HandleIlluminated_3
-                gridUpdateAnnunCiator(248, _FIRE_HandleIlluminated_3, annunColorRead(_FIRE_HandleIlluminated_3))
+                gridUpdateAnnunCiator(248, _FIRE_HandleIlluminated_3, annunColorRed(_FIRE_HandleIlluminated_3))
                 If row248.enable Then srlObject.setSrial(row248.port, "SM" & _FIRE_HandleIlluminated_3.ToString(), 3, 1)
             End If
 
-            ' All six cargo fire lights use annunColorRead with 3, on rows 259 to 264 with codes
+            ' All six cargo fire lights use annunColorRed with 3, on rows 259 to 264 with codes
             ' SU to SZ.
             If _CARGO_annunExtTest_1 <> CARGO_annunExtTest_1.Value Then
                 _CARGO_annunExtTest_1 = CARGO_annunExtTest_1.Value
                 row259.val = _CARGO_annunExtTest_1
-                gridUpdateAnnunCiator(259, _CARGO_annunExtTest_1, annunColorRead(_CARGO_annunExtTest_1))
+                gridUpdateAnnunCiator(259, _CARGO_annunExtTest_1, annunColorRed(_CARGO_annunExtTest_1))
                 If row259.enable Then srlObject.setSrial(row259.port, "SU" & _CARGO_annunExtTest_1.ToString(), 3, 1)
             End If
 
             If _CARGO_annunExtTest_2 <> CARGO_annunExtTest_2.Value Then
                 _CARGO_annunExtTest_2 = CARGO_annunExtTest_2.Value
                 row260.val = _CARGO_annunExtTest_2
-                gridUpdateAnnunCiator(260, _CARGO_annunExtTest_2, annunColorRead(_CARGO_annunExtTest_2))
+                gridUpdateAnnunCiator(260, _CARGO_annunExtTest_2, annunColorRed(_CARGO_annunExtTest_2))
                 If row260.enable Then srlObject.setSrial(row260.port, "SV" & _CARGO_annunExtTest_2.ToString(), 3, 1)
             End If
 
             If _CARGO_annunFWD <> CARGO_annunFWD.Value Then
                 _CARGO_annunFWD = CARGO_annunFWD.Value
                 row261.val = _CARGO_annunFWD
-                gridUpdateAnnunCiator(261, _CARGO_annunFWD, annunColorRead(_CARGO_annunFWD))
+                gridUpdateAnnunCiator(261, _CARGO_annunFWD, annunColorRed(_CARGO_annunFWD))
                 If row261.enable Then srlObject.setSrial(row261.port, "SW" & _CARGO_annunFWD.ToString(), 3, 1)
             End If
 
             If _CARGO_annunAFT <> CARGO_annunAFT.Value Then
                 _CARGO_annunAFT = CARGO_annunAFT.Value
                 row262.val = _CARGO_annunAFT
-                gridUpdateAnnunCiator(262, _CARGO_annunAFT, annunColorRead(_CARGO_annunAFT))
+                gridUpdateAnnunCiator(262, _CARGO_annunAFT, annunColorRed(_CARGO_annunAFT))
                 If row262.enable Then srlObject.setSrial(row262.port, "SX" & _CARGO_annunAFT.ToString(), 3, 1)
             End If
 
             If _CARGO_annunDETECTOR_FAULT <> CARGO_annunDETECTOR_FAULT.Value Then
                 _CARGO_annunDETECTOR_FAULT = CARGO_annunDETECTOR_FAULT.Value
                 row263.val = _CARGO_annunDETECTOR_FAULT
-                gridUpdateAnnunCiator(263, _CARGO_annunDETECTOR_FAULT, annunColorRead(_CARGO_annunDETECTOR_FAULT))
+                gridUpdateAnnunCiator(263, _CARGO_annunDETECTOR_FAULT, annunColorRed(_CARGO_annunDETECTOR_FAULT))
                 If row263.enable Then srlObject.setSrial(row263.port, "SY" & _CARGO_annunDETECTOR_FAULT.ToString(), 3, 1)
             End If
 
             If _CARGO_annunDISCH <> CARGO_annunDISCH.Value Then
                 _CARGO_annunDISCH = CARGO_annunDISCH.Value
                 row264.val = _CARGO_annunDISCH
-                gridUpdateAnnunCiator(264, _CARGO_annunDISCH, annunColorRead(_CARGO_annunDISCH))
+                gridUpdateAnnunCiator(264, _CARGO_annunDISCH, annunColorRed(_CARGO_annunDISCH))
                 If row264.enable Then srlObject.setSrial(row264.port, "SZ" & _CARGO_annunDISCH.ToString(), 3, 1)
             End If
 
@@ -1473,28 +1473,28 @@ Partial Public Class Annunciator
             If _HGS_annunRWY <> HGS_annunRWY.Value Then
                 _HGS_annunRWY = HGS_annunRWY.Value
                 row265.val = _HGS_annunRWY
-                gridUpdateAnnunCiator(265, _HGS_annunRWY, annunColorRead(_HGS_annunRWY))
+                gridUpdateAnnunCiator(265, _HGS_annunRWY, annunColorRed(_HGS_annunRWY))
                 If row265.enable Then srlObject.setSrial(row265.port, "TA" & _HGS_annunRWY.ToString(), 3, 1)
             End If
 
             If _HGS_annunGS <> HGS_annunGS.Value Then
                 _HGS_annunGS = HGS_annunGS.Value
                 row266.val = _HGS_annunGS
-                gridUpdateAnnunCiator(266, _HGS_annunGS, annunColorRead(_HGS_annunGS))
+                gridUpdateAnnunCiator(266, _HGS_annunGS, annunColorRed(_HGS_annunGS))
                 If row266.enable Then srlObject.setSrial(row266.port, "TB" & _HGS_annunGS.ToString(), 3, 1)
             End If
 
             If _HGS_annunFAULT <> HGS_annunFAULT.Value Then
                 _HGS_annunFAULT = HGS_annunFAULT.Value
                 row267.val = _HGS_annunFAULT
-                gridUpdateAnnunCiator(267, _HGS_annunFAULT, annunColorRead(_HGS_annunFAULT))
+                gridUpdateAnnunCiator(267, _HGS_annunFAULT, annunColorRed(_HGS_annunFAULT))
                 If row267.enable Then srlObject.setSrial(row267.port, "TC" & _HGS_annunFAULT.ToString(), 3, 1)
             End If
 
             If _HGS_annunCLR <> HGS_annunCLR.Value Then
                 _HGS_annunCLR = HGS_annunCLR.Value
                 row268.val = _HGS_annunCLR
-                gridUpdateAnnunCiator(268, _HGS_annunCLR, annunColorRead(_HGS_annunCLR))
+                gridUpdateAnnunCiator(268, _HGS_annunCLR, annunColorRed(_HGS_annunCLR))
                 If row268.enable Then srlObject.setSrial(row268.port, "TD" & _HGS_annunCLR.ToString(), 3, 1)
             End If
 

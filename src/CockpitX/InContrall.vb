@@ -60,10 +60,10 @@ Partial Public Class InContrall
     Dim MyMainClassObj As MainClass
     Dim roObj As Rotory = New Rotory
 
-    Public Function setKey(ByVal _KE1 As Char, ByVal _KE2 As Char, ByVal _VL As Integer)
+    Public Sub setKey(ByVal mKey As Char, ByVal sKey As Char, ByVal val As Integer)
 
-        contrall(_KE1, _KE2, _VL)
-    End Function
+        contrall(mKey, sKey, val)
+    End Sub
 
 
     Private Sub grdInUpdate(ByVal RowNo As Integer, ByVal cellValue As String)

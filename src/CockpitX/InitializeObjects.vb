@@ -7,7 +7,6 @@ Namespace CockpitX
 ''' offset at &amp;H3110.
 ''' </summary>
 Public Class InitializeObjects
-    Dim x As Byte = 0
     ' ********  Offset Frame
     Dim eFS As Offset(Of Long) = New Offset(Of Long)("init", &H3110)
     ' ******* FSX Switch Toggle Status Control
@@ -88,28 +87,28 @@ Public Class InitializeObjects
     End Sub
 
     ''' <summary>
-    ''' b is narrowed to Byte here, outside the Try in gaurdOpen, so a value below 0 or above 255
-    ''' throws to the caller.
+    ''' guardStep is narrowed to Byte here, outside the Try in gaurdOpen, so a value below 0 or above
+    ''' 255 throws to the caller.
     ''' </summary>
-    Public Sub toggleGaurdOpen(ByVal b As Integer)
-        gaurdOpen(b)
+    Public Sub toggleGaurdOpen(ByVal guardStep As Integer)
+        gaurdOpen(guardStep)
     End Sub
 
     ''' <summary>
-    ''' a is narrowed to Byte here, outside the Try in GaurdClose, so a value below 0 or above 255
-    ''' throws to the caller.
+    ''' guardStep is narrowed to Byte here, outside the Try in GaurdClose, so a value below 0 or above
+    ''' 255 throws to the caller.
     ''' </summary>
-    Public Sub toggleGaurdClose(ByVal a As Integer)
-        GaurdClose(a)
+    Public Sub toggleGaurdClose(ByVal guardStep As Integer)
+        GaurdClose(guardStep)
     End Sub
 
     ' Open the safeguard covers
-    Private Sub gaurdOpen(ByVal x As Byte)
+    Private Sub gaurdOpen(ByVal guardStep As Byte)
 
         Try
-            ' Each case string is compared numerically with x; a number outside 1–21 leaves eFS
-            ' unchanged, yet the group is still processed.
-            Select Case x
+            ' Each case string is compared numerically with guardStep; a number outside 1–21 leaves
+            ' eFS unchanged, yet the group is still processed.
+            Select Case guardStep
 
                 'Guard Open
                 ' Cockpit Voice Recorder Switch Normal 
@@ -200,12 +199,12 @@ Public Class InitializeObjects
     End Sub
 
     ' close the safeguard covers
-    Private Sub GaurdClose(ByVal x As Byte)
+    Private Sub GaurdClose(ByVal guardStep As Byte)
 
         Try
             ' Case numbers match those in gaurdOpen, so the same number closes the cover that
             ' number opens.
-            Select Case x
+            Select Case guardStep
 
                 'Guard Close
                 Case "1"

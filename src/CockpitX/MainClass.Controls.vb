@@ -19,21 +19,21 @@ Partial Public Class MainClass
             Try
                 ' Scales the 0 to 16384 range to a percentage, rounded when assigned to Integer.
                 ' 8192 gives 50 and 16384 gives 100.
-                Dim RawThrottlel As Integer = ThrottleL.Value * 100 / 16384
+                Dim RawThrottleL As Integer = ThrottleL.Value * 100 / 16384
                 Dim RawThrottleR As Integer = ThrottleR.Value * 100 / 16384
 
                 Dim fastThrottleL As Integer = 0
                 Dim fastTorttleR As Integer = 0
 
-                Dim ThrottleLText = String.Format(RawThrottlel, "000")
+                Dim ThrottleLText = String.Format(RawThrottleL, "000")
                 Dim throttleRText = String.Format(RawThrottleR, "000")
 
                 ' The trackbars are offset by 38, so 50 percent puts the bar at 88. A value
                 ' outside the bar's Minimum to Maximum throws.
-                Dim tTrackBar1V As Integer = RawThrottlel + 38
+                Dim tTrackBar1V As Integer = RawThrottleL + 38
                 Dim tTrackBar2V As Integer = RawThrottleR + 38
 
-                LabelThrottleL.Text = RawThrottlel
+                LabelThrottleL.Text = RawThrottleL
                 TrackBar1.Value = tTrackBar1V
                 LabelThrottleR.Text = RawThrottleR
                 TrackBar2.Value = tTrackBar2V
@@ -46,15 +46,15 @@ Partial Public Class MainClass
                 TextBoxX.Text = ElevatorPostion
 
 
-                'alierOn
-                Dim alierOn As Integer = ElieronPostionContrall.Value * 0.0061038881767686
-                TrackBarAlieronIndicator.Value = alierOn
-                TextBoxY.Text = alierOn
+                'Aileron
+                Dim aileronPosition As Integer = ElieronPostionContrall.Value * 0.0061038881767686
+                TrackBarAlieronIndicator.Value = aileronPosition
+                TextBoxY.Text = aileronPosition
 
-                'rudderOn
-                Dim rudderOn As Integer = RudderPostionContrall.Value * 0.0061038881767686
-                TrackBarRudderPositionControl.Value = rudderOn
-                TextBoxZ.Text = rudderOn
+                'Rudder
+                Dim rudderPosition As Integer = RudderPostionContrall.Value * 0.0061038881767686
+                TrackBarRudderPositionControl.Value = rudderPosition
+                TextBoxZ.Text = rudderPosition
 
                 ' An exception anywhere above jumps to the empty Catch and skips this call, so one
                 ' out-of-range indicator stops the exchange for that pass.
@@ -92,13 +92,13 @@ Partial Public Class MainClass
 #Region " Private Coptx module List View Oparetig "
 
     ''' <summary>
-    ''' With addReomove False, the row matching poName is removed. With True, a row is added unless
+    ''' With addRemove False, the row matching poName is removed. With True, a row is added unless
     ''' one already matches, so each port name is listed at most once.
     ''' </summary>
-    Private Sub ListViewContrall(ByVal poNameCoptx As String, ByVal poName As String, ByVal poBud As String, ByVal addReomove As Boolean, ByVal Description As String)
+    Private Sub ListViewContrall(ByVal poNameCoptx As String, ByVal poName As String, ByVal poBud As String, ByVal addRemove As Boolean, ByVal Description As String)
 
         Dim exist As Integer = 0
-        If addReomove = False Then
+        If addRemove = False Then
             Dim itm As ListViewItem
             ' Only the first row whose text equals poName is removed, and nothing happens when
             ' none is found.
@@ -111,7 +111,7 @@ Partial Public Class MainClass
             End If
 
         Else
-            If addReomove = True Then
+            If addRemove = True Then
                 If ListViewMain.Items.Count = 0 Then
 
                     ' Columns are label, port name, baud, description. The duplicate search relies
@@ -153,24 +153,24 @@ Partial Public Class MainClass
     ''' codes are only logged.
     ''' </summary>
     Private Sub ContrallSelector(ByVal RecData As PortData)
-        Dim ipCoe As String = RecData.Key.ToString
+        Dim ipCode As String = RecData.Key.ToString
         If SimConnnectState = True Then
             'Primery Contrall
-            If ipCoe.Length > 1 And ipCoe.Length < 8 Then
+            If ipCode.Length > 1 And ipCode.Length < 8 Then
 
-                primKey = ipCoe(0)
+                primKey = ipCode(0)
                 Select Case primKey
                     Case "<"
 
-                        If ipCoe.Length >= 2 Then
-                            secKey = ipCoe(1)
-                            If ipCoe.Length >= 3 AndAlso Short.TryParse(ipCoe.Remove(0, 1), Nothing) Then
+                        If ipCode.Length >= 2 Then
+                            secKey = ipCode(1)
+                            If ipCode.Length >= 3 AndAlso Short.TryParse(ipCode.Remove(0, 1), Nothing) Then
                                 ' Remove(0, 1) keeps the second character in the value, so "<512"
                                 ' gives secKey "5" and ctrVal 512. A value that is not a whole
                                 ' number from -32768 to 32767 is dropped.
-                                ctrVal = Convert.ToInt16(ipCoe.Remove(0, 1))
+                                ctrVal = Convert.ToInt16(ipCode.Remove(0, 1))
                                 WritePrimaryContrall(primKey, ctrVal)
-                                textWrite(RecData.ID, " " & ipCoe, 0, 0)
+                                textWrite(RecData.ID, " " & ipCode, 0, 0)
                             End If
                         End If
 
@@ -190,17 +190,17 @@ Partial Public Class MainClass
 
                         '   select case frome here ++++++++++++++++++++
 
-                        If ipCoe.Length >= 2 Then
-                            secKey = ipCoe(1)
+                        If ipCode.Length >= 2 Then
+                            secKey = ipCode(1)
 
                             ' At least one digit must follow the two key characters. "AB123" gives
                             ' "A", "B" and 123; a value that is not a whole Short is dropped.
-                            If ipCoe.Length > 2 AndAlso Short.TryParse(ipCoe.Remove(0, 2), Nothing) Then
+                            If ipCode.Length > 2 AndAlso Short.TryParse(ipCode.Remove(0, 2), Nothing) Then
                                 'getting the value (string to Int16)
-                                ctrVal = Convert.ToInt16(ipCoe.Remove(0, 2))
+                                ctrVal = Convert.ToInt16(ipCode.Remove(0, 2))
                                 ' key entry
                                 inCtrlObj.setKey(primKey, secKey, ctrVal)
-                                textWrite(RecData.ID, " " & ipCoe, 0, 0)
+                                textWrite(RecData.ID, " " & ipCode, 0, 0)
                             End If
                         End If
 
@@ -210,7 +210,7 @@ Partial Public Class MainClass
 
             End If
         Else
-            textWrite(RecData.ID, " " & ipCoe & "       Visualizing inputs...", 0, 0)
+            textWrite(RecData.ID, " " & ipCode & "       Visualizing inputs...", 0, 0)
         End If
     End Sub
 

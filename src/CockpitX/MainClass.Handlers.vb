@@ -141,12 +141,12 @@ Partial Public Class MainClass
     End Sub
 
     Private Sub OpenSwitchGaurdsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSwitchGaurdsToolStripMenuItem.Click
-        contO = 1
+        openStep = 1
         TimerinitSwitchGaurd.Start()
     End Sub
 
     Private Sub CloseSwitchGaurdsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseSwitchGaurdsToolStripMenuItem.Click
-        contC = 1
+        closeStep = 1
         Timerinit.Start()
     End Sub
 

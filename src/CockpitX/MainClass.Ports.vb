@@ -5,7 +5,7 @@ Partial Public Class MainClass
 #Region " Serial Port OPEN Functins "
     '**************************************************************************
     '*************************************************************************
-    Function portOpenner(ByVal port As Byte, ByVal portNeme As String, ByVal baud As String)
+    Function portOpenner(ByVal port As Byte, ByVal portName As String, ByVal baud As String)
 
 
         ' A call opens the given port when it is closed and closes it when it is open. state
@@ -17,7 +17,7 @@ Partial Public Class MainClass
                     Try
                         ' PortName can only be set while the port is closed. If it is open,
                         ' SerialPort throws and the message box shows the error.
-                        SerialPort1.PortName = portNeme
+                        SerialPort1.PortName = portName
                         ' baud arrives as a String and is converted on assignment. Non-numeric
                         ' text, or a value of zero or less, throws and is reported.
                         SerialPort1.BaudRate = baud
@@ -53,7 +53,7 @@ Partial Public Class MainClass
             Case "2"
                 If Not SerialPort2.IsOpen Then
                     Try
-                        SerialPort2.PortName = portNeme
+                        SerialPort2.PortName = portName
                         SerialPort2.BaudRate = baud
                         SerialPort2.Open()
 
@@ -80,7 +80,7 @@ Partial Public Class MainClass
             Case "3"
                 If Not SerialPort3.IsOpen Then
                     Try
-                        SerialPort3.PortName = portNeme
+                        SerialPort3.PortName = portName
                         SerialPort3.BaudRate = baud
                         SerialPort3.Open()
 
@@ -107,7 +107,7 @@ Partial Public Class MainClass
             Case "4"
                 If Not SerialPort4.IsOpen Then
                     Try
-                        SerialPort4.PortName = portNeme
+                        SerialPort4.PortName = portName
                         SerialPort4.BaudRate = baud
                         SerialPort4.Open()
 
@@ -134,7 +134,7 @@ Partial Public Class MainClass
             Case "5"
                 If Not SerialPort5.IsOpen Then
                     Try
-                        SerialPort5.PortName = portNeme
+                        SerialPort5.PortName = portName
                         SerialPort5.BaudRate = baud
                         SerialPort5.Open()
 
@@ -161,7 +161,7 @@ Partial Public Class MainClass
             Case "6"
                 If Not SerialPort6.IsOpen Then
                     Try
-                        SerialPort6.PortName = portNeme
+                        SerialPort6.PortName = portName
                         SerialPort6.BaudRate = baud
                         SerialPort6.Open()
 
@@ -188,7 +188,7 @@ Partial Public Class MainClass
             Case "7"
                 If Not SerialPort7.IsOpen Then
                     Try
-                        SerialPort7.PortName = portNeme
+                        SerialPort7.PortName = portName
                         SerialPort7.BaudRate = baud
                         SerialPort7.Open()
 
@@ -215,7 +215,7 @@ Partial Public Class MainClass
             Case "8"
                 If Not SerialPort8.IsOpen Then
                     Try
-                        SerialPort8.PortName = portNeme
+                        SerialPort8.PortName = portName
                         SerialPort8.BaudRate = baud
                         SerialPort8.Open()
 
@@ -242,7 +242,7 @@ Partial Public Class MainClass
             Case "9"
                 If Not SerialPort9.IsOpen Then
                     Try
-                        SerialPort9.PortName = portNeme
+                        SerialPort9.PortName = portName
                         SerialPort9.BaudRate = baud
                         SerialPort9.Open()
 
@@ -269,7 +269,7 @@ Partial Public Class MainClass
             Case "10"
                 If Not SerialPort10.IsOpen Then
                     Try
-                        SerialPort10.PortName = portNeme
+                        SerialPort10.PortName = portName
                         SerialPort10.BaudRate = baud
                         SerialPort10.Open()
 

@@ -59,10 +59,10 @@ Partial Public Class MainClass
 
 
     ''' <summary>
-    ''' Declared as Object, so += and = 21 are resolved by late binding at run time.
+    ''' The next step of the close and of the open switch guard sequence.
     ''' </summary>
-    Dim contC As Object = 1
-    Dim contO As Object = 1
+    Dim closeStep As Integer = 1
+    Dim openStep As Integer = 1
     Dim state As Boolean = True
 
     ''' <summary>
@@ -177,26 +177,26 @@ Partial Public Class MainClass
     End Sub
 
     ''' <summary>
-    ''' contC passes 1 to 20 to toggleGaurdClose, and the timer stops after the call with 20. The
+    ''' closeStep passes 1 to 20 to toggleGaurdClose, and the timer stops after the call with 20. The
     ''' menu item that starts the timer sets the counter back to 1.
     ''' </summary>
     Private Sub Timerinit_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timerinit.Tick
-        InitObj.toggleGaurdClose(contC)
-        contC += 1
-        If contC = 21 Then
+        InitObj.toggleGaurdClose(closeStep)
+        closeStep += 1
+        If closeStep = 21 Then
             Timerinit.Stop()
         End If
 
     End Sub
 
     ''' <summary>
-    ''' Same scheme as the close sequence: contO passes 1 to 20 to toggleGaurdOpen before this timer
-    ''' stops.
+    ''' Same scheme as the close sequence: openStep passes 1 to 20 to toggleGaurdOpen before this
+    ''' timer stops.
     ''' </summary>
-    Private Sub Timerinit2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerinitSwitchGaurd.Tick
-        InitObj.toggleGaurdOpen(contO)
-        contO += 1
-        If contO = 21 Then
+    Private Sub TimerinitSwitchGaurd_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerinitSwitchGaurd.Tick
+        InitObj.toggleGaurdOpen(openStep)
+        openStep += 1
+        If openStep = 21 Then
             TimerinitSwitchGaurd.Stop()
         End If
 
@@ -470,8 +470,8 @@ Partial Public Class MainClass
             Try
                 LunchFlight.Value = &H8BB2C
                 FSUIPCConnection.Process("Toglle")
-            Catch Excepton As FSUIPCException
-                MsgBox(Excepton.Message)
+            Catch ex As FSUIPCException
+                MsgBox(ex.Message)
             End Try
 
 

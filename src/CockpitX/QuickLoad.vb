@@ -119,7 +119,7 @@ Public Class QuickLoad
             ToolStripStatusLabelStatus.Text = "Connected to FSX."
             If LoadFlightOnConnect Then
                 LoadFlightOnConnect = False
-                LoadFlingt()
+                LoadFlight()
             End If
         End If
     End Function
@@ -131,7 +131,7 @@ Public Class QuickLoad
         TimerConnect.Start()
     End Function
 
-    Private Sub LoadFlingt()
+    Private Sub LoadFlight()
         MainClass.LunchFlight()
     End Sub
 
@@ -168,7 +168,7 @@ Public Class QuickLoad
     End Sub
 
     Private Sub Btn_LoadFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_LoadFlight.Click
-        LoadFlingt()
+        LoadFlight()
     End Sub
 
     Private Sub QuickLoad_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing

@@ -275,10 +275,10 @@ Public Class Rotory
 
 #Region "MCP-KNOBS"
     'Knob Couse A
-    Public Sub MCP_KNOB_Course_A(ByVal dirCton As Byte)
+    Public Sub MCP_KNOB_Course_A(ByVal direction As Byte)
         ' Only 1 (up) and 0 (down) are handled. Any other byte leaves the course unchanged and
         ' sends nothing.
-        If dirCton = 1 Then
+        If direction = 1 Then
             ' At 359 an up step sets -1 and then adds 1, so the value sent after 359 is 0.
             If MCP_Course_A = 359 Then
                 MCP_Course_A = -1
@@ -294,7 +294,7 @@ Public Class Rotory
             eFS.Value = Convert.ToInt64(ss, 16)
             FSUIPCConnection.Process("Rotory")
 
-        ElseIf dirCton = 0 Then
+        ElseIf direction = 0 Then
             ' At 0 a down step sets 360 and then subtracts 1, so the value sent after 0 is 359.
             If MCP_Course_A = 0 Then
                 MCP_Course_A = 360
@@ -313,9 +313,9 @@ Public Class Rotory
     End Sub
     'KnobSpeed
 
-    Public Sub MCP_Knob_Speed(ByVal dirCton As Byte)
+    Public Sub MCP_Knob_Speed(ByVal direction As Byte)
         ' Speed stays within 100..340 in steps of 1.
-        If dirCton = 1 Then
+        If direction = 1 Then
             ' At 340 the unchanged value is still sent.
             If MCP_Speed = 340 Then
                 MCP_Speed = 340
@@ -326,7 +326,7 @@ Public Class Rotory
             Dim ss As String = Hex(MCP_Speed) & "000148A6"
             eFS.Value = Convert.ToInt64(ss, 16)
             FSUIPCConnection.Process("Rotory")
-        ElseIf dirCton = 0 Then
+        ElseIf direction = 0 Then
             ' At 100 the unchanged value is still sent.
             If MCP_Speed = 100 Then
                 MCP_Speed = 100
@@ -342,9 +342,9 @@ Public Class Rotory
 
     End Sub
     ' Knob Heading
-    Public Sub MCP_Knob_Heading(ByVal dirCton As Byte)
+    Public Sub MCP_Knob_Heading(ByVal direction As Byte)
         ' Heading ranges over 0..360. An up step from 359 sends 360, and the next up step sends 0.
-        If dirCton = 1 Then
+        If direction = 1 Then
             If MCP_Heading = 360 Then
                 MCP_Heading = 0
 
@@ -355,7 +355,7 @@ Public Class Rotory
             Dim ss As String = Hex(MCP_Heading) & "000148A9"
             eFS.Value = Convert.ToInt64(ss, 16)
             FSUIPCConnection.Process("Rotory")
-        ElseIf dirCton = 0 Then
+        ElseIf direction = 0 Then
             ' A down step from 0 sends 359.
             If MCP_Heading = 0 Then
                 MCP_Heading = 359
@@ -372,10 +372,10 @@ Public Class Rotory
 
     End Sub
     'Knob Alitude
-    Public Sub MCP_Knob_ALtitude(ByVal dirCton As Byte)
+    Public Sub MCP_Knob_ALtitude(ByVal direction As Byte)
         ' Altitude stays within 0..50000 in steps of 100. Unlike speed, nothing is sent at either
         ' limit.
-        If dirCton = 1 Then
+        If direction = 1 Then
             Dim ss As String = ""
             If MCP_AltitudeKnob = 50000 Then
                 MCP_AltitudeKnob = 50000
@@ -390,7 +390,7 @@ Public Class Rotory
 
 
 
-        ElseIf dirCton = 0 Then
+        ElseIf direction = 0 Then
             Dim ss As String = ""
             If MCP_AltitudeKnob = 0 Then
                 MCP_AltitudeKnob = 0
@@ -405,15 +405,15 @@ Public Class Rotory
     End Sub
 
     'Knob Vertical Speed
-    Public Sub MCP_Knob_VSpeed(ByVal dirCton As Byte)
+    Public Sub MCP_Knob_VSpeed(ByVal direction As Byte)
         ' Vertical speed is not tracked locally. Each call only sends a press and release pair,
         ' and only for 0 or 1.
-        If dirCton = 0 Then
+        If direction = 0 Then
             eFS.Value = 2305843009213763985 'Press 
             FSUIPCConnection.Process("Rotory")
             eFS.Value = 562949953491345 'Realse
             FSUIPCConnection.Process("Rotory")
-        ElseIf dirCton = 1 Then
+        ElseIf direction = 1 Then
             eFS.Value = -9223372036854705775 'Press 
             FSUIPCConnection.Process("Rotory")
             eFS.Value = 2251799813755281 'Realse
@@ -424,9 +424,9 @@ Public Class Rotory
 
     'Knob Couse B
 
-    Public Sub MCP_KNOB_Course_B(ByVal dirCton As Byte)
+    Public Sub MCP_KNOB_Course_B(ByVal direction As Byte)
         ' Same wrap rules as course A: after 359 the value sent is 0, and after 0 it is 359.
-        If dirCton = 1 Then
+        If direction = 1 Then
             If MCP_Course_B = 359 Then
                 MCP_Course_B = -1
 
@@ -439,7 +439,7 @@ Public Class Rotory
             Dim ss As String = Hex(MCP_Course_B) & "000148A5"
             eFS.Value = Convert.ToInt64(ss, 16)
             FSUIPCConnection.Process("Rotory")
-        ElseIf dirCton = 0 Then
+        ElseIf direction = 0 Then
             If MCP_Course_B = 0 Then
                 MCP_Course_B = 360
 

@@ -54,7 +54,7 @@ Public Class SerialSettings
     ''' Settings are written before Close, while the controls still hold the user's edits.
     ''' </summary>
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        savelALl()
+        saveAll()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -121,7 +121,7 @@ Public Class SerialSettings
     ''' Each row stores the combo Text rather than SelectedItem, so a port or baud typed by hand is
     ''' saved as typed, and a blank row is saved as an empty string.
     ''' </summary>
-    Private Sub savelALl()
+    Private Sub saveAll()
         My.Settings.SrlPort_1 = cbCard1.Text
         My.Settings.SrlBud_1 = cbBaud1.Text
         My.Settings.SrlPortName_1 = TextBox1.Text.ToString
