@@ -1498,11 +1498,11 @@ Partial Public Class Annunciator
                 If row268.enable Then srlObject.setSrial(row268.port, "TD" & _HGS_annunCLR.ToString(), 3, 1)
             End If
 
-        Catch oo As FSUIPCException
-            ' Only FSUIPC error code 12 ends polling. Any other FSUIPC error, and any other
+        Catch ex As FSUIPCException
+            ' Only a failed message send ends polling. Any other FSUIPC error, and any other
             ' exception caught below, is dropped and the timer keeps firing. The next tick calls
             ' Process again and re-checks every light whose cache was not yet updated.
-            If oo.FSUIPCErrorCode = 12 Then
+            If ex.FSUIPCErrorCode = FSUIPCError.FSUIPC_ERR_SENDMSG Then
                 ' The timer is stopped before the connection is closed, so no further tick enters
                 ' this method and calls Process while the link is being torn down.
                 MainClass.TimerAnnun.Stop()
@@ -1511,7 +1511,7 @@ Partial Public Class Annunciator
                 ' Anything that sees it as False can rely on polling having already stopped.
                 MainClass.SimConnnectState = False
             End If
-        Catch oo As Exception
+        Catch ex As Exception
 
         End Try
     End Sub

@@ -22,21 +22,12 @@ Partial Public Class MainClass
                 Dim RawThrottleL As Integer = ThrottleL.Value * 100 / 16384
                 Dim RawThrottleR As Integer = ThrottleR.Value * 100 / 16384
 
-                Dim fastThrottleL As Integer = 0
-                Dim fastTorttleR As Integer = 0
-
-                Dim ThrottleLText = String.Format(RawThrottleL, "000")
-                Dim throttleRText = String.Format(RawThrottleR, "000")
-
                 ' The trackbars are offset by 38, so 50 percent puts the bar at 88. A value
                 ' outside the bar's Minimum to Maximum throws.
-                Dim tTrackBar1V As Integer = RawThrottleL + 38
-                Dim tTrackBar2V As Integer = RawThrottleR + 38
-
                 LabelThrottleL.Text = RawThrottleL
-                TrackBar1.Value = tTrackBar1V
+                TrackBar1.Value = RawThrottleL + 38
                 LabelThrottleR.Text = RawThrottleR
-                TrackBar2.Value = tTrackBar2V
+                TrackBar2.Value = RawThrottleR + 38
 
 
                 ' The aileron and rudder lines use this same factor. 16384 times it is about 100,
@@ -97,7 +88,6 @@ Partial Public Class MainClass
     ''' </summary>
     Private Sub ListViewContrall(ByVal poNameCoptx As String, ByVal poName As String, ByVal poBud As String, ByVal addRemove As Boolean, ByVal Description As String)
 
-        Dim exist As Integer = 0
         If addRemove = False Then
             Dim itm As ListViewItem
             ' Only the first row whose text equals poName is removed, and nothing happens when
@@ -153,7 +143,7 @@ Partial Public Class MainClass
     ''' codes are only logged.
     ''' </summary>
     Private Sub ContrallSelector(ByVal RecData As PortData)
-        Dim ipCode As String = RecData.Key.ToString
+        Dim ipCode As String = RecData.Key
         If SimConnnectState = True Then
             'Primery Contrall
             If ipCode.Length > 1 And ipCode.Length < 8 Then

@@ -318,7 +318,7 @@ Partial Public Class MainClass
             If SerialPort1.IsOpen = True Then
                 ButtonSrlConect_1.Enabled = False
                 ButtonSrlDisConect_1.Enabled = True
-                Call ListViewContrall("PORT 1", SerialPort1.PortName.ToString(), SerialPort1.BaudRate.ToString(), True, My.Settings.SrlPortName_1)
+                Call ListViewContrall("PORT 1", SerialPort1.PortName, SerialPort1.BaudRate.ToString(), True, My.Settings.SrlPortName_1)
             Else
                 ButtonSrlConect_1.Enabled = True
                 ButtonSrlDisConect_1.Enabled = False
@@ -340,7 +340,7 @@ Partial Public Class MainClass
             Else
                 ' Removal matches only the port name. The label, baud and description passed here
                 ' are not used by that branch.
-                Call ListViewContrall("PORT 1", SerialPort1.PortName.ToString(), SerialPort1.BaudRate.ToString(), False, My.Settings.SrlPortName_1)
+                Call ListViewContrall("PORT 1", SerialPort1.PortName, SerialPort1.BaudRate.ToString(), False, My.Settings.SrlPortName_1)
                 ButtonSrlConect_1.Enabled = True
                 ButtonSrlDisConect_1.Enabled = False
             End If
@@ -363,7 +363,7 @@ Partial Public Class MainClass
                 ButtonSrlConect_2.Enabled = False
                 ButtonSrlDisConect_2.Enabled = True
                 ' The row is listed under "PORT 2" with SrlPortName_2 as its description.
-                Call ListViewContrall("PORT 2", SerialPort2.PortName.ToString(), SerialPort2.BaudRate.ToString(), True, My.Settings.SrlPortName_2)
+                Call ListViewContrall("PORT 2", SerialPort2.PortName, SerialPort2.BaudRate.ToString(), True, My.Settings.SrlPortName_2)
             Else
                 ButtonSrlConect_2.Enabled = True
                 ButtonSrlDisConect_2.Enabled = False
@@ -383,7 +383,7 @@ Partial Public Class MainClass
                 ButtonSrlConect_2.Enabled = False
                 ButtonSrlDisConect_2.Enabled = True
             Else
-                Call ListViewContrall("PORT 2", SerialPort2.PortName.ToString(), SerialPort2.BaudRate.ToString(), False, My.Settings.SrlPortName_2)
+                Call ListViewContrall("PORT 2", SerialPort2.PortName, SerialPort2.BaudRate.ToString(), False, My.Settings.SrlPortName_2)
                 ButtonSrlConect_2.Enabled = True
                 ButtonSrlDisConect_2.Enabled = False
             End If
@@ -405,7 +405,7 @@ Partial Public Class MainClass
             If SerialPort3.IsOpen = True Then
                 ButtonSrlConect_3.Enabled = False
                 ButtonSrlDisConect_3.Enabled = True
-                Call ListViewContrall("PORT 3", SerialPort3.PortName.ToString(), SerialPort3.BaudRate.ToString(), True, My.Settings.SrlPortName_3)
+                Call ListViewContrall("PORT 3", SerialPort3.PortName, SerialPort3.BaudRate.ToString(), True, My.Settings.SrlPortName_3)
             Else
                 ButtonSrlConect_3.Enabled = True
                 ButtonSrlDisConect_3.Enabled = False
@@ -424,7 +424,7 @@ Partial Public Class MainClass
                 ButtonSrlConect_3.Enabled = False
                 ButtonSrlDisConect_3.Enabled = True
             Else
-                Call ListViewContrall("PORT 3", SerialPort3.PortName.ToString(), SerialPort3.BaudRate.ToString(), False, My.Settings.SrlPortName_3)
+                Call ListViewContrall("PORT 3", SerialPort3.PortName, SerialPort3.BaudRate.ToString(), False, My.Settings.SrlPortName_3)
                 ButtonSrlConect_3.Enabled = True
                 ButtonSrlDisConect_3.Enabled = False
             End If
@@ -446,7 +446,7 @@ Partial Public Class MainClass
             If SerialPort4.IsOpen = True Then
                 ButtonSrlConect_4.Enabled = False
                 ButtonSrlDisConect_4.Enabled = True
-                Call ListViewContrall("PORT 4", SerialPort4.PortName.ToString(), SerialPort4.BaudRate.ToString(), True, My.Settings.SrlPortName_4)
+                Call ListViewContrall("PORT 4", SerialPort4.PortName, SerialPort4.BaudRate.ToString(), True, My.Settings.SrlPortName_4)
             Else
                 ButtonSrlConect_4.Enabled = True
                 ButtonSrlDisConect_4.Enabled = False
@@ -465,7 +465,7 @@ Partial Public Class MainClass
                 ButtonSrlConect_4.Enabled = False
                 ButtonSrlDisConect_4.Enabled = True
             Else
-                Call ListViewContrall("PORT 4", SerialPort4.PortName.ToString(), SerialPort4.BaudRate.ToString(), False, My.Settings.SrlPortName_4)
+                Call ListViewContrall("PORT 4", SerialPort4.PortName, SerialPort4.BaudRate.ToString(), False, My.Settings.SrlPortName_4)
                 ButtonSrlConect_4.Enabled = True
                 ButtonSrlDisConect_4.Enabled = False
             End If

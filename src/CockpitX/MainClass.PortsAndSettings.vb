@@ -30,7 +30,7 @@ Partial Public Class MainClass
                 ButtonSrlConect_5.Enabled = False
                 ButtonSrlDisConect_5.Enabled = True
                 ' Same label, name and baud as the close call, with True here and False on close.
-                ListViewContrall("PORT 5", SerialPort5.PortName.ToString, SerialPort5.BaudRate.ToString, True, My.Settings.SrlPortName_5)
+                ListViewContrall("PORT 5", SerialPort5.PortName, SerialPort5.BaudRate.ToString, True, My.Settings.SrlPortName_5)
             Else
                 ButtonSrlConect_5.Enabled = True
                 ButtonSrlDisConect_5.Enabled = False
@@ -55,7 +55,7 @@ Partial Public Class MainClass
             Else
                 ' The name and baud stay readable after Close, so the list gets the same values it
                 ' got on open.
-                ListViewContrall("PORT 5", SerialPort5.PortName.ToString, SerialPort5.BaudRate.ToString, False, My.Settings.SrlPortName_5)
+                ListViewContrall("PORT 5", SerialPort5.PortName, SerialPort5.BaudRate.ToString, False, My.Settings.SrlPortName_5)
                 ButtonSrlConect_5.Enabled = True
                 ButtonSrlDisConect_5.Enabled = False
             End If
@@ -75,7 +75,7 @@ Partial Public Class MainClass
             If SerialPort6.IsOpen Then
                 ButtonSrlConect_6.Enabled = False
                 ButtonSrlDisConect_6.Enabled = True
-                ListViewContrall("PORT 6", SerialPort6.PortName.ToString, SerialPort6.BaudRate.ToString, True, My.Settings.SrlPortName_6)
+                ListViewContrall("PORT 6", SerialPort6.PortName, SerialPort6.BaudRate.ToString, True, My.Settings.SrlPortName_6)
             Else
                 ButtonSrlConect_6.Enabled = True
                 ButtonSrlDisConect_6.Enabled = False
@@ -92,7 +92,7 @@ Partial Public Class MainClass
                 ButtonSrlConect_6.Enabled = False
                 ButtonSrlDisConect_6.Enabled = True
             Else
-                ListViewContrall("PORT 6", SerialPort6.PortName.ToString, SerialPort6.BaudRate.ToString, False, My.Settings.SrlPortName_6)
+                ListViewContrall("PORT 6", SerialPort6.PortName, SerialPort6.BaudRate.ToString, False, My.Settings.SrlPortName_6)
                 ButtonSrlConect_6.Enabled = True
                 ButtonSrlDisConect_6.Enabled = False
             End If
@@ -112,7 +112,7 @@ Partial Public Class MainClass
             If SerialPort7.IsOpen Then
                 ButtonSrlConect_7.Enabled = False
                 ButtonSrlDisConect_7.Enabled = True
-                ListViewContrall("PORT 7", SerialPort7.PortName.ToString, SerialPort7.BaudRate.ToString, True, My.Settings.SrlPortName_7)
+                ListViewContrall("PORT 7", SerialPort7.PortName, SerialPort7.BaudRate.ToString, True, My.Settings.SrlPortName_7)
             Else
                 ButtonSrlConect_7.Enabled = True
                 ButtonSrlDisConect_7.Enabled = False
@@ -131,7 +131,7 @@ Partial Public Class MainClass
             Else
                 ButtonSrlConect_7.Enabled = True
                 ButtonSrlDisConect_7.Enabled = False
-                ListViewContrall("PORT 7", SerialPort7.PortName.ToString, SerialPort7.BaudRate.ToString, False, My.Settings.SrlPortName_7)
+                ListViewContrall("PORT 7", SerialPort7.PortName, SerialPort7.BaudRate.ToString, False, My.Settings.SrlPortName_7)
             End If
         Catch ex As Exception
             TextBoxportError.AppendText("[PORT 7]" & Err.Description & vbNewLine)
@@ -149,7 +149,7 @@ Partial Public Class MainClass
             If SerialPort8.IsOpen Then
                 ButtonSrlConect_8.Enabled = False
                 ButtonSrlDisConect_8.Enabled = True
-                ListViewContrall("PORT 8", SerialPort8.PortName.ToString, SerialPort8.BaudRate.ToString, True, My.Settings.SrlPortName_8)
+                ListViewContrall("PORT 8", SerialPort8.PortName, SerialPort8.BaudRate.ToString, True, My.Settings.SrlPortName_8)
             Else
                 ButtonSrlConect_8.Enabled = True
                 ButtonSrlDisConect_8.Enabled = False
@@ -169,7 +169,7 @@ Partial Public Class MainClass
             Else
                 ButtonSrlConect_8.Enabled = True
                 ButtonSrlDisConect_8.Enabled = False
-                ListViewContrall("PORT 8", SerialPort8.PortName.ToString, SerialPort8.BaudRate.ToString, False, My.Settings.SrlPortName_8)
+                ListViewContrall("PORT 8", SerialPort8.PortName, SerialPort8.BaudRate.ToString, False, My.Settings.SrlPortName_8)
             End If
         Catch ex As Exception
             TextBoxportError.AppendText("[PORT 8]" & Err.Description & vbNewLine)
@@ -187,7 +187,7 @@ Partial Public Class MainClass
             If SerialPort9.IsOpen Then
                 ButtonSrlConect_9.Enabled = False
                 ButtonSrlDisConect_9.Enabled = True
-                ListViewContrall("PORT 9", SerialPort9.PortName.ToString, SerialPort9.BaudRate.ToString, True, My.Settings.SrlPortName_9)
+                ListViewContrall("PORT 9", SerialPort9.PortName, SerialPort9.BaudRate.ToString, True, My.Settings.SrlPortName_9)
             Else
                 ButtonSrlConect_9.Enabled = True
                 ButtonSrlDisConect_9.Enabled = False
@@ -207,7 +207,7 @@ Partial Public Class MainClass
             Else
                 ButtonSrlConect_9.Enabled = True
                 ButtonSrlDisConect_9.Enabled = False
-                ListViewContrall("PORT 9", SerialPort9.PortName.ToString, SerialPort9.BaudRate.ToString, False, My.Settings.SrlPortName_9)
+                ListViewContrall("PORT 9", SerialPort9.PortName, SerialPort9.BaudRate.ToString, False, My.Settings.SrlPortName_9)
             End If
         Catch ex As Exception
             TextBoxportError.AppendText("[PORT 9]" & Err.Description & vbNewLine)
@@ -226,7 +226,7 @@ Partial Public Class MainClass
             If SerialPort10.IsOpen Then
                 ButtonSrlConect_10.Enabled = False
                 ButtonSrlDisConect_10.Enabled = True
-                ListViewContrall("PORT 10", SerialPort10.PortName.ToString, SerialPort10.BaudRate.ToString, True, My.Settings.SrlPortName_10)
+                ListViewContrall("PORT 10", SerialPort10.PortName, SerialPort10.BaudRate.ToString, True, My.Settings.SrlPortName_10)
             Else
                 ButtonSrlConect_10.Enabled = True
                 ButtonSrlDisConect_10.Enabled = False
@@ -246,7 +246,7 @@ Partial Public Class MainClass
             Else
                 ButtonSrlConect_10.Enabled = True
                 ButtonSrlDisConect_10.Enabled = False
-                ListViewContrall("PORT 10", SerialPort10.PortName.ToString, SerialPort10.BaudRate.ToString, False, My.Settings.SrlPortName_10)
+                ListViewContrall("PORT 10", SerialPort10.PortName, SerialPort10.BaudRate.ToString, False, My.Settings.SrlPortName_10)
             End If
         Catch ex As Exception
             TextBoxportError.AppendText("[PORT 10]" & Err.Description & vbNewLine)
@@ -263,10 +263,9 @@ Partial Public Class MainClass
     ''' read and the ID they set.
     ''' </summary>
     Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
-        Dim incoming As String = ""
         ' Blocks until a full line ending in the port's NewLine arrives, or until ReadTimeout
         ' elapses. The returned text does not include the NewLine characters.
-        incoming = SerialPort1.ReadLine
+        Dim incoming As String = SerialPort1.ReadLine
         Dim port As PortData
         port.Key = incoming
         ' The ID is the port number 1 to 10. It travels with the line so that ContrallSelector can
@@ -279,8 +278,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort2_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort2.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort2.ReadLine
+        Dim incoming As String = SerialPort2.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 2
@@ -288,8 +286,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort3_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort3.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort3.ReadLine
+        Dim incoming As String = SerialPort3.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 3
@@ -297,8 +294,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort4_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort4.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort4.ReadLine
+        Dim incoming As String = SerialPort4.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 4
@@ -306,8 +302,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort5_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort5.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort5.ReadLine
+        Dim incoming As String = SerialPort5.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 5
@@ -315,8 +310,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort6_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort6.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort6.ReadLine
+        Dim incoming As String = SerialPort6.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 6
@@ -324,8 +318,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort7_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort7.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort7.ReadLine
+        Dim incoming As String = SerialPort7.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 7
@@ -333,8 +326,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort8_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort8.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort8.ReadLine
+        Dim incoming As String = SerialPort8.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 8
@@ -342,8 +334,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort9_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort9.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort9.ReadLine
+        Dim incoming As String = SerialPort9.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 9
@@ -351,8 +342,7 @@ Partial Public Class MainClass
         Me.BeginInvoke(ContrallSelect, port)
     End Sub
     Private Sub SerialPort10_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort10.DataReceived
-        Dim incoming As String = ""
-        incoming = SerialPort10.ReadLine
+        Dim incoming As String = SerialPort10.ReadLine
         Dim port As PortData
         port.Key = incoming
         port.ID = 10
@@ -457,12 +447,11 @@ Partial Public Class MainClass
             For i As Integer = 0 To GridTable_Annun_Length
 
                 'SAVE LOAD CHECKBOX SETTINGS
-                Dim ss As String = iniObjAnnun.GetBoolean("Row" & i.ToString, "Enable", False)
-                ' GetBoolean defaults to False when the key is missing. Its result is turned into
-                ' "True" or "False" here and converted back by CBool.
-                If CBool(ss) Then
+                Dim enabled As Boolean = iniObjAnnun.GetBoolean("Row" & i.ToString, "Enable", False)
+                ' GetBoolean defaults to False when the key is missing.
+                If enabled Then
                     DataGridViewMain_Annun.Rows(i).Cells(1).Value = True
-                ElseIf Not CBool(ss) Then
+                ElseIf Not enabled Then
                     DataGridViewMain_Annun.Rows(i).Cells(1).Value = False
                 End If
 
@@ -527,10 +516,10 @@ Partial Public Class MainClass
             For i As Integer = 0 To GridTable_Segment_Length
 
                 'SAVE LOAD CHECKBOX SETTINGS
-                Dim ss As String = iniObjSeg.GetBoolean("Row" & i.ToString, "Enable", False)
-                If CBool(ss) Then
+                Dim enabled As Boolean = iniObjSeg.GetBoolean("Row" & i.ToString, "Enable", False)
+                If enabled Then
                     DataGridViewSegmentDisp.Rows(i).Cells(1).Value = True
-                ElseIf Not CBool(ss) Then
+                ElseIf Not enabled Then
                     DataGridViewSegmentDisp.Rows(i).Cells(1).Value = False
                 End If
 
@@ -592,10 +581,10 @@ Partial Public Class MainClass
             For i As Integer = 0 To GridTable_Gauges_Length
 
                 'SAVE LOAD CHECKBOX SETTINGS
-                Dim ss As String = iniObjGau.GetBoolean("Row" & i.ToString, "Enable", False)
-                If CBool(ss) Then
+                Dim enabled As Boolean = iniObjGau.GetBoolean("Row" & i.ToString, "Enable", False)
+                If enabled Then
                     DataGridViewGauges.Rows(i).Cells(1).Value = True
-                ElseIf Not CBool(ss) Then
+                ElseIf Not enabled Then
                     DataGridViewGauges.Rows(i).Cells(1).Value = False
                 End If
 
@@ -622,7 +611,7 @@ Partial Public Class MainClass
     ''' filled by the matching save routine.
     ''' </summary>
     Private Sub TableSaveGridSetting()
-        If File.Exists(annunPath.ToString) Then
+        If File.Exists(annunPath) Then
             SettingSaveGid_Ann()
         Else
             MsgBox("New setting file is created!", MsgBoxStyle.Information)
@@ -632,7 +621,7 @@ Partial Public Class MainClass
             SettingSaveGid_Ann()
         End If
 
-        If File.Exists(segPath.ToString) Then
+        If File.Exists(segPath) Then
             SettingSaveGid_Seg()
         Else
             MsgBox("New setting file is created!", MsgBoxStyle.Information)
@@ -640,7 +629,7 @@ Partial Public Class MainClass
             SettingSaveGid_Seg()
         End If
 
-        If File.Exists(gauPath.ToString) Then
+        If File.Exists(gauPath) Then
             SettingSaveGid_Gau()
         Else
             MsgBox("New setting file is created!", MsgBoxStyle.Information)
@@ -664,20 +653,20 @@ Partial Public Class MainClass
     ''' </summary>
     Private Sub TableLoadGridSetting()
 
-        If File.Exists(annunPath.ToString) Then
+        If File.Exists(annunPath) Then
             SettingLoadGid_Ann()
         Else
             ' When a file is missing, that grid keeps whatever it held before.
             MsgBox("Annunciator Setting could not be loaded", MsgBoxStyle.Critical)
         End If
 
-        If File.Exists(segPath.ToString) Then
+        If File.Exists(segPath) Then
             SettingLoadGid_Seg()
         Else
             MsgBox("Segment Setting could not be loaded", MsgBoxStyle.Critical)
         End If
 
-        If File.Exists(gauPath.ToString) Then
+        If File.Exists(gauPath) Then
             SettingLoadGid_Gau()
         Else
             MsgBox("Gauges Setting could not be loaded", MsgBoxStyle.Critical)

@@ -230,11 +230,6 @@ Partial Public Class MainClass
         ' Stop on the monitor's context menu silences it until Start.
         If SerialMonitorEnable = False Then Exit Sub
 
-        Dim mData As Integer = Now.Millisecond
-        Dim mSec As Integer = CType(DateTime.Now.Second.ToString(), Integer)
-        Dim mHour As Integer = CType(Now.Hour.ToString(), Integer)
-        Dim mTime As String = "7/16/2008 8:32:45.126 AM"
-
         Dim mainClassName() As String = {"Contrall ", "Annunciator", "Gauges", "Segment", "Misc."}
         Dim systemMessage As String
         ' mPort arrives as text and is compared as a number, so it must be numeric. Only 0 or a
@@ -491,7 +486,7 @@ Partial Public Class MainClass
             Case "1"
                 If SerialPort1.IsOpen Then
                     Try
-                        SerialPort1.Write(sndString.ToString)
+                        SerialPort1.Write(sndString)
                     Catch ex As Exception
                         ' A write error is appended without a newline, so the next monitor line
                         ' runs on from it.
@@ -508,7 +503,7 @@ Partial Public Class MainClass
             Case "2"
                 If SerialPort2.IsOpen Then
                     Try
-                        SerialPort2.Write(sndString.ToString)
+                        SerialPort2.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 2: " & Err.Description)
                     End Try
@@ -521,7 +516,7 @@ Partial Public Class MainClass
             Case "3"
                 If SerialPort3.IsOpen Then
                     Try
-                        SerialPort3.Write(sndString.ToString)
+                        SerialPort3.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 3: " & Err.Description)
 
@@ -534,7 +529,7 @@ Partial Public Class MainClass
             Case "4"
                 If SerialPort4.IsOpen Then
                     Try
-                        SerialPort4.Write(sndString.ToString)
+                        SerialPort4.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 4: " & Err.Description)
                     End Try
@@ -547,7 +542,7 @@ Partial Public Class MainClass
             Case "5"
                 If SerialPort5.IsOpen Then
                     Try
-                        SerialPort5.Write(sndString.ToString)
+                        SerialPort5.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 5: " & Err.Description)
                     End Try
@@ -560,7 +555,7 @@ Partial Public Class MainClass
             Case "6"
                 If SerialPort6.IsOpen Then
                     Try
-                        SerialPort6.Write(sndString.ToString)
+                        SerialPort6.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 6: " & Err.Description)
                     End Try
@@ -572,7 +567,7 @@ Partial Public Class MainClass
             Case "7"
                 If SerialPort7.IsOpen Then
                     Try
-                        SerialPort7.Write(sndString.ToString)
+                        SerialPort7.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 7: " & Err.Description)
                     End Try
@@ -583,7 +578,7 @@ Partial Public Class MainClass
             Case "8"
                 If SerialPort8.IsOpen Then
                     Try
-                        SerialPort8.Write(sndString.ToString)
+                        SerialPort8.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 8: " & Err.Description)
                     End Try
@@ -596,7 +591,7 @@ Partial Public Class MainClass
             Case "9"
                 If SerialPort9.IsOpen Then
                     Try
-                        SerialPort9.Write(sndString.ToString)
+                        SerialPort9.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 9: " & Err.Description)
                     End Try
@@ -609,7 +604,7 @@ Partial Public Class MainClass
             Case "10"
                 If SerialPort10.IsOpen Then
                     Try
-                        SerialPort10.Write(sndString.ToString)
+                        SerialPort10.Write(sndString)
                     Catch ex As Exception
                         TextBoxMonitor.AppendText("Card 10: " & Err.Description)
                     End Try

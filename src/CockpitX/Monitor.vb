@@ -24,7 +24,7 @@ Sub New()
     ''' latest message is shown.
     ''' </summary>
     Public Sub textWrite(ByVal port As String, ByRef tctStr As String, ByVal a As Byte, ByVal b As Byte)
-        Me.TextBox1.Text = tctStr.ToString
+        Me.TextBox1.Text = tctStr
 
     End Sub
     Private Sub Monitor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -67,7 +67,7 @@ Public Class QuickLoad
         Try
 
 
-            If My.Settings.CoptX_Path.ToString = "" Then
+            If My.Settings.CoptX_Path = "" Then
 
                 MsgBox("Could Not Find fsx.exe Location. Please Select location in Option", vbExclamation)
 
@@ -81,7 +81,7 @@ Public Class QuickLoad
 
                 Else
 
-                    Process.Start(My.Settings.CoptX_Path.ToString)
+                    Process.Start(My.Settings.CoptX_Path)
 
                 End If
 
@@ -99,7 +99,7 @@ Public Class QuickLoad
     ''' Called once per TimerConnect tick (every 1000 ms). It keeps asking MainClass to open FSUIPC
     ''' until SimConnnectState is True, then stops the timer and, after Start, loads the flight.
     ''' </summary>
-    Private Function ConnectThread() As Boolean
+    Private Sub ConnectThread()
         Dim ConnectString As String = "Connecting"
         Dim count As Integer
         If MainClass.SimConnnectState = False Then
@@ -109,7 +109,7 @@ Public Class QuickLoad
             If count > 3 Then
                 ToolStripStatusLabelStatus.Text = ConnectString
             Else
-                ToolStripStatusLabelStatus.Text = ToolStripStatusLabelStatus.Text.ToString & " . "
+                ToolStripStatusLabelStatus.Text = ToolStripStatusLabelStatus.Text & " . "
                 count += 1
             End If
 
@@ -122,14 +122,14 @@ Public Class QuickLoad
                 LoadFlight()
             End If
         End If
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Only starts the timer and returns at once. The connection is made later, on the ticks.
     ''' </summary>
-    Private Function TryConnectFSX() As Boolean
+    Private Sub TryConnectFSX()
         TimerConnect.Start()
-    End Function
+    End Sub
 
     Private Sub LoadFlight()
         MainClass.LunchFlight()

@@ -11,7 +11,7 @@ Public Class SerialSettings
     ''' Empties the ten port lists and the available-ports list so that a rescan does not add each
     ''' name a second time.
     ''' </summary>
-    Private Function clearPortFields()
+    Private Sub clearPortFields()
         cbCard1.Items.Clear()
         cbCard2.Items.Clear()
         cbCard3.Items.Clear()
@@ -26,13 +26,13 @@ Public Class SerialSettings
         ListBox1.Items.Clear()
 
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Adds the same scan result to all ten rows and to the list on the right. The names keep the
     ''' order the system returns them in, and when no ports exist every list stays empty.
     ''' </summary>
     Private Function getPortNames()
-        sPort = SerialPort.GetPortNames().ToArray()
+        sPort = SerialPort.GetPortNames()
         cbCard1.Items.AddRange(sPort)
         cbCard2.Items.AddRange(sPort)
         cbCard3.Items.AddRange(sPort)
@@ -83,34 +83,34 @@ Public Class SerialSettings
 
             cbCard1.Text = My.Settings.SrlPort_1
             cbBaud1.SelectedItem = My.Settings.SrlBud_1
-            TextBox1.Text = My.Settings.SrlPortName_1.ToString
+            TextBox1.Text = My.Settings.SrlPortName_1
             cbCard2.Text = My.Settings.SrlPort_2
             cbBaud2.SelectedItem = My.Settings.SrlBud_2
-            TextBox2.Text = My.Settings.SrlPortName_2.ToString
+            TextBox2.Text = My.Settings.SrlPortName_2
             cbCard3.Text = My.Settings.SrlPort_3
             cbBaud3.SelectedItem = My.Settings.SrlBud_3
-            TextBox3.Text = My.Settings.SrlPortName_3.ToString
+            TextBox3.Text = My.Settings.SrlPortName_3
             cbCard4.Text = My.Settings.SrlPort_4
             cbBaud4.SelectedItem = My.Settings.SrlBud_4
-            TextBox4.Text = My.Settings.SrlPortName_4.ToString
+            TextBox4.Text = My.Settings.SrlPortName_4
             cbCard5.Text = My.Settings.SrlPort_5
             cbBaud5.SelectedItem = My.Settings.SrlBud_5
-            TextBox5.Text = My.Settings.SrlPortName_5.ToString
+            TextBox5.Text = My.Settings.SrlPortName_5
             cbCard6.Text = My.Settings.SrlPort_6
             cbBaud6.SelectedItem = My.Settings.SrlBud_6
-            TextBox6.Text = My.Settings.SrlPortName_6.ToString
+            TextBox6.Text = My.Settings.SrlPortName_6
             cbCard7.Text = My.Settings.SrlPort_7
             cbBaud7.SelectedItem = My.Settings.SrlBud_7
-            TextBox7.Text = My.Settings.SrlPortName_7.ToString
+            TextBox7.Text = My.Settings.SrlPortName_7
             cbCard8.Text = My.Settings.SrlPort_8
             cbBaud8.SelectedItem = My.Settings.SrlBud_8
-            TextBox8.Text = My.Settings.SrlPortName_8.ToString
+            TextBox8.Text = My.Settings.SrlPortName_8
             cbCard9.Text = My.Settings.SrlPort_9
             cbBaud9.SelectedItem = My.Settings.SrlBud_9
-            TextBox9.Text = My.Settings.SrlPortName_9.ToString
+            TextBox9.Text = My.Settings.SrlPortName_9
             cbCard10.Text = My.Settings.SrlPort_10
             cbBaud10.SelectedItem = My.Settings.SrlBud_10
-            TextBox10.Text = My.Settings.SrlPortName_10.ToString
+            TextBox10.Text = My.Settings.SrlPortName_10
 
         Catch ex As Exception
         End Try
@@ -124,34 +124,34 @@ Public Class SerialSettings
     Private Sub saveAll()
         My.Settings.SrlPort_1 = cbCard1.Text
         My.Settings.SrlBud_1 = cbBaud1.Text
-        My.Settings.SrlPortName_1 = TextBox1.Text.ToString
+        My.Settings.SrlPortName_1 = TextBox1.Text
         My.Settings.SrlPort_2 = cbCard2.Text
         My.Settings.SrlBud_2 = cbBaud2.Text
-        My.Settings.SrlPortName_2 = TextBox2.Text.ToString
+        My.Settings.SrlPortName_2 = TextBox2.Text
         My.Settings.SrlPort_3 = cbCard3.Text
         My.Settings.SrlBud_3 = cbBaud3.Text
-        My.Settings.SrlPortName_3 = TextBox3.Text.ToString
+        My.Settings.SrlPortName_3 = TextBox3.Text
         My.Settings.SrlPort_4 = cbCard4.Text
         My.Settings.SrlBud_4 = cbBaud4.Text
-        My.Settings.SrlPortName_4 = TextBox4.Text.ToString
+        My.Settings.SrlPortName_4 = TextBox4.Text
         My.Settings.SrlPort_5 = cbCard5.Text
         My.Settings.SrlBud_5 = cbBaud5.Text
-        My.Settings.SrlPortName_5 = TextBox5.Text.ToString
+        My.Settings.SrlPortName_5 = TextBox5.Text
         My.Settings.SrlPort_6 = cbCard6.Text
         My.Settings.SrlBud_6 = cbBaud6.Text
-        My.Settings.SrlPortName_6 = TextBox6.Text.ToString
+        My.Settings.SrlPortName_6 = TextBox6.Text
         My.Settings.SrlPort_7 = cbCard7.Text
         My.Settings.SrlBud_7 = cbBaud7.Text
-        My.Settings.SrlPortName_7 = TextBox7.Text.ToString
+        My.Settings.SrlPortName_7 = TextBox7.Text
         My.Settings.SrlPort_8 = cbCard8.Text
         My.Settings.SrlBud_8 = cbBaud8.Text
-        My.Settings.SrlPortName_8 = TextBox8.Text.ToString
+        My.Settings.SrlPortName_8 = TextBox8.Text
         My.Settings.SrlPort_9 = cbCard9.Text
         My.Settings.SrlBud_9 = cbBaud9.Text
-        My.Settings.SrlPortName_9 = TextBox9.Text.ToString
+        My.Settings.SrlPortName_9 = TextBox9.Text
         My.Settings.SrlPort_10 = cbCard10.Text
         My.Settings.SrlBud_10 = cbBaud10.Text
-        My.Settings.SrlPortName_10 = TextBox10.Text.ToString
+        My.Settings.SrlPortName_10 = TextBox10.Text
     End Sub
 
     ''' <summary>
@@ -161,61 +161,61 @@ Public Class SerialSettings
     Private Sub Port_Init_Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button1.Click
         My.Settings.SrlPort_1 = cbCard1.Text
         My.Settings.SrlBud_1 = cbBaud1.Text
-        My.Settings.SrlPortName_1 = TextBox1.Text.ToString
+        My.Settings.SrlPortName_1 = TextBox1.Text
 
     End Sub
     Private Sub Port_Init_Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button2.Click
         My.Settings.SrlPort_2 = cbCard2.Text
         My.Settings.SrlBud_2 = cbBaud2.Text
-        My.Settings.SrlPortName_2 = TextBox2.Text.ToString
+        My.Settings.SrlPortName_2 = TextBox2.Text
 
     End Sub
     Private Sub Port_Init_Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button3.Click
         My.Settings.SrlPort_3 = cbCard3.Text
         My.Settings.SrlBud_3 = cbBaud3.Text
-        My.Settings.SrlPortName_3 = TextBox3.Text.ToString
+        My.Settings.SrlPortName_3 = TextBox3.Text
 
     End Sub
     Private Sub Port_Init_Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button4.Click
         My.Settings.SrlPort_4 = cbCard4.Text
         My.Settings.SrlBud_4 = cbBaud4.Text
-        My.Settings.SrlPortName_4 = TextBox4.Text.ToString
+        My.Settings.SrlPortName_4 = TextBox4.Text
 
     End Sub
     Private Sub Port_Init_Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button5.Click
         My.Settings.SrlPort_5 = cbCard5.Text
         My.Settings.SrlBud_5 = cbBaud5.Text
-        My.Settings.SrlPortName_5 = TextBox5.Text.ToString
+        My.Settings.SrlPortName_5 = TextBox5.Text
 
     End Sub
     Private Sub Port_Init_Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button6.Click
         My.Settings.SrlPort_6 = cbCard6.Text
         My.Settings.SrlBud_6 = cbBaud6.Text
-        My.Settings.SrlPortName_6 = TextBox6.Text.ToString
+        My.Settings.SrlPortName_6 = TextBox6.Text
 
     End Sub
     Private Sub Port_Init_Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button7.Click
         My.Settings.SrlPort_7 = cbCard7.Text
         My.Settings.SrlBud_7 = cbBaud7.Text
-        My.Settings.SrlPortName_7 = TextBox7.Text.ToString
+        My.Settings.SrlPortName_7 = TextBox7.Text
 
     End Sub
     Private Sub Port_Init_Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button8.Click
         My.Settings.SrlPort_8 = cbCard8.Text
         My.Settings.SrlBud_8 = cbBaud8.Text
-        My.Settings.SrlPortName_8 = TextBox8.Text.ToString
+        My.Settings.SrlPortName_8 = TextBox8.Text
 
     End Sub
     Private Sub Port_Init_Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button9.Click
         My.Settings.SrlPort_9 = cbCard9.Text
         My.Settings.SrlBud_9 = cbBaud9.Text
-        My.Settings.SrlPortName_9 = TextBox9.Text.ToString
+        My.Settings.SrlPortName_9 = TextBox9.Text
 
     End Sub
     Private Sub Port_Init_Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Init_Button10.Click
         My.Settings.SrlPort_10 = cbCard10.Text
         My.Settings.SrlBud_10 = cbBaud10.Text
-        My.Settings.SrlPortName_10 = TextBox10.Text.ToString
+        My.Settings.SrlPortName_10 = TextBox10.Text
 
     End Sub
 

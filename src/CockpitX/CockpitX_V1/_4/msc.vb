@@ -68,7 +68,7 @@ Public Class msc
                 If MainClass.LabelYAW_DamperLB.Checked Then
                     ' The message is a prefix plus the decimal value, so a damper value of 1 sends
                     ' "Za1".
-                    srlObject.setSrial(MainClass.TB_MSC_Port_YawDamper.Text.ToString, "Za" + MSC_YAW_Damper.Value.ToString, 1, 1)
+                    srlObject.setSrial(MainClass.TB_MSC_Port_YawDamper.Text, "Za" + MSC_YAW_Damper.Value.ToString, 1, 1)
                 End If
 
                 ' Any value other than 1 shows OFF.
@@ -86,7 +86,7 @@ Public Class msc
             If _MSC_Engine_Starter_1 <> MSC_Engine_Starter_1.Value Then
                 _MSC_Engine_Starter_1 = MSC_Engine_Starter_1.Value
                 If MainClass.CheckBox_Engine_Starter1.Checked Then
-                    srlObject.setSrial(MainClass.TB_MSC_Port_Engine_Starter_1.Text.ToString, "Zb" + MSC_Engine_Starter_1.Value.ToString, 1, 1)
+                    srlObject.setSrial(MainClass.TB_MSC_Port_Engine_Starter_1.Text, "Zb" + MSC_Engine_Starter_1.Value.ToString, 1, 1)
                 End If
 
                 ' Values outside 0 to 3 leave the label unchanged.
@@ -111,7 +111,7 @@ Public Class msc
             If _MSC_Engine_Starter_2 <> MSC_Engine_Starter_2.Value Then
                 _MSC_Engine_Starter_2 = MSC_Engine_Starter_2.Value
                 If MainClass.CheckBox_Engine_Starte2.Checked Then
-                    srlObject.setSrial(MainClass.TB_MSC_Port_Engine_Starter_2.Text.ToString, "Zc" + MSC_Engine_Starter_2.Value.ToString, 1, 1)
+                    srlObject.setSrial(MainClass.TB_MSC_Port_Engine_Starter_2.Text, "Zc" + MSC_Engine_Starter_2.Value.ToString, 1, 1)
                 End If
                 Select Case MSC_Engine_Starter_2.Value
                     '44	0	'GRD'
@@ -132,7 +132,7 @@ Public Class msc
             If _MSC_Autothrottle_Armed <> MSC_Autothrottle_Armed.Value Then
                 _MSC_Autothrottle_Armed = MSC_Autothrottle_Armed.Value
                 If MainClass.CheckBox_Auto_Throttle_Arm.Checked Then
-                    srlObject.setSrial(MainClass.TB_MSC_Port_Auto_Throttle_Btn.Text.ToString, "TO" + MSC_Autothrottle_Armed.Value.ToString, 1, 1)
+                    srlObject.setSrial(MainClass.TB_MSC_Port_Auto_Throttle_Btn.Text, "TO" + MSC_Autothrottle_Armed.Value.ToString, 1, 1)
                 End If
                 If MSC_Autothrottle_Armed.Value <> 1 Then
                     MainClass.LabelYAW_DamperAT.Text = "OFF"
