@@ -208,7 +208,7 @@ Partial Public Class MainClass
     ''' </summary>
     Private Sub TimerGauges_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerGauges.Tick
         Try
-            gaugesObj.g()
+            gaugesObj.GaugesDisplay()
         Catch ex As Exception
             TimerGauges.Stop()
             MsgBox(Err.Description)

@@ -10,7 +10,7 @@ Public Class gauges
     Private srlObject As New SerialCommunication
     ''' <summary>
     ''' Every offset here is in the "gaugs" group, so its Value only changes when Process("gaugs")
-    ''' runs in g.
+    ''' runs in GaugesDisplay.
     ''' </summary>
     Dim OXY_Needle As New FSUIPC.Offset(Of Byte)("gaugs", &H6438)
     Dim _OXY_Needle As Byte = 0
@@ -46,7 +46,7 @@ Public Class gauges
     Dim airDuctPres_1_Const As Integer = My.Settings.Setting_Duct_Press_Ndel_1
     ''' <summary>
     ''' Reads 8 bytes starting one byte after the 4-byte offset &amp;H6C38, so it overlaps that
-    ''' value. g divides the raw number down before using it.
+    ''' value. GaugesDisplay divides the raw number down before using it.
     ''' </summary>
     Dim AIR_DuctPressNdl2 As New FSUIPC.Offset(Of Int64)("gaugs", &H6C39)
     Dim _AIR_DuctPressNdl2 As Integer = 1256
@@ -108,8 +108,9 @@ Public Class gauges
     Public row28 As cellData
 
     ''' <summary>
-    ''' g takes enable flags and ports only from these fields. Edits to grid columns 1 and 5 reach
-    ''' the serial output only after this runs again. Rows 21 and 25 to 28 are not filled here.
+    ''' GaugesDisplay takes enable flags and ports only from these fields. Edits to grid columns 1
+    ''' and 5 reach the serial output only after this runs again. Rows 21 and 25 to 28 are not
+    ''' filled here.
     ''' </summary>
     Public Sub SetMyGaugesData()
 
@@ -161,7 +162,7 @@ Public Class gauges
 
     End Sub
 
-    Public Sub g()
+    Public Sub GaugesDisplay()
 
         Try
 
@@ -282,8 +283,6 @@ Public Class gauges
             End If
 
 
-            Dim myVar2 As String = AIR_DuctPressNdl2.Value
-
             ' Divides the 8-byte reading by 10^13 and rounds it to Long. A raw
             ' 2,320,050,000,000,000,000 gives 232005, which minus 232000 leaves 5 before scaling.
             Dim _AIR_DuctPressNdl2 As Long = (AIR_DuctPressNdl2.Value / 10000000000000)
@@ -387,12 +386,12 @@ Public Class gauges
             End If
 
 
-        Catch myexr As FSUIPC.FSUIPCException
+        Catch ex As FSUIPC.FSUIPCException
 
             ' Only a failed message send ends polling. Other FSUIPC errors are swallowed, and the
             ' next tick tries again. The timer is stopped before Close so no later tick calls
             ' Process on a closed connection.
-            If myexr.FSUIPCErrorCode = FSUIPC.FSUIPCError.FSUIPC_ERR_SENDMSG Then
+            If ex.FSUIPCErrorCode = FSUIPC.FSUIPCError.FSUIPC_ERR_SENDMSG Then
 
                 MainClass.TimerGauges.Stop()
                 FSUIPC.FSUIPCConnection.Close()

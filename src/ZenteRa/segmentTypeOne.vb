@@ -115,9 +115,9 @@ Public Class segmentTypeOne
     Private ELEC_MeterDisplayBottom As New Offset(Of String)("seg", &H6C4D, 13)
     Private _ELEC_MeterDisplayBottom As String = ""    ' EICS_38 ELEC_METERDISPLAY 
 
-    Dim S1 As String = ""
+    Dim upperMeterText As String = ""
 
-    Dim S2 As String = ""
+    Dim lowerMeterText As String = ""
     Private _ELEC_MeterDisplay As String    'EICS_38 ELEC_METERDISPLAY_LAST 
     Private _ELEC_MeterDisplayLast As String
 
@@ -452,30 +452,30 @@ Public Class segmentTypeOne
 
     ''' <summary>
     ''' This splits the lower meter reading into three 4-character groups for grid rows 9 to 11.
-    ''' They are sent with the tags CV, CW and CX. It also leaves the 12-character form in S2 for
-    ''' the combined display.
+    ''' They are sent with the tags CV, CW and CX. It also leaves the 12-character form in
+    ''' lowerMeterText for the combined display.
     ''' </summary>
     Private Sub eletricMeterLower(ByRef eleSegVal As String)
-        S2 = ""
+        lowerMeterText = ""
         ' The offset is 13 bytes, but indices 0 to 11 are read directly. A string shorter than 12
         ' characters throws IndexOutOfRangeException, which SegmentDisplay's general Catch
         ' swallows.
         Dim EleMeterUpstr As Char() = eleSegVal.ToCharArray
-        ' Positions 3 and 7 are overwritten before the three 4-character groups and S2 are built.
-        ' Groups: 0-3, 4-7, 8-11.
+        ' Positions 3 and 7 are overwritten before the three 4-character groups and lowerMeterText
+        ' are built. Groups: 0-3, 4-7, 8-11.
         EleMeterUpstr(3) = "&"
         EleMeterUpstr(7) = "&"
         Dim Line1 As String = EleMeterUpstr(0) & EleMeterUpstr(1) & EleMeterUpstr(2) & EleMeterUpstr(3)
         Dim Line2 As String = EleMeterUpstr(4) & EleMeterUpstr(5) & EleMeterUpstr(6) & EleMeterUpstr(7)
         Dim Line3 As String = EleMeterUpstr(8) & EleMeterUpstr(9) & EleMeterUpstr(10) & EleMeterUpstr(11)
 
-        ' S2 keeps all 12 characters, with each space turned into "F". For example, "12 &" gives
-        ' "12F&".
+        ' lowerMeterText keeps all 12 characters, with each space turned into "F". For example,
+        ' "12 &" gives "12F&".
         For i = 0 To 11
             If EleMeterUpstr(i) = " " Then
-                S2 = S2 & "F"
+                lowerMeterText = lowerMeterText & "F"
             Else
-                S2 = S2 & EleMeterUpstr(i)
+                lowerMeterText = lowerMeterText & EleMeterUpstr(i)
             End If
         Next
         Dim checkLinei1 As String = Line1.Replace("&", "")
@@ -538,12 +538,12 @@ Public Class segmentTypeOne
     End Sub
 
     ''' <summary>
-    ''' This is the upper meter counterpart of eletricMeterLower. It fills grid rows 6 to 8 and S1,
-    ''' and sends with the tags CS, CT and CU.
+    ''' This is the upper meter counterpart of eletricMeterLower. It fills grid rows 6 to 8 and
+    ''' upperMeterText, and sends with the tags CS, CT and CU.
     ''' </summary>
     Private Sub EletricalMeterUpper(ByVal eleSegUperStr As String)
 
-        S1 = ""
+        upperMeterText = ""
         Dim EleMeterUpstr As Char() = eleSegUperStr.ToCharArray
         EleMeterUpstr(3) = "&"
         EleMeterUpstr(7) = "&"
@@ -553,9 +553,9 @@ Public Class segmentTypeOne
 
         For i = 0 To 11
             If EleMeterUpstr(i) = " " Then
-                S1 = S1 & "F"
+                upperMeterText = upperMeterText & "F"
             Else
-                S1 = S1 & EleMeterUpstr(i)
+                upperMeterText = upperMeterText & EleMeterUpstr(i)
             End If
         Next
         Dim checkLinei1 As String = EleMeterUpperLine1.Replace("&", "")
@@ -604,11 +604,11 @@ Public Class segmentTypeOne
 
     End Sub
     ''' <summary>
-    ''' The combined string is S1, then "$", then S2, which is 12 + 1 + 12 = 25 characters. For
-    ''' example, "1FF&amp;..." &amp; "$" &amp; "2FF&amp;...".
+    ''' The combined string is upperMeterText, then "$", then lowerMeterText, which is 12 + 1 + 12 =
+    ''' 25 characters. For example, "1FF&amp;..." &amp; "$" &amp; "2FF&amp;...".
     ''' </summary>
     Private Sub Electrical_MeteringPanel()
-        _ELEC_MeterDisplay = S1 & "$" & S2
+        _ELEC_MeterDisplay = upperMeterText & "$" & lowerMeterText
     End Sub
 
     ''' <summary>
@@ -617,11 +617,11 @@ Public Class segmentTypeOne
     ''' </summary>
     Public Sub gridUpdate(ByVal RowNo As Integer, ByVal cellValue As String)
 
-        MainClass.DataGridViewSegmentDisp.Rows(RowNo).Cells(3).Value = cellValue.ToString
+        MainClass.DataGridViewSegmentDisp.Rows(RowNo).Cells(3).Value = cellValue
 
     End Sub
 
-    Public Function SegmentDisplay()
+    Public Sub SegmentDisplay()
         ' FSUIPC only refreshes an Offset's Value when its group is processed, so all three groups
         ' ("seg", "MCP", "COM") must be processed before any Value below is read. Any exception
         ' thrown later in this block skips every comparison after it until the next call.
@@ -633,8 +633,8 @@ Public Class segmentTypeOne
 
             ' Each block updates its cache before it sends. A send that has no effect is not
             ' repeated until the simulator value changes again.
-            If _irsDisplayLeft <> IRS_Display_Left.Value.ToString Then
-                _irsDisplayLeft = IRS_Display_Left.Value.ToString
+            If _irsDisplayLeft <> IRS_Display_Left.Value Then
+                _irsDisplayLeft = IRS_Display_Left.Value
 
                 row1.val = _irsDisplayLeft
 
@@ -647,8 +647,8 @@ Public Class segmentTypeOne
                 End If
             End If
 
-            If _irsDisplayRight <> IRS_Display_Right.Value.ToString Then
-                _irsDisplayRight = IRS_Display_Right.Value.ToString
+            If _irsDisplayRight <> IRS_Display_Right.Value Then
+                _irsDisplayRight = IRS_Display_Right.Value
 
                 row3.val = _irsDisplayRight
                 gridUpdate(3, row3.val)
@@ -658,8 +658,8 @@ Public Class segmentTypeOne
             End If
 
             ' EICS_37 ELEC_METERDISPLAY_TOP
-            If _ELEC_MeterDisplayTop <> ELEC_MeterDisplayTop.Value.ToString Then
-                _ELEC_MeterDisplayTop = ELEC_MeterDisplayTop.Value.ToString
+            If _ELEC_MeterDisplayTop <> ELEC_MeterDisplayTop.Value Then
+                _ELEC_MeterDisplayTop = ELEC_MeterDisplayTop.Value
                 row6.val = _ELEC_MeterDisplayTop
                 EletricalMeterUpper(_ELEC_MeterDisplayTop)
                 ' The combined meter string is checked further down in this same poll. Both halves
@@ -668,8 +668,8 @@ Public Class segmentTypeOne
             End If
 
             ' EICS_37 ELEC_METERDISPLAY_BOTTOM 
-            If _ELEC_MeterDisplayBottom <> ELEC_MeterDisplayBottom.Value.ToString Then
-                _ELEC_MeterDisplayBottom = ELEC_MeterDisplayBottom.Value.ToString
+            If _ELEC_MeterDisplayBottom <> ELEC_MeterDisplayBottom.Value Then
+                _ELEC_MeterDisplayBottom = ELEC_MeterDisplayBottom.Value
                 row10.val = _ELEC_MeterDisplayBottom
                 eletricMeterLower(_ELEC_MeterDisplayBottom)
                 Electrical_MeteringPanel()
@@ -705,7 +705,6 @@ Public Class segmentTypeOne
             '6 EICS_41 MCP_COURSE_1
             Dim formatCoursel1 As String
             Dim formatHeading As String
-            Dim formatAltitude As String
             Dim formatVtSpeed As String
             Dim formatCoursel2 As String
 
@@ -719,7 +718,7 @@ Public Class segmentTypeOne
                 ' "000" pads to three digits. For example, 5 gives "005" and 270 gives "270".
                 formatCoursel1 = Format(_MCP_Course_1, "000")
 
-                gridUpdate(18, formatCoursel1.ToString)
+                gridUpdate(18, formatCoursel1)
 
                 If row18.enable = True Then
                     srlObject.setSrial(row18.port, "LG" & formatCoursel1, 3, 3)
@@ -748,7 +747,7 @@ Public Class segmentTypeOne
 
                 formatHeading = Format(_MCP_Heading, "000")
 
-                gridUpdate(20, formatHeading.ToString)
+                gridUpdate(20, formatHeading)
 
                 If row20.enable = True Then
                     srlObject.setSrial(row20.port, "LO" & formatHeading, 3, 3)
@@ -761,8 +760,6 @@ Public Class segmentTypeOne
             If _MCP_Altitude <> MCP_Altitude.Value.ToString Then
 
                 _MCP_Altitude = MCP_Altitude.Value.ToString
-
-                formatAltitude = Format(_MCP_Altitude, "00000")
 
                 gridUpdate(21, _MCP_Altitude)
 
@@ -812,7 +809,7 @@ Public Class segmentTypeOne
 
                 formatCoursel2 = Format(_MCP_Course_2, "000")
 
-                gridUpdate(23, formatCoursel2.ToString)
+                gridUpdate(23, formatCoursel2)
 
                 If row23.enable = True Then
                     srlObject.setSrial(row23.port, "MC" & formatCoursel2, 3, 3)
@@ -965,8 +962,6 @@ Public Class segmentTypeOne
 
             Dim val31_fo_expndr As String = PED_FO_EXPNDR.Value.ToString("X4")
 
-            Dim formatter As String = Format(val31_fo_expndr, "0000")
-
             ' The transponder is sent as four hex digits of the raw Short. For example, 4660
             ' (&H1234) gives "1234".
             If _TransPonder <> val31_fo_expndr Then
@@ -990,10 +985,7 @@ Public Class segmentTypeOne
             End If
         Catch ex As Exception
         End Try
-        ' This always returns Nothing. The only sign of a lost link is SimConnnectState and the
-        ' stopped timer.
-        Return Nothing
-    End Function
+    End Sub
 
     Public Delegate Sub mySementDelegate(ByVal segVal As String)
 
