@@ -23,7 +23,7 @@ Sub New()
     ''' Each call replaces the text box contents with tctStr instead of appending, so only the
     ''' latest message is shown.
     ''' </summary>
-    Public Sub textWrite(ByVal port As String, ByRef tctStr As String, ByVal a As Byte, ByVal b As Byte)
+    Public Sub textWrite(ByVal port As String, ByRef tctStr As String, ByVal objColor As Byte, ByVal classId As Byte)
         Me.TextBox1.Text = tctStr
 
     End Sub
